@@ -1,0 +1,52 @@
+Partial Class FAOknoPrint
+    Inherits System.Windows.Forms.Form
+
+    Public WithEvents Panel_Knopki As System.Windows.Forms.Panel
+    Public WithEvents Button_SaveSpisokFile As System.Windows.Forms.Button
+    Public WithEvents Button_OpenSpisokFile As System.Windows.Forms.Button
+    Public WithEvents Button_CountA4 As System.Windows.Forms.Button
+    Public WithEvents Button_RenameTab As System.Windows.Forms.Button
+    Public WithEvents Button_CheckNomer As System.Windows.Forms.Button
+    Public WithEvents Button_ExportExcel As System.Windows.Forms.Button
+    Public WithEvents Button_VidelitRamki As System.Windows.Forms.Button
+    Public WithEvents Button_NeVidelitRamki As System.Windows.Forms.Button
+    Public WithEvents Button_VieportOFF As System.Windows.Forms.Button
+    Public WithEvents Button_VieportON As System.Windows.Forms.Button
+    Public WithEvents Button_PasteText As System.Windows.Forms.Button
+    Public WithEvents Button_Atribut As System.Windows.Forms.Button
+    Public WithEvents Button_Numeration As System.Windows.Forms.Button
+    Public WithEvents Button_Vedomost As System.Windows.Forms.Button
+    Public WithEvents Panel_Verh As System.Windows.Forms.Panel
+    Public WithEvents Frame_PolniiPoisk As System.Windows.Forms.GroupBox
+    Public WithEvents Option_PolniiPoisk As System.Windows.Forms.RadioButton
+    Public WithEvents Option_BistriiPoisk As System.Windows.Forms.RadioButton
+    Public WithEvents Frame_Sort As System.Windows.Forms.GroupBox
+    Public WithEvents Option_SortirovkaСolumns As System.Windows.Forms.RadioButton
+    Public WithEvents Option_SortirovkaYX As System.Windows.Forms.RadioButton
+    Public WithEvents Option_SortirovkaXY As System.Windows.Forms.RadioButton
+    Public WithEvents Option_SortirovkaFormat As System.Windows.Forms.RadioButton
+    Public WithEvents Option_SortirovkaList As System.Windows.Forms.RadioButton
+    Public WithEvents Check_UchetImeniSort As System.Windows.Forms.CheckBox
+    Public WithEvents Option_SortirovkaYX2 As System.Windows.Forms.RadioButton
+    Public WithEvents Option_SortirovkaXY2 As System.Windows.Forms.RadioButton
+    Public WithEvents Combo_Dopusk As System.Windows.Forms.ComboBox
+    Public WithEvents Picture_SortirovkaYX As System.Windows.Forms.PictureBox
+    Public WithEvents Picture_SortirovkaXY As System.Windows.Forms.PictureBox
+    Public WithEvents Picture_SortirovkaXY2 As System.Windows.Forms.PictureBox
+    Public WithEvents Picture_SortirovkaYX2 As System.Windows.Forms.PictureBox
+    Public WithEvents Check_SortirovkaPoVerhu As System.Windows.Forms.CheckBox
+    Public WithEvents Check_SortirovkaPoNizu As System.Windows.Forms.CheckBox
+    Public WithEvents Check_UchetShifrSort As System.Windows.Forms.CheckBox
+    Public WithEvents Option_SortirovkaStranica As System.Windows.Forms.RadioButton
+    Public WithEvents Option_SortirovkaVkladka As System.Windows.Forms.RadioButton
+    Public WithEvents TXT_Dopusk As System.Windows.Forms.Label
+    Public WithEvents Frame_Osnovnoe As System.Windows.Forms.GroupBox
+    Public WithEvents Option_DokumentAll As System.Windows.Forms.RadioButton
+    Public WithEvents Check_VModeli As System.Windows.Forms.CheckBox
+    Public WithEvents Check_VListe As System.Windows.Forms.CheckBox
+    Public WithEvents Option_DokumentActiv As System.Windows.Forms.RadioButton
+    Public WithEvents Check_VAktivnoiVkladke As System.Windows.Forms.CheckBox
+    Public WithEvents Option_PoiskVPapke As System.Windows.Forms.RadioButton
+    Public WithEvents Frame_Poisk As System.Windows.Forms.GroupBox
+    Public WithEvents Button_MashtabPoShtampu As System.Windows.Forms.Button
+End Class

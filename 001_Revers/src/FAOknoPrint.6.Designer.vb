@@ -1,0 +1,57 @@
+Partial Class FAOknoPrint
+    Inherits System.Windows.Forms.Form
+
+    Public WithEvents Text_ActivMashtab As System.Windows.Forms.TextBox
+    Public WithEvents Frame_Block As System.Windows.Forms.GroupBox
+    Public WithEvents Check_TolkoSAtributami As System.Windows.Forms.CheckBox
+    Public WithEvents Check_UchetDinamicBloki As System.Windows.Forms.CheckBox
+    Public WithEvents Check_UchetVlojeniiBloki As System.Windows.Forms.CheckBox
+    Public WithEvents Check_TolkoSNameBlock As System.Windows.Forms.CheckBox
+    Public WithEvents Text_NameBlock As System.Windows.Forms.TextBox
+    Public WithEvents Button_ViborNameBlock As System.Windows.Forms.Button
+    Public WithEvents Check_MashtabPoBlock As System.Windows.Forms.CheckBox
+    Public WithEvents Check_BlockPoGabaritu As System.Windows.Forms.CheckBox
+    Public WithEvents Frame_Poliline As System.Windows.Forms.GroupBox
+    Public WithEvents Check_TolkoZamknutai As System.Windows.Forms.CheckBox
+    Public WithEvents Check_PoiskPoliLinii As System.Windows.Forms.CheckBox
+    Public WithEvents Check_PoiskVIEWPORT As System.Windows.Forms.CheckBox
+    Public WithEvents Check_PoiskOtrezkiVramki As System.Windows.Forms.CheckBox
+    Public WithEvents Check_UchetBloki As System.Windows.Forms.CheckBox
+    Public WithEvents Frame_TolkoVSloe As System.Windows.Forms.GroupBox
+    Public WithEvents Button_ViborSpisokSloev As System.Windows.Forms.Button
+    Public WithEvents Button_ObnovinSpisokSloev As System.Windows.Forms.Button
+    Public WithEvents Combo_ImiaSloyRamka As System.Windows.Forms.ComboBox
+    Public WithEvents Check_VSloe As System.Windows.Forms.CheckBox
+    Public WithEvents Frame_VersiaCAD As System.Windows.Forms.GroupBox
+    Public WithEvents Combo_VersiaCAD As System.Windows.Forms.ComboBox
+    Public WithEvents Combo_NomerAutoCAD As System.Windows.Forms.ComboBox
+    Public WithEvents TXT_VersiaCAD As System.Windows.Forms.Label
+    Public WithEvents Frame_PoiskReversObject As System.Windows.Forms.GroupBox
+    Public WithEvents Button_ReversObject As System.Windows.Forms.Button
+    Public WithEvents Check_PoiskReversObject As System.Windows.Forms.CheckBox
+    Public WithEvents Frame_SPDS As System.Windows.Forms.GroupBox
+    Public WithEvents Check_PoiskReversFormat As System.Windows.Forms.CheckBox
+    Public WithEvents Check_UchetSPDS As System.Windows.Forms.CheckBox
+    Public WithEvents Check_UchetSPDSExtension As System.Windows.Forms.CheckBox
+    Public WithEvents Panel_Centr As System.Windows.Forms.Panel
+    Public WithEvents Combo_Shabloni As System.Windows.Forms.ComboBox
+    Public WithEvents Check_RazreshitRedaktirovatTablicu As System.Windows.Forms.CheckBox
+    Public WithEvents Check_DeystvieStart As System.Windows.Forms.CheckBox
+    Public WithEvents Check_AutoFolderPrint As System.Windows.Forms.CheckBox
+    Public WithEvents TXT_Shabloni As System.Windows.Forms.Label
+    Public WithEvents Panel_Niz As System.Windows.Forms.Panel
+    Public WithEvents Button_MiniNastrPublishPDF As System.Windows.Forms.Button
+    Public WithEvents Text_PrintCopy As System.Windows.Forms.TextBox
+    Public WithEvents Button_Print As System.Windows.Forms.Button
+    Public WithEvents Button_PublishPrinter As System.Windows.Forms.Button
+    Public WithEvents Check_UshotProzrachnost As System.Windows.Forms.CheckBox
+    Public WithEvents Button_PUBLISH As System.Windows.Forms.Button
+    Public WithEvents TXT_Text_PrintCopy As System.Windows.Forms.Label
+    Public WithEvents Button_PokazatRamku As System.Windows.Forms.Button
+    Public WithEvents Button_MoveFullDown As System.Windows.Forms.Button
+    Public WithEvents Button_MoveFullUp As System.Windows.Forms.Button
+    Public WithEvents Button_MoveUP As System.Windows.Forms.Button
+    Public WithEvents Button_MoveDown As System.Windows.Forms.Button
+    Public WithEvents Button_NaitiFormatiVnutriPolyline As System.Windows.Forms.Button
+    Public WithEvents Check_Zadanie As System.Windows.Forms.CheckBox
+End Class

@@ -1,0 +1,10 @@
+Public Class FOknoMSG
+
+    Public Sub MessageSetingsSave(ByVal NameForm As String)
+        TopMostMessageBox.Show(TXT_SetingsSave.Text, ModulAPIPublic.NamePrograma, MessageBoxButtons.OK, MessageBoxIcon.Information)
+    End Sub
+
+    Public Sub MessageSetingsDefault(ByVal NameForm As String)
+        TopMostMessageBox.Show(TXT_SetingsDefault.Text, ModulAPIPublic.NamePrograma, MessageBoxButtons.OK, MessageBoxIcon.Information)
+    End Sub
+End Class

@@ -1,0 +1,91 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class FOknoNastrShtampFUser2
+    Inherits System.Windows.Forms.Form
+
+    'Обязательно для конструктора форм Windows Forms
+    Private components As System.ComponentModel.IContainer
+
+    Friend WithEvents TableLayoutPanel2 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents TableLayoutPanel3 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents Panel7 As System.Windows.Forms.Panel
+    Friend WithEvents TableLayoutPanel1 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents Check_User10 As CheckBox
+    Friend WithEvents Check_User9 As CheckBox
+    Friend WithEvents Check_User8 As CheckBox
+    Friend WithEvents Check_User7 As CheckBox
+    Friend WithEvents Check_User6 As CheckBox
+    Friend WithEvents Check_User5 As CheckBox
+    Friend WithEvents Check_User4 As CheckBox
+    Friend WithEvents Check_User3 As CheckBox
+    Friend WithEvents Check_User2 As CheckBox
+    Friend WithEvents Check_User1 As CheckBox
+    Friend WithEvents Text_User10RadX As TextBox
+    Friend WithEvents Text_User10Y As TextBox
+    Friend WithEvents Text_User10X As TextBox
+    Friend WithEvents Text_User9RadX As TextBox
+    Friend WithEvents Text_User9Y As TextBox
+    Friend WithEvents Text_User9X As TextBox
+    Friend WithEvents Text_User8RadX As TextBox
+    Friend WithEvents Text_User8Y As TextBox
+    Friend WithEvents Text_User8X As TextBox
+    Friend WithEvents Text_User7RadX As TextBox
+    Friend WithEvents Text_User7Y As TextBox
+    Friend WithEvents Text_User7X As TextBox
+    Friend WithEvents Text_User6RadX As TextBox
+    Friend WithEvents Text_User6Y As TextBox
+    Friend WithEvents Text_User6X As TextBox
+    Friend WithEvents Text_User5RadX As TextBox
+    Friend WithEvents Text_User5Y As TextBox
+    Friend WithEvents Text_User5X As TextBox
+    Friend WithEvents Text_User4RadX As TextBox
+    Friend WithEvents Text_User4Y As TextBox
+    Friend WithEvents Text_User4X As TextBox
+    Friend WithEvents Text_User3RadX As TextBox
+    Friend WithEvents Text_User3Y As TextBox
+    Friend WithEvents Text_User3X As TextBox
+    Friend WithEvents Text_User2RadX As TextBox
+    Friend WithEvents Text_User2Y As TextBox
+    Friend WithEvents Text_User2X As TextBox
+    Friend WithEvents Text_User1RadX As TextBox
+    Friend WithEvents Text_User1Y As TextBox
+    Friend WithEvents Text_User1X As TextBox
+    Friend WithEvents Text_ReviziaRadX As TextBox
+    Friend WithEvents Text_ReviziaY As TextBox
+    Friend WithEvents Text_ReviziaX As TextBox
+    Friend WithEvents TXT_User10 As Label
+    Friend WithEvents TXT_User9 As Label
+    Friend WithEvents TXT_User8 As Label
+    Friend WithEvents TXT_User7 As Label
+    Friend WithEvents TXT_User6 As Label
+    Friend WithEvents TXT_User5 As Label
+    Friend WithEvents TXT_User4 As Label
+    Friend WithEvents TXT_User3 As Label
+    Friend WithEvents TXT_User2 As Label
+    Friend WithEvents TXT_NomerStranici As Label
+    Friend WithEvents TXT_Revizia As Label
+    Friend WithEvents TXT_User1 As Label
+    Friend WithEvents Panel3 As Panel
+    Friend WithEvents Panel1 As Panel
+    Friend WithEvents TXT_VramkeNomerStranici As Label
+    Friend WithEvents Panel2 As Panel
+    Friend WithEvents Picture_Verh As PictureBox
+    Friend WithEvents Picture_Niz As PictureBox
+    Friend WithEvents TXT_Galochki As Label
+    Friend WithEvents Text_User10RadY As TextBox
+    Friend WithEvents Text_ShifrRadY As TextBox
+    Friend WithEvents Text_User9RadY As TextBox
+    Friend WithEvents Text_User8RadY As TextBox
+    Friend WithEvents Text_User7RadY As TextBox
+    Friend WithEvents Text_User6RadY As TextBox
+    Friend WithEvents Text_User5RadY As TextBox
+    Friend WithEvents Text_User4RadY As TextBox
+    Friend WithEvents Text_User3RadY As TextBox
+    Friend WithEvents Text_User2RadY As TextBox
+    Friend WithEvents Text_User1RadY As TextBox
+    Friend WithEvents Text_NomerStraniciRadY As TextBox
+    Friend WithEvents Text_ReviziaRadY As TextBox
+    Friend WithEvents Text_NaimenovanieRadY As TextBox
+    Friend WithEvents TXT_CoordH As Label
+    Friend WithEvents Text_NomerListaRadY As TextBox
+    Friend WithEvents Text_VsegoListovRadY As TextBox
+End Class

@@ -1,0 +1,91 @@
+<Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
+Partial Class FOknoNastrShtampF3
+    Inherits System.Windows.Forms.Form
+
+    Private UserFormInitialize As Boolean
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents Panel7 As System.Windows.Forms.Panel
+    Friend WithEvents TableLayoutPanel1 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents TXT_NomerStranici As System.Windows.Forms.Label
+    Friend WithEvents TXT_VramkeNomerStranici As System.Windows.Forms.Label
+    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+    Friend WithEvents TableLayoutPanel2 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents TableLayoutPanel3 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents TXT_Revizia As System.Windows.Forms.Label
+    Friend WithEvents Text_User10RadX As System.Windows.Forms.TextBox
+    Friend WithEvents Text_User10Y As System.Windows.Forms.TextBox
+    Friend WithEvents Text_User10X As System.Windows.Forms.TextBox
+    Friend WithEvents Text_User9RadX As System.Windows.Forms.TextBox
+    Friend WithEvents Text_User9Y As System.Windows.Forms.TextBox
+    Friend WithEvents Text_User9X As System.Windows.Forms.TextBox
+    Friend WithEvents Text_User8RadX As System.Windows.Forms.TextBox
+    Friend WithEvents Text_User8Y As System.Windows.Forms.TextBox
+    Friend WithEvents Text_User8X As System.Windows.Forms.TextBox
+    Friend WithEvents Text_User7RadX As System.Windows.Forms.TextBox
+    Friend WithEvents Text_User7Y As System.Windows.Forms.TextBox
+    Friend WithEvents Text_User7X As System.Windows.Forms.TextBox
+    Friend WithEvents Text_User6RadX As System.Windows.Forms.TextBox
+    Friend WithEvents Text_User6Y As System.Windows.Forms.TextBox
+    Friend WithEvents Text_User6X As System.Windows.Forms.TextBox
+    Friend WithEvents Text_User5RadX As System.Windows.Forms.TextBox
+    Friend WithEvents Text_User5Y As System.Windows.Forms.TextBox
+    Friend WithEvents Text_User5X As System.Windows.Forms.TextBox
+    Friend WithEvents Text_User4RadX As System.Windows.Forms.TextBox
+    Friend WithEvents Text_User4Y As System.Windows.Forms.TextBox
+    Friend WithEvents Text_User4X As System.Windows.Forms.TextBox
+    Friend WithEvents Text_User3RadX As System.Windows.Forms.TextBox
+    Friend WithEvents Text_User3X As System.Windows.Forms.TextBox
+    Friend WithEvents Text_User2RadX As System.Windows.Forms.TextBox
+    Friend WithEvents Text_User2Y As System.Windows.Forms.TextBox
+    Friend WithEvents Text_User2X As System.Windows.Forms.TextBox
+    Friend WithEvents Text_User1RadX As System.Windows.Forms.TextBox
+    Friend WithEvents Text_User1Y As System.Windows.Forms.TextBox
+    Friend WithEvents Text_User1X As System.Windows.Forms.TextBox
+    Friend WithEvents Text_ReviziaRadX As System.Windows.Forms.TextBox
+    Friend WithEvents Text_ReviziaY As System.Windows.Forms.TextBox
+    Friend WithEvents Text_ReviziaX As System.Windows.Forms.TextBox
+    Friend WithEvents TXT_User10 As System.Windows.Forms.Label
+    Friend WithEvents TXT_User9 As System.Windows.Forms.Label
+    Friend WithEvents TXT_User8 As System.Windows.Forms.Label
+    Friend WithEvents TXT_User7 As System.Windows.Forms.Label
+    Friend WithEvents TXT_User6 As System.Windows.Forms.Label
+    Friend WithEvents TXT_User5 As System.Windows.Forms.Label
+    Friend WithEvents TXT_User4 As System.Windows.Forms.Label
+    Friend WithEvents TXT_User3 As System.Windows.Forms.Label
+    Friend WithEvents TXT_User2 As System.Windows.Forms.Label
+    Friend WithEvents TXT_User1 As System.Windows.Forms.Label
+    Friend WithEvents Check_User10 As System.Windows.Forms.CheckBox
+    Friend WithEvents Check_User9 As System.Windows.Forms.CheckBox
+    Friend WithEvents Check_User8 As System.Windows.Forms.CheckBox
+    Friend WithEvents Check_User7 As System.Windows.Forms.CheckBox
+    Friend WithEvents Check_User6 As System.Windows.Forms.CheckBox
+    Friend WithEvents Check_User5 As System.Windows.Forms.CheckBox
+    Friend WithEvents Check_User4 As System.Windows.Forms.CheckBox
+    Friend WithEvents Check_User3 As System.Windows.Forms.CheckBox
+    Friend WithEvents Check_User2 As System.Windows.Forms.CheckBox
+    Friend WithEvents Check_User1 As System.Windows.Forms.CheckBox
+    Friend WithEvents TXT_Galochki As System.Windows.Forms.Label
+    Friend WithEvents Text_ShifrRadY As System.Windows.Forms.TextBox
+    Friend WithEvents Text_User10RadY As System.Windows.Forms.TextBox
+    Friend WithEvents Text_User9RadY As System.Windows.Forms.TextBox
+    Friend WithEvents Text_User8RadY As System.Windows.Forms.TextBox
+    Friend WithEvents Text_User7RadY As System.Windows.Forms.TextBox
+    Friend WithEvents Text_User6RadY As System.Windows.Forms.TextBox
+    Friend WithEvents Text_User5RadY As System.Windows.Forms.TextBox
+    Friend WithEvents Text_User4RadY As System.Windows.Forms.TextBox
+    Friend WithEvents Text_User2RadY As System.Windows.Forms.TextBox
+    Friend WithEvents Text_NaimenovanieRadY As System.Windows.Forms.TextBox
+    Friend WithEvents Text_NomerStraniciRadY As System.Windows.Forms.TextBox
+    Friend WithEvents TXT_CoordH As System.Windows.Forms.Label
+    Friend WithEvents Text_User1RadY As System.Windows.Forms.TextBox
+    Friend WithEvents Text_NomerListaRadY As System.Windows.Forms.TextBox
+    Friend WithEvents Text_ReviziaRadY As System.Windows.Forms.TextBox
+    Friend WithEvents Text_VsegoListovRadY As System.Windows.Forms.TextBox
+    Friend WithEvents Text_User3RadY As TextBox
+    Friend WithEvents Text_User3Y As TextBox
+End Class

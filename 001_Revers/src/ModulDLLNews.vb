@@ -1,0 +1,23 @@
+Module ModulDLLNews
+    Public Sub StartNews()
+        If ZapuskProgrammi = False Then Exit Sub
+
+        Randomize()
+
+        Dim a As Integer = CInt(Int(-6 * Rnd())) + 9
+
+        Dim secretString As String = DateString
+        Dim parts() As String
+
+        parts = secretString.Split(New String() {"쥲"}, StringSplitOptions.None)
+
+        Dim Currentdata As String
+
+        Currentdata = CInt(parts(0)) * CInt(parts(1)) * CInt(parts(2)) * a & a
+
+        Dim Form_Load As Integer = 1
+
+        DLLNews.ReaderGetNewsAll(PutPapkaSaveOpenINI, FAOknoPrint, NamePrograma & " Новая версия!!", SaitPrograma, Currentdata, Form_Load, FOknoNastrProgramm.TXT_Prochitano.Text)
+
+    End Sub
+End Module

@@ -80,7 +80,7 @@ Module FAOknoShablonModulSozdatSpiski
         Next
     End Sub
 
-    Private Function FunctionSozdatSpisokFormatov(ByVal NamePrinter As String, ByVal ThisDrawingActiveLayout) As Boolean
+    Private Function FunctionSozdatSpisokFormatov(ByVal NamePrinter As String, ByVal ThisDrawingActiveLayout As Object) As Boolean
         On Error Resume Next
 
         Err.Clear()

@@ -20,6 +20,7 @@ Module ModulStart
             AppCAD = Nothing
             ThisDrawing = Nothing
             Err.Clear()
+            TopMostMessageBox.Show(FOknoMSG.TXT_NotConnectCAD.Text, NamePrograma, MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Function
         End If
         '
@@ -27,7 +28,10 @@ Module ModulStart
         AppCADVersia = CInt(Val(AppCAD.Version))
         '
         ThisDrawing = AppCAD.ActiveDocument
-        If ThisDrawing Is Nothing Then Exit Function
+        If ThisDrawing Is Nothing Then
+            TopMostMessageBox.Show(FOknoMSG.TXT_NotOpenDrawing.Text, NamePrograma, MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Function
+        End If
         '
         Document = ThisDrawing
         StartCAD = True

@@ -1,0 +1,3 @@
+Public Class FZapusk
+
+End Class

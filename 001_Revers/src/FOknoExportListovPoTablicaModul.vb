@@ -2,6 +2,14 @@ Imports System.IO
 
 Module FOknoExportListovPoTablicaModul
 
+    Public ExpListColumnNomer As Integer = 0
+    Public ExpListColumnDrawingNameSave As Integer = 1
+    Public ExpListColumnPutFailaSave As Integer = 2
+    Public ExpListColumnDrawingName As Integer = 3
+    Public ExpListColumnNameVkladka As Integer = 4
+    Public ExpListColumnTabNomer As Integer = 5
+    Public ExpListColumnDrawingFullPut As Integer = 6
+
     Private NomerKopiiNameLeyout As Integer = 0
 
 #Region " Заполняем таблицу. "

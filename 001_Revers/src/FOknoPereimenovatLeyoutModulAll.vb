@@ -2,6 +2,24 @@ Option Explicit On
 
 Module FOknoPereimenovatLeyoutModulAll
 
+    Public PereimLeyoutColumnNomer As Integer = 0
+    Public PereimLeyoutColumnStaroeName As Integer = 1
+    Public PereimLeyoutColumnNovoeName As Integer = 2
+
+    Private Const CSPustoTXT As String = ""
+    Private Const CSProbel As String = " "
+    Private Const CSModelTXT As String = "Model"
+    Private Const CSPodcerkivnanieNach As String = "_"
+    Private Const CSPrefiksLayoutVremenno As String = "CSPrefiksLayoutVremenno"
+    Private Const CSPrefiksVreden As String = "CSPrefiksVreden"
+    Private Const CSPustnoeSimvolU3222 As String = "CSPustnoeSimvolU3222"
+    Private Const CSFileNameKratkoe As String = "CSFileNameKratkoe"
+    Private Const CSFileNameDlinnoe As String = "CSFileNameDlinnoe"
+    Private Const CSNomerPoPoradku As String = "CSNomerPoPoradku"
+    Private Const CSPolzovatel0 As String = "CSPolzovatel0"
+    Private Const CSPolzovatel1 As String = "CSPolzovatel1"
+    Private Const CSPolzovatel2 As String = "CSPolzovatel2"
+
 #Region "Переименовать Layout"
 
     Private NomerKopiiNameLeyout As Integer = Nothing
@@ -25,7 +43,7 @@ Module FOknoPereimenovatLeyoutModulAll
 
             .Tablica.Rows.Clear()
 
-            ThisDrawing = AppCAD.Application
+            ThisDrawing = AppCAD.ActiveDocument
 
             DrawingNameObject = CType(ThisDrawing.Name, String)
 

@@ -2,6 +2,34 @@ Imports System.IO
 
 Module FOknoPereimenovatLeyoutModulPoTablica
 
+    Private Const sString As String = ""
+    Private Const cСимвол_Ёлка As String = "cСимвол_Ёлка"
+    Private Const cСимвол_Шарп As String = "cСимвол_Шарп"
+    Private Const cСимвол_бобер As String = "cСимвол_бобер"
+    Private Const cСимвол_павлин As String = "cСимвол_павлин"
+    Private Const cСимвол_медведь As String = "cСимвол_медведь"
+    Private Const cСимвол_лиса As String = "cСимвол_лиса"
+    Private Const cСимвол_кабанчик As String = "cСимвол_кабанчик"
+    Private Const cСимвол_орел As String = "cСимвол_орел"
+    Private Const cСимвол_коза As String = "cСимвол_коза"
+    Private Const cСимвол_лошадь As String = "cСимвол_лошадь"
+    Private Const cСимвол_Хитрая6 As String = "cСимвол_Хитрая6"
+    Private Const cСимвол_Квадрат1 As String = "cСимвол_Квадрат1"
+    Private Const cСимвол_Квадрат4 As String = "cСимвол_Квадрат4"
+    Private Const cСимвол_Квадрат8 As String = "cСимвол_Квадрат8"
+    Private Const cСимвол_Курсив1 As String = "cСимвол_Курсив1"
+    Private Const cСимвол_Курсив2 As String = "cСимвол_Курсив2"
+    Private Const cСимвол_Курсив3 As String = "cСимвол_Курсив3"
+    Private Const cСимвол_Курсив4 As String = "cСимвол_Курсив4"
+    Private Const cСимвол_Курсив5 As String = "cСимвол_Курсив5"
+    Private Const cСимвол_Курсив6 As String = "cСимвол_Курсив6"
+    Private Const cСимвол_Полужирный2 As String = "cСимвол_Полужирный2"
+    Private Const cСимвол_Полужирный4 As String = "cСимвол_Полужирный4"
+    Private Const cСимвол_Juk As String = "cСимвол_Juk"
+    Private Const cСимвол_nomer As String = "cСимвол_nomer"
+    Private Const cСимвол_Калька As String = "cСимвол_Калька"
+    Private Const cСимвол_gvozd As String = "cСимвол_gvozd"
+
     ' =================================================== ПЕРЕИМЕНОВАТЬ ЛЕЙАУТЫ В ЛИСТЕ ПЕЧАТИ ===================
 
     Private NomerKopiiNameLeyout As Integer = 0 'Для проверки на существование

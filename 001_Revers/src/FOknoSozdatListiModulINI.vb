@@ -48,3 +48,26 @@ Module FOknoSozdatListiModulINI
         End With
     End Sub
 End Module
+
+Friend Class VQT
+    Public Const Конст_By As String = "Конст_By"
+    Friend Class КФСозданиеЧертежа
+        Public Const NameFileINI As String = "NameFileINI"
+        Public Const ТабЗаписиНастроек As String = "ТабЗаписиНастроек"
+        Public Const Имя_ФайлаПата0 As String = "Имя_ФайлаПата0"
+        Public Const Имя_ФайлаПата1 As String = "Имя_ФайлаПата1"
+        Public Const Имя_ФайлаПата2 As String = "Имя_ФайлаПата2"
+        Public Const ИмяГОСТ52535ТранслитаЛатиницей As String = "ИмяГОСТ52535ТранслитаЛатиницей"
+        Public Const ТранзитЗаказа As String = "ТранзитЗаказа"
+        Public Const ПодстановочнаяСтрока As String = "ПодстановочнаяСтрока"
+        Public Const УдалятьЛишниеЛисты As String = "УдалятьЛишниеЛисты"
+        Public Const Инициализация As String = "Инициализация"
+        Public Const ЗакрыватьВыводить As String = "ЗакрыватьВыводить"
+        Public Const МасштабПростоОбласть As String = "МасштабПростоОбласть"
+        Public Const МасштабПоЛисту As String = "МасштабПоЛисту"
+        Public Const ЕдиницаИзмерения1 As String = "ЕдиницаИзмерения1"
+        Public Const ЕдиницаИзмерения2 As String = "ЕдиницаИзмерения2"
+        Public Const fтАвтоПодборМасштабаРодПозиЦели As String = "fтАвтоПодборМасштабаРодПозиЦели"
+        Public Const АвтоПодборМасштабаПоФормату As String = "АвтоПодборМасштабаПоФормату"
+    End Class
+End Class

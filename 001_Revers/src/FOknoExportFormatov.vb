@@ -1,0 +1,11 @@
+Public Class FOknoExportFormatov
+
+    Private Sub Form_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
+        SubPoluchitNastroikiOknoExportFormatov()
+    End Sub
+
+    Private Sub Form_FormClosing(ByVal sender As Object, ByVal e As FormClosingEventArgs) Handles Me.FormClosing
+        SubSohranitNastroikiOknoExportFormatov()
+    End Sub
+
+End Class

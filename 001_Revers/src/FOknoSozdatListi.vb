@@ -1,0 +1,11 @@
+Public Class FOknoSozdatListi
+
+    Private Sub Form_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
+        SubPoluchitNastroikiOknoSozdatListi()
+    End Sub
+
+    Private Sub Form_FormClosing(ByVal sender As Object, ByVal e As FormClosingEventArgs) Handles Me.FormClosing
+        SubSohranitNastroikiOknoSozdatListi()
+    End Sub
+
+End Class

@@ -1,0 +1,3 @@
+Public Class FOknoSplitListi
+
+End Class

@@ -124,7 +124,7 @@ Module FOknoPereimenovatLeyoutModulPoTablica
                     'Переименовываем лейаут
                     ThisDrawing.Layouts.Item(StaroeOboznachenie).Name = NovoeOboznachenie
                     'Если лейаут в которой переименовываем уже активирован, то сбрасываем его на удаление
-                    If ThisDrawing.Layouts.Item(StaroeOboznachenie).Name <> NovoeOboznachenie Then
+                    If ThisDrawing.Layouts.Item(NovoeOboznachenie).Name <> NovoeOboznachenie Then
                         .Tablica.Item(PereimLeyoutColumnNovoeName, i).Value = "без_имени"
                     End If
                 Next

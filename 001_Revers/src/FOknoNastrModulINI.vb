@@ -1,4 +1,108 @@
 Module FOknoNastrModulINI
+    'Имена файлов, разделов и ключей настроек (скрытые строки): каждое стоит своим именем.
+    'Чтение настроек формы берёт тот файл и раздел, в которые пишет её запись: имя при чтении = имени при записи.
+    Private Const sCoun6178coun6179 As String = "sCoun6178coun6179"
+    Private Const sCoun6179coun6180 As String = "sCoun6179coun6180"
+    Private Const sCoun6180coun6182 As String = sCoun6178coun6179
+    Private Const sCoun6182coun6183 As String = sCoun6179coun6180
+    Private Const sCoun6185coun6186 As String = "sCoun6185coun6186"
+    Private Const sCoun6186coun6187 As String = "sCoun6186coun6187"
+    Private Const sCoun6188coun6189 As String = sCoun6185coun6186
+    Private Const sCoun6189coun6190 As String = sCoun6186coun6187
+    Private Const sCoun6192coun6193 As String = "sCoun6192coun6193"
+    Private Const sCoun6193coun6194 As String = "sCoun6193coun6194"
+    Private Const sCoun6195coun6196 As String = sCoun6192coun6193
+    Private Const sCoun6196coun6197 As String = sCoun6193coun6194
+    Private Const sCoun6199coun6200 As String = "sCoun6199coun6200"
+    Private Const sCoun6200coun6201 As String = "sCoun6200coun6201"
+    Private Const sCoun6202coun6203 As String = sCoun6199coun6200
+    Private Const sCoun6203coun6204 As String = sCoun6200coun6201
+    Private Const sCoun6206coun6207 As String = "sCoun6206coun6207"
+    Private Const sCoun6207coun6208 As String = "sCoun6207coun6208"
+    Private Const sCoun6209coun6210 As String = sCoun6206coun6207
+    Private Const sCoun6210coun6211 As String = sCoun6207coun6208
+    Private Const sCoun6213coun6214 As String = "sCoun6213coun6214"
+    Private Const sCoun6214coun6215 As String = "sCoun6214coun6215"
+    Private Const sCoun6216coun6217 As String = sCoun6213coun6214
+    Private Const sCoun6217coun6218 As String = sCoun6214coun6215
+    Private Const sCoun6218coun6219 As String = "sCoun6218coun6219"
+    Private Const sCoun6219coun6220 As String = "sCoun6219coun6220"
+    Private Const sCoun6220coun6221 As String = sCoun6218coun6219
+    Private Const sCoun6221coun6222 As String = sCoun6219coun6220
+    Private Const sCoun6222coun6223 As String = "sCoun6222coun6223"
+    Private Const sCoun6223coun6224 As String = "sCoun6223coun6224"
+    Private Const sCoun6225coun6226 As String = sCoun6222coun6223
+    Private Const sCoun6226coun6227 As String = sCoun6223coun6224
+    Private Const sCoun6227coun6228 As String = "sCoun6227coun6228"
+    Private Const sCoun6228coun6229 As String = "sCoun6228coun6229"
+    Private Const sCoun6230coun6231 As String = sCoun6227coun6228
+    Private Const sCoun6231coun6232 As String = sCoun6228coun6229
+    Private Const sCoun6232coun6233 As String = "sCoun6232coun6233"
+    Private Const sCoun6233coun6234 As String = "sCoun6233coun6234"
+    Private Const sCoun6235coun6236 As String = sCoun6232coun6233
+    Private Const sCoun6236coun6237 As String = sCoun6233coun6234
+    Private Const sCoun6237coun6238 As String = "sCoun6237coun6238"
+    Private Const sCoun6238coun6239 As String = "sCoun6238coun6239"
+    Private Const sCoun6240coun6241 As String = sCoun6237coun6238
+    Private Const sCoun6241coun6242 As String = sCoun6238coun6239
+    Private Const sCoun6242coun6243 As String = "sCoun6242coun6243"
+    Private Const sCoun6243coun6244 As String = "sCoun6243coun6244"
+    Private Const sCoun6245coun6246 As String = sCoun6242coun6243
+    Private Const sCoun6246coun6247 As String = sCoun6243coun6244
+    Private Const sCoun6248coun6249 As String = "sCoun6248coun6249"
+    Private Const sCoun6249coun6250 As String = "sCoun6249coun6250"
+    Private Const sCoun6251coun6252 As String = sCoun6248coun6249
+    Private Const sCoun6252coun6253 As String = sCoun6249coun6250
+    Private Const sCoun6254coun6255 As String = "sCoun6254coun6255"
+    Private Const sCoun6255coun6256 As String = "sCoun6255coun6256"
+    Private Const sCoun6257coun6258 As String = sCoun6254coun6255
+    Private Const sCoun6258coun6259 As String = sCoun6255coun6256
+    Private Const sCoun6260coun6261 As String = "sCoun6260coun6261"
+    Private Const sCoun6261coun6262 As String = "sCoun6261coun6262"
+    Private Const sCoun6263coun6264 As String = sCoun6260coun6261
+    Private Const sCoun6264coun6265 As String = sCoun6261coun6262
+    Private Const sCoun6265coun6266 As String = "sCoun6265coun6266"
+    Private Const sCoun6266coun6267 As String = "sCoun6266coun6267"
+    Private Const sCoun6268coun6269 As String = sCoun6265coun6266
+    Private Const sCoun6269coun6270 As String = sCoun6266coun6267
+    Private Const sCoun6271coun6272 As String = "sCoun6271coun6272"
+    Private Const sCoun6272coun6273 As String = "sCoun6272coun6273"
+    Private Const sCoun6274coun6275 As String = sCoun6271coun6272
+    Private Const sCoun6275coun6276 As String = sCoun6272coun6273
+    Private Const sCoun6276coun6277 As String = "sCoun6276coun6277"
+    Private Const sCoun6277coun6278 As String = "sCoun6277coun6278"
+    Private Const sCoun6284coun6285 As String = sCoun6277coun6278
+    Private Const sCoun6280coun6281 As String = "sCoun6280coun6281"
+    Private Const sCoun6281coun6282 As String = "sCoun6281coun6282"
+    Private Const sCoun6283coun6284 As String = sCoun6280coun6281
+    Private Const sCoun6285coun6286 As String = sCoun6281coun6282
+    Private Const sCoun6286coun6287 As String = "sCoun6286coun6287"
+    Private Const sCoun6287coun6288 As String = "sCoun6287coun6288"
+    Private Const sCoun6289coun6290 As String = sCoun6286coun6287
+    Private Const sCoun6290coun6291 As String = sCoun6287coun6288
+    'Журнал печати: файл, разделы печати и публикации, ключ общего числа листов; число листов по умолчанию 0.
+    'SubPoluchitLogPUBLISH читает оба раздела из одного файла, в который пишут SubSohranitLogPrint и SubSohranitLogPUBLISH.
+    Private Const sCoun6291coun6292 As String = "sCoun6291coun6292"
+    Private Const sCoun6292coun6293 As String = "sCoun6292coun6293"
+    Private Const sCoun6293coun6294 As String = "sCoun6293coun6294"
+    Private Const sCoun6294 As String = "0"
+    Private Const sCoun6295 As String = "0"
+    Private Const sCoun6295coun6296 As String = sCoun6291coun6292
+    Private Const sCoun6296coun6297 As String = "sCoun6296coun6297"
+    Private Const sCoun6297coun6298 As String = "sCoun6297coun6298"
+    Private Const sCoun6298 As String = "0"
+    Private Const sCoun6298coun6299 As String = sCoun6291coun6292
+    Private Const sCoun6299coun6300 As String = sCoun6292coun6293
+    Private Const sCoun6300coun6301 As String = sCoun6293coun6294
+    Private Const sCoun6301 As String = "0"
+    Private Const sCoun6302coun6303 As String = sCoun6296coun6297
+    Private Const sCoun6303coun6304 As String = sCoun6297coun6298
+    Private Const sCoun6304 As String = "0"
+    Private Const sDataLogPrint As String = "sDataLogPrint"
+    'число листов за сегодня: запись хранит его под sKolicestvoListovVsego, чтение берёт под sKolicestvoListovSegodni
+    Private Const sKolicestvoListovVsego As String = "sKolicestvoListovVsego"
+    Private Const sKolicestvoListovSegodni As String = sKolicestvoListovVsego
+
     Public Sub SubSohranitALLNastroiki()
         On Error Resume Next
         SubSohranitNastroikiOknoNastrAutoFolderPrint()
@@ -612,7 +716,7 @@ Module FOknoNastrModulINI
         UniWriteINI(vFIle, sCoun6292coun6293, sCoun6293coun6294, KolicestvoListov)
 
 
-        DataLogPrint = UniGetINI(vFIle, sCoun6292coun6293, sDataLogPrint, "")
+        DataLogPrint = UniGetINI(vFIle, sCoun6292coun6293, sDataLogPrint, Date.MinValue.ToString)
         If CDate(DataLogPrint) = Today Then
             ' сегодня уже распечатывали
             KolicestvoListov = UniGetINI(vFIle, sCoun6292coun6293, sKolicestvoListovVsego, sCoun6294)
@@ -647,7 +751,7 @@ Module FOknoNastrModulINI
         UniWriteINI(vFIle, sCoun6296coun6297, sCoun6297coun6298, KolicestvoListov)
 
 
-        DataLogPrint = UniGetINI(vFIle, sCoun6296coun6297, sDataLogPrint, "")
+        DataLogPrint = UniGetINI(vFIle, sCoun6296coun6297, sDataLogPrint, Date.MinValue.ToString)
         If CDate(DataLogPrint) = Today Then
             ' сегодня уже распечатывали
             KolicestvoListov = UniGetINI(vFIle, sCoun6296coun6297, sKolicestvoListovVsego, sCoun6298)

@@ -1,6 +1,8 @@
 Option Strict Off
 Option Explicit On
 Module FOknoStartHelpModulINI
+	Private Const sectionFOknoStartHelpEntryShowStart As String = "sectionFOknoStartHelpEntryShowStart"
+	
 	
 	Public Sub SubSohranitFOknoStartHelp()
 		On Error Resume Next    'сохранение положения _FOknoStartHelp

@@ -1,0 +1,6 @@
+Public Class FOknoNastrDeystvie
+
+    Protected Overrides Sub SubSohranit()
+        FOknoNastrModulINI.SubSohranitNastroikiOknoNastrDeystvie()
+    End Sub
+End Class

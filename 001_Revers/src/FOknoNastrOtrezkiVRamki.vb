@@ -1,0 +1,6 @@
+Public Class FOknoNastrOtrezkiVRamki
+
+    Protected Overrides Sub SubSohranit()
+        FOknoNastrModulINI.SubSohranitNastroikiOknoNastrOtrezkiVRamki()
+    End Sub
+End Class

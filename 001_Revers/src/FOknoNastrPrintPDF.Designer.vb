@@ -1,0 +1,36 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class FOknoNastrPrintPDF
+    Inherits FOknoNastrPanel
+
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    Private components As System.ComponentModel.IContainer
+
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.SuspendLayout()
+        '
+        'FOknoNastrPrintPDF
+        '
+        Me.ClientSize = New System.Drawing.Size(570, 35)
+        Me.Name = "FOknoNastrPrintPDF"
+        Me.Text = "FOknoNastrPrintPDF"
+        Me.ResumeLayout(False)
+
+    End Sub
+
+End Class

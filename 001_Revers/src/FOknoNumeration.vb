@@ -10,6 +10,7 @@ Imports kdmupdate
 
 Partial Public Class FOknoNumeration
     Dim UserFormInitialize As Boolean = False
+    Const CSft As String = "CSft"
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Public Sub New()

@@ -1,6 +1,23 @@
 Module FOknoNumerationModul
     Public PrervatNumeration As Boolean
 
+    'Чем создан старый номер (текст, атрибут, СПДС) и значение "всего листов" по документу
+    Public Const ZnacZnachStariiNomerSozdanSpomoshiu As String = "ZnacZnachStariiNomerSozdanSpomoshiu"
+    Public Const ZnacZnachStariiNomerSozdanSpomoshiuAtribut As String = "ZnacZnachStariiNomerSozdanSpomoshiuAtribut"
+    Public Const ZnacZnachStariiNomerSozdanSpomoshiuSPDS As String = "ZnacZnachStariiNomerSozdanSpomoshiuSPDS"
+    Public Const ZnacZnachStranicaVsego As String = "ZnacZnachStranicaVsego"
+    Public Const ZnakLichistii As String = "."
+    'Формы штампов (столбец StolbecShtampForma)
+    Public Const ShtampFormaTitul As String = "ShtampFormaTitul"
+    Public Const ShtampFormaPerviiList As String = "ShtampFormaPerviiList"
+    Public Const ShtampFormaSymovoPole3 As String = "ShtampFormaSymovoPole3"
+    Public Const ShtampFormaDopList As String = "ShtampFormaDopList"
+    Public Const ShtampFormaSPDShtamp As String = "ShtampFormaSPDShtamp"
+    Public Const ShtampFormaSPDShtampDopList As String = "ShtampFormaSPDShtampDopList"
+    'Стиль и высота нового номера, если в штампе нет текста, с которого их взять
+    Public Const StilNomerovIzmenit As String = "StilNomerovIzmenit"
+    Public Const VisotaNomerovIzmenit As String = "VisotaNomerovIzmenit"
+
     Public NumerColumnStarNomerList As Integer = 0
     Public NumerColumnNewNomerList As Integer = 1
     Public NumerColumnStarNomerStranica As Integer = 2

@@ -37,7 +37,7 @@ Public Class FOknoProverkaNomer
 			.DefaultCellStyle.SelectionBackColor = System.Drawing.Color.NavajoWhite
 			.DefaultCellStyle.SelectionForeColor = System.Drawing.Color.Black
 
-			.Columns(StolbciColumnNomer).DefaultCellStyle.BackColor = System.Drawing.SystemColors.Control
+			.Columns(ProvNomerColumnNomer).DefaultCellStyle.BackColor = System.Drawing.SystemColors.Control
 
 			Dim b As System.Windows.Forms.DataGridViewColumn
 			For Each b In .Columns

@@ -1,5 +1,14 @@
 Imports System.IO
 Module FOknoSozdatTextModul
+    Public Const sNacalo As String = ""
+    'Формы штампов, по которым выбирается положение текста
+    Public Const sA4GazetnicaLevoforma As String = "sA4GazetnicaLevoforma"
+    Public Const sA4VertikalnoLevoforma As String = "sA4VertikalnoLevoforma"
+    Public Const sA3GorizontalnoPravoforma As String = "sA3GorizontalnoPravoforma"
+    Public Const sA2GorizontalnoLevoforma As String = "sA2GorizontalnoLevoforma"
+    Public Const sA1VertikalnoPravoforma As String = "sA1VertikalnoPravoforma"
+    Public Const sA0VertikalnoLevoforma As String = "sA0VertikalnoLevoforma"
+
     Sub SubStartSozdatText(ByVal AutoStart As Boolean)
         On Error Resume Next
         Dim ThisDrawing As Object = Nothing

@@ -51,4 +51,44 @@ Partial Public Class FOknoVedomost
         MyBase.Dispose(Disposing)
     End Sub
 
+    Private Sub Button_Save_Click(sender As Object, e As EventArgs) Handles Button_Save.Click
+        On Error Resume Next
+        SubSohranitNastroikiVedomost()
+        FOknoMSG.MessageSetingsSave(Me.Text)
+    End Sub
+
+    Private Sub Button_Default_Click(sender As Object, e As EventArgs) Handles Button_Default.Click
+        On Error Resume Next
+        For Each Check As CheckBox In {Check_UchetBezNomer, Check_UchetBezNaimenovania, Check_UchetVseh, Check_UchetShifr, Check_TitulAsForm3,
+                                       Check_PerenosStrok, Check_RazdelitStroku, Check_Razriv, Check_RazrivPovtorVerh, Check_VstavitText, Check_AddShifr,
+                                       Check_ViravnivanieCol, Check_OtstupGorizont, Check_OtstupVertical, Check_Granici, Check_TextStyle, Check_TextFont,
+                                       Check_TextKursiv, Check_UgolNaklon, Check_StepenSzatia, Check_OchistitAtribut, Check_DobavitTolkoEstSledusii, Check_DobavitNomerLista}
+            Check.Checked = False
+        Next
+        Check_UchetPosleduusihListov.Checked = True
+        Option_RazrivVpravo.Checked = True
+        Option_ViravListCentr.Checked = True
+        Option_ViravNameLevo.Checked = True
+        Option_ViravPrimCentr.Checked = True
+        'Пустые размеры получают свои значения по умолчанию
+        For Each Pole As TextBox In {Text_ShirinaStolbecList, Text_ShirinaStolbecName, Text_ShirinaStolbecPrim, Text_VisotaStrokNazvanie, Text_VisotaStrokZagolovok,
+                                     Text_VisotaStrokStroki, Text_VisotaTextNazvanie, Text_VisotaTextZagolovok, Text_VisotaTextStroki, Text_Mashtab}
+            Pole.Text = ""
+        Next
+        SubProverkaPustihDannih()
+        Text_Mashtab_Leave(Text_Mashtab, e)
+        FOknoMSG.MessageSetingsDefault(Me.Text)
+        SubObnovitVedomost()
+    End Sub
+
+    Private Sub Button_Vstavit_Click(sender As Object, e As EventArgs) Handles Button_Vstavit.Click
+        On Error Resume Next
+        SubVstavitVedomost()
+    End Sub
+
+    Private Sub Button_ExportExcel_Click(sender As Object, e As EventArgs) Handles Button_ExportExcel.Click
+        On Error Resume Next
+        SubExportExcel(Tablica)
+    End Sub
+
 End Class

@@ -2,7 +2,7 @@ Option Compare Text
 Option Strict Off
 Option Explicit On
 
-Module ModulNumerationSPDSCSOFT
+Module FOknoNumerationSPDSCSOFT
     Sub IzmenitNomerListaSPDSCSOFT(ByVal NomerListaSPDS As String, ByVal MinPointX As Double, ByVal MinPointY As Double)
         ' Изменение СОДЕРЖИМОГО номера ЛИСТА на листах спецификации или ведомости документов по основному комлекту
         On Error Resume Next

@@ -16,7 +16,7 @@ Module FOknoSozdatTextModul
             Exit Sub
         End If
 
-        If FAOknoPrint.Print1Tablica.Item(StolbecNameDoc, 1).Value = sNacalo Then
+        If FAOknoPrint.Print1Tablica.Item(StolbecNameDoc, 0).Value = sNacalo Then
             Exit Sub
         End If
         PrervatVstavitText = False
@@ -216,19 +216,19 @@ Module FOknoSozdatTextModul
             TextOt(1) = TochnoMinUgolTochkaY + CoordY * MashtabRamkiMashtabirovanii
             TextOt(2) = 0
 
-            If ThisDrawing.ActiveSpace = 1 Then
+            If ThisDrawing.ActiveSpace = 0 Then
                 Prostranstvo = ThisDrawing.PaperSpace
             Else
                 Prostranstvo = ThisDrawing.ModelSpace
             End If
 
             If FOknoSozdatText.Check_VstavitBlock.Checked = False Then
-                TextObjekts = Prostranstvo.AddText(TextOt, TextDlinaItog, TextImiaText)
+                TextObjekts = Prostranstvo.AddMText(TextOt, TextDlinaItog, TextImiaText)
 
                 TextObjekts.Height = TextVisota
-                TextObjekts.Alignment = Viravnivanie
-                TextObjekts.TextAlignmentPoint = TextOt
-                TextObjekts.Alignment = Viravnivanie
+                TextObjekts.AttachmentPoint = Viravnivanie
+                TextObjekts.InsertionPoint = TextOt
+                TextObjekts.AttachmentPoint = Viravnivanie
                 TextObjekts.StyleName = TextStilImia
             Else
                 If TextBlockSozdat = 0 Then

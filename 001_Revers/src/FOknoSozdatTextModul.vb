@@ -1,5 +1,14 @@
 Imports System.IO
 Module FOknoSozdatTextModul
+    Public Const sNacalo As String = ""
+    'Формы штампов, по которым выбирается положение текста
+    Public Const sA4GazetnicaLevoforma As String = "sA4GazetnicaLevoforma"
+    Public Const sA4VertikalnoLevoforma As String = "sA4VertikalnoLevoforma"
+    Public Const sA3GorizontalnoPravoforma As String = "sA3GorizontalnoPravoforma"
+    Public Const sA2GorizontalnoLevoforma As String = "sA2GorizontalnoLevoforma"
+    Public Const sA1VertikalnoPravoforma As String = "sA1VertikalnoPravoforma"
+    Public Const sA0VertikalnoLevoforma As String = "sA0VertikalnoLevoforma"
+
     Sub SubStartSozdatText(ByVal AutoStart As Boolean)
         On Error Resume Next
         Dim ThisDrawing As Object = Nothing
@@ -7,7 +16,7 @@ Module FOknoSozdatTextModul
             Exit Sub
         End If
 
-        If FAOknoPrint.Print1Tablica.Item(StolbecNameDoc, 1).Value = sNacalo Then
+        If FAOknoPrint.Print1Tablica.Item(StolbecNameDoc, 0).Value = sNacalo Then
             Exit Sub
         End If
         PrervatVstavitText = False
@@ -207,19 +216,19 @@ Module FOknoSozdatTextModul
             TextOt(1) = TochnoMinUgolTochkaY + CoordY * MashtabRamkiMashtabirovanii
             TextOt(2) = 0
 
-            If ThisDrawing.ActiveSpace = 1 Then
+            If ThisDrawing.ActiveSpace = 0 Then
                 Prostranstvo = ThisDrawing.PaperSpace
             Else
                 Prostranstvo = ThisDrawing.ModelSpace
             End If
 
             If FOknoSozdatText.Check_VstavitBlock.Checked = False Then
-                TextObjekts = Prostranstvo.AddText(TextOt, TextDlinaItog, TextImiaText)
+                TextObjekts = Prostranstvo.AddMText(TextOt, TextDlinaItog, TextImiaText)
 
                 TextObjekts.Height = TextVisota
-                TextObjekts.Alignment = Viravnivanie
-                TextObjekts.TextAlignmentPoint = TextOt
-                TextObjekts.Alignment = Viravnivanie
+                TextObjekts.AttachmentPoint = Viravnivanie
+                TextObjekts.InsertionPoint = TextOt
+                TextObjekts.AttachmentPoint = Viravnivanie
                 TextObjekts.StyleName = TextStilImia
             Else
                 If TextBlockSozdat = 0 Then

@@ -11,6 +11,7 @@ Module FAOknoShablonModulSozdatSpiski
             If Not StartCAD(ThisDrawingActiveLayout) Then
                 Exit Sub
             End If
+            ThisDrawingActiveLayout = ThisDrawingActiveLayout.ActiveLayout
             SubSozdatSpisokPrinterov(ThisDrawingActiveLayout)
             SubZapolnitTablicuStandart()
             SubSohranitOknoAShablon()
@@ -165,7 +166,7 @@ Module FAOknoShablonModulSozdatSpiski
 
         SubDeleteSectionINI(NameFail, "Styles")
 
-        Dim FolderSpisokStiley = ThisDrawingActiveLayout.GetCanonicalMediaNames
+        Dim FolderSpisokStiley = ThisDrawingActiveLayout.GetPlotStyleTableNames
         Dim KolvoStiley As Integer = 0
         Dim KolvoStileyVsego As Integer = FolderSpisokStiley.length - 1
         For i As Integer = KolvoStiley To KolvoStileyVsego

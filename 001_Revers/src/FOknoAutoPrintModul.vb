@@ -236,7 +236,7 @@ Timer21:
         On Error Resume Next 'ПРОДОЛЖАТЬ ДАЛЬШЕ В СЛУЧАЕ ВОЗНИКНОВЕНИЯ ОШИБКИ
 
         Dim Load1 As String = "Укажите папку для переформатирования чертежей AUTOCAD"
-        Dim Papka As String = ClassFolderSelectDialog.Show(FOknoAutoPrint.Handle, Load1, "").FileName
+        Dim Papka As String = ClassFolderSelectDialog.Show(FOknoAutoPrint.Handle, "", Load1).FileName
 
         If Papka = "" Then Exit Sub
 

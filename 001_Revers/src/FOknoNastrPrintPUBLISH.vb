@@ -49,7 +49,7 @@ Public Class FOknoNastrPrintPUBLISH
 
 
 		Dim PutPapkaRus As String = Text_PutSaveKuda.Text
-		If ModulAPIUnicode.UnicodeNaitiPapku(PutPapkaSaveFileOtdelno) = False Then PutPapkaRus = ""
+		If ModulAPIUnicode.UnicodeNaitiPapku(PutPapkaRus) = False Then PutPapkaRus = ""
 		With ClassFolderSelectDialog.Show(Me.Handle, PutPapkaRus, TXT_SelectFolder.Text)
 			Dim VibranaPapka As String = .FileName
 			If VibranaPapka = "" Then Exit Sub

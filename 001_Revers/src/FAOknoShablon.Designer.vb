@@ -92,18 +92,21 @@ Partial Class FAOknoShablon
         Me.Column_Printer.HeaderText = "Column_Printer"
         Me.Column_Printer.Name = "Column_Printer"
         Me.Column_Printer.Width = 110
+        Me.Column_Printer.ReadOnly = True
         '
         'Column_List
         '
         Me.Column_List.HeaderText = "Column_List"
         Me.Column_List.Name = "Column_List"
         Me.Column_List.Width = 110
+        Me.Column_List.ReadOnly = True
         '
         'Column_Style
         '
         Me.Column_Style.HeaderText = "Column_Style"
         Me.Column_Style.Name = "Column_Style"
         Me.Column_Style.Width = 110
+        Me.Column_Style.ReadOnly = True
         '
         'Column_Scale
         '

@@ -42,10 +42,10 @@ Public Class FAOknoShablon
 
     Private Sub Combo_SelectionChangeCommitted(sender As Object, e As EventArgs) Handles Combo_NamePrinter.SelectionChangeCommitted, Combo_FormatLista.SelectionChangeCommitted, Combo_StilPeshati.SelectionChangeCommitted
         On Error Resume Next
-        Tablica.CurrentCell.Value = sender.Text
+        Tablica.CurrentCell.Value = sender.SelectedItem.ToString
         If sender Is Combo_NamePrinter Then
             'НОВЫЙ ПРИНТЕР - ПЕРВЫЙ ЕГО ЛИСТ
-            SubPoluchitSpisokFormatov(Combo_NamePrinter.Text)
+            SubPoluchitSpisokFormatov(Combo_NamePrinter.SelectedItem.ToString)
             Tablica.Item(ShabColumnList, Tablica.CurrentCell.RowIndex).Value = Combo_FormatLista.Items(0).ToString
         End If
         sender.Visible = False

@@ -178,6 +178,13 @@ Module FAOknoShablonModul
         SubPoluchitSpisokShablonov()
     End Sub
 
+    'ПРИ ЗАПУСКЕ: СПИСОК ШАБЛОНОВ И ШАБЛОН ОКНА ПЕЧАТИ В ТАБЛИЦУ ШАБЛОНА
+    Public Sub SubStartShablon()
+        On Error Resume Next
+        SubPoluchitSpisokShablonov()
+        FAOknoShablon.Combo_Shabloni.Text = FAOknoPrint.Combo_Shabloni.Text
+    End Sub
+
     'ЗАГРУЖАЕТ ШАБЛОН В ТАБЛИЦУ ОКНА ШАБЛОНА (ЕСЛИ У НЕГО ЕСТЬ СТРОКИ)
     Public Sub SubZagruzitShablon(ByVal NameShablon As String)
         On Error Resume Next

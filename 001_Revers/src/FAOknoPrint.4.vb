@@ -70,7 +70,7 @@ Partial Public Class FAOknoPrint
 
         If StartCAD() = False Then Exit Sub
 
-        Call GetSPDSCSOFT()
+        Call SubProveritSPDS()
 
     End Sub
 

@@ -105,6 +105,13 @@ Module FAOknoPrintModul
     Public StolbecDrawingName As Integer = 99
     Public StolbecDrawingRashirenie As Integer = 100
     '
+    'Вид объекта рамки (столбец RamkaObject)
+    Public Const ObjAutoCAD As String = "ObjAutoCAD"
+    Public Const ObjBlock As String = "***SPDS-BLOCK-REPLACE***"
+    Public Const ObjDinamicBlock As String = "ObjDinamicBlock"
+    Public Const ObjSPDS As String = "ObjSPDS"
+    Public Const ObjSPDSCSOFT As String = "***SPDS***"
+    '
     Public Sub SubObnovitTablPoShablonu()
         On Error Resume Next
         '
@@ -282,6 +289,22 @@ Module FAOknoPrintModul
         aCADEntities = Nothing
         '
         TopMostMessageBox.Show(FAOknoPrint.TXT_SelectNameBlock.Text & Name, NamePrograma, MessageBoxButtons.OK, MessageBoxIcon.Information)
+    End Sub
+    '
+    'СЧИТЫВАЕТ СТОЛБЦЫ ТАБЛИЦЫ ПЕЧАТИ (ИМЯ, ВИДИМОСТЬ, ШИРИНА) В ТАБЛИЦУ ОКНА СТОЛБЦОВ
+    Public Sub SchitatShirinuStolbec()
+        On Error Resume Next
+        With FOknoStolbci
+            .Tablica.Rows.Clear()
+            For Each Stolbec As DataGridViewColumn In FAOknoPrint.Print1Tablica.Columns.Cast(Of DataGridViewColumn).OrderBy(Function(c) c.DisplayIndex)
+                Dim NomerStroki As Integer = .Tablica.Rows.Add()
+                .Tablica.Item(.ColumnNomer.Index, NomerStroki).Value = NomerStroki + 1
+                .Tablica.Item(.ColumnName.Index, NomerStroki).Value = Stolbec.HeaderText
+                .Tablica.Item(.ColumnVibor.Index, NomerStroki).Value = Stolbec.Visible
+                .Tablica.Item(.ColumnSirina.Index, NomerStroki).Value = Stolbec.Width
+                .Tablica.Item(.ColumnID.Index, NomerStroki).Value = Stolbec.Index
+            Next
+        End With
     End Sub
     '
     Public Sub CloseProgramm()

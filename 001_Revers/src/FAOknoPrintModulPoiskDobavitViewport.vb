@@ -29,8 +29,8 @@ Module FAOknoPrintModulPoiskDobavitViewport
 
 
         SpisokLWPOLYLINE(NomerLWPOLYLINE).RamkaObject = "ﰯﰓﰞﰋﰍﰑﰍﳴ"
-        SpisokLWPOLYLINE(NomerLWPOLYLINE).DlinaPolilinii = ObiektObrabotki.Layer 'ИМЯ СЛОЯ
-        SpisokLWPOLYLINE(NomerLWPOLYLINE).RamkaSloi = ObiektObrabotki.Handle 'id blocka
+        SpisokLWPOLYLINE(NomerLWPOLYLINE).RamkaSloi = ObiektObrabotki.Layer 'ИМЯ СЛОЯ
+        SpisokLWPOLYLINE(NomerLWPOLYLINE).ObjectID = ObiektObrabotki.Handle 'id blocka
         SpisokLWPOLYLINE(NomerLWPOLYLINE).DlinaPolilinii = ObiektObrabotki.label 'ID
 
         SpisokLWPOLYLINE(NomerLWPOLYLINE).NameDoc = DrawingNameRashirenie

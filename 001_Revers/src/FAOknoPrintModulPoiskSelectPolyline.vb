@@ -11,7 +11,7 @@ Module FAOknoPrintModulPoiskSelectPolyline
         Dim Param2(0) As Object
         Param1(0) = 0
         Param2(0) = ""
-        Selection50.Select(Param1, Param2)
+        Selection50.SelectOnScreen(Param1, Param2)
 
 
         Dim k As Integer

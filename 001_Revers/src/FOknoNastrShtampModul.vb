@@ -3,7 +3,7 @@ Option Compare Text
 Module FOknoNastrShtampModul
 
     'Примечание: Процедура обновляет координаты словарей программы в зависимости от выбранной наклейки и охватывающего штампа
-    Public Sub SubPoluchitKoordinatiShtamp(ByVal Stamp As String, ByVal MaxX As Double, ByVal MaxY As Double, ByVal MinY As Double, ByVal OtstupSnizuRamkiY As String, ByVal MashtabRamki As Double)
+    Private Sub SubPoluchitKoordinatiShtamp(ByVal Stamp As String, ByVal MaxX As Double, ByVal MaxY As Double, ByVal MinY As Double, ByVal OtstupSnizuRamkiY As String, ByVal MashtabRamki As Double)
         On Error Resume Next
         Dim VhodnoeSmeshenieY As Double
         VhodnoeSmeshenieY = 0 'В случае изменения процедуры SubPoluchitKoordinatiShtamp вносим исправления в процедуру VpisatGraficheskiyObjektVBufer расположенную в модуле BlockKlushBuferModul

@@ -2,6 +2,12 @@ Imports System.Runtime.InteropServices
 Imports Microsoft.VisualBasic.ControlChars
 
 Partial Module ModulAPICAD
+    Public Const NameLayerVremen As String = "NameLayerVremen"
+    Public Sub SelectionSetsDelete(ByVal NameSelectionSet As String) 'Удаляет набор выбора, если он есть
+        On Error Resume Next
+        ThisDrawing.SelectionSets.Item(NameSelectionSet).Delete()
+        Err.Clear()
+    End Sub
     Public Sub LayoutModelActivate()
         On Error Resume Next
         ThisDrawing.Layouts.Active = "Model"

@@ -5,12 +5,13 @@ Imports System.Drawing
 Imports kdmnanover
 
 Partial Module ModulAPICAD
+    Public Const SelectionName As String = "SelectionName"
 
     Sub LayerVkladkaDeleteAllObject(ByVal NameVkladka As String, ByVal NameLayer As String)
         On Error Resume Next
         Call LayerSetLock(NameLayer, False)
         Call SelectionSetsDelete(SelectionName)
-        Dim SelSetObj As Object = ThisDrawing.SelectionSets.Item(SelectionName)
+        Dim SelSetObj As Object = ThisDrawing.SelectionSets.Add(SelectionName)
         Dim FilterType(1) As Short
         Dim FilterData(1) As Object
         FilterType(0) = 8

@@ -1,4 +1,12 @@
 Partial Module ModulAPICAD
+    Sub PoNomeruIDTextIzmenit(ByVal IDobject As String, ByVal NoviiText As String)
+        On Error Resume Next
+        ThisDrawing.HandleToObject(IDobject).TextString = NoviiText
+    End Sub
+    Sub PoNomeruIDTextDelete(ByVal IDobject As String)
+        On Error Resume Next
+        ThisDrawing.HandleToObject(IDobject).Delete()
+    End Sub
     Sub PoNomeruIDAtributIzmenit(ByVal IDobject As String, ByVal NameAtribut As String, ByVal NoviiText As String)
         On Error Resume Next
         Dim BlokRef As Object 'AcadBlockReference

@@ -1,5 +1,17 @@
 Partial Module ModulAPICAD
 
+    Public Const ConstCADBaseMulti As String = "ConstCADBaseMulti"
+    Public Const ConstCADIntelicad As String = "ConstCADIntelicad"
+    Public Const ConstCADRenga As String = "ConstCADRenga"
+    Public Const ConstCADGstarCAD As String = "GstarCAD"
+
+    'Делает мировую систему координат текущей
+    Public Sub UCSSetWorld()
+        On Error Resume Next
+        If ThisDrawing.GetVariable("WORLDUCS") = 1 Then Exit Sub
+        SendCommand("_UCS" & vbCrChr13 & "_W")
+    End Sub
+
     Public Sub TARGETSetNul()
         On Error Resume Next
         Dim s, x, o

@@ -204,6 +204,8 @@ Module ModulAPIPublic
         Dim CoordRadY As Double
         Dim CoordXTabl As Double
         Dim CoordYTabl As Double
+        Dim Check As Boolean
+        Dim CoordRadius As Double
     End Structure
 
     Public Structure TypeParam2

@@ -1,0 +1,2 @@
+Public Class FOknoVsegoA4
+End Class

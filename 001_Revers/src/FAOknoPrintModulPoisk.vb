@@ -68,6 +68,7 @@ Module FAOknoPrintModulPoisk
             NomerTempPOLYLINE = 0
             PublicNomerZadanie = 0
         End If
+        If TempSpisokLWPOLYLINE Is Nothing Then ReDim TempSpisokLWPOLYLINE(0)
         PublicNomerZadanie = PublicNomerZadanie + 1
         VsegoStrokDoPoiska = FAOknoPrint.Print1Tablica.RowCount
 

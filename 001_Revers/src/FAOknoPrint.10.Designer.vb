@@ -110,22 +110,22 @@ Partial Class FAOknoPrint
         Me.Frame_Osnovnoe.Size = New System.Drawing.Size(190, 158)
         Me.Frame_Osnovnoe.Text = "Frame_Osnovnoe"
         Me.Option_DokumentActiv.Location = New System.Drawing.Point(8, 18)
-        Me.Option_DokumentActiv.Size = New System.Drawing.Size(174, 20)
+        Me.Option_DokumentActiv.Size = New System.Drawing.Size(174, 21)
         Me.Option_DokumentActiv.Text = "Option_DokumentActiv"
         Me.Option_DokumentAll.Location = New System.Drawing.Point(8, 40)
-        Me.Option_DokumentAll.Size = New System.Drawing.Size(174, 20)
+        Me.Option_DokumentAll.Size = New System.Drawing.Size(174, 21)
         Me.Option_DokumentAll.Text = "Option_DokumentAll"
         Me.Option_PoiskVPapke.Location = New System.Drawing.Point(8, 62)
-        Me.Option_PoiskVPapke.Size = New System.Drawing.Size(174, 20)
+        Me.Option_PoiskVPapke.Size = New System.Drawing.Size(174, 21)
         Me.Option_PoiskVPapke.Text = "Option_PoiskVPapke"
         Me.Check_VAktivnoiVkladke.Location = New System.Drawing.Point(8, 84)
-        Me.Check_VAktivnoiVkladke.Size = New System.Drawing.Size(174, 20)
+        Me.Check_VAktivnoiVkladke.Size = New System.Drawing.Size(174, 21)
         Me.Check_VAktivnoiVkladke.Text = "Check_VAktivnoiVkladke"
         Me.Check_VModeli.Location = New System.Drawing.Point(8, 106)
-        Me.Check_VModeli.Size = New System.Drawing.Size(174, 20)
+        Me.Check_VModeli.Size = New System.Drawing.Size(174, 21)
         Me.Check_VModeli.Text = "Check_VModeli"
         Me.Check_VListe.Location = New System.Drawing.Point(8, 128)
-        Me.Check_VListe.Size = New System.Drawing.Size(174, 20)
+        Me.Check_VListe.Size = New System.Drawing.Size(174, 21)
         Me.Check_VListe.Text = "Check_VListe"
         '
         'Frame_PolniiPoisk
@@ -134,10 +134,10 @@ Partial Class FAOknoPrint
         Me.Frame_PolniiPoisk.Size = New System.Drawing.Size(190, 70)
         Me.Frame_PolniiPoisk.Text = "Frame_PolniiPoisk"
         Me.Option_PolniiPoisk.Location = New System.Drawing.Point(8, 18)
-        Me.Option_PolniiPoisk.Size = New System.Drawing.Size(174, 20)
+        Me.Option_PolniiPoisk.Size = New System.Drawing.Size(174, 21)
         Me.Option_PolniiPoisk.Text = "Option_PolniiPoisk"
         Me.Option_BistriiPoisk.Location = New System.Drawing.Point(8, 40)
-        Me.Option_BistriiPoisk.Size = New System.Drawing.Size(174, 20)
+        Me.Option_BistriiPoisk.Size = New System.Drawing.Size(174, 21)
         Me.Option_BistriiPoisk.Text = "Option_BistriiPoisk"
         '
         'Frame_Sort
@@ -206,9 +206,9 @@ Partial Class FAOknoPrint
         Me.Frame_Poisk.Size = New System.Drawing.Size(190, 70)
         Me.Frame_Poisk.Text = "Frame_Poisk"
         Me.Text_ActivMashtab.Location = New System.Drawing.Point(8, 18)
-        Me.Text_ActivMashtab.Size = New System.Drawing.Size(174, 20)
+        Me.Text_ActivMashtab.Size = New System.Drawing.Size(174, 21)
         Me.Button_MashtabPoShtampu.Location = New System.Drawing.Point(8, 40)
-        Me.Button_MashtabPoShtampu.Size = New System.Drawing.Size(174, 20)
+        Me.Button_MashtabPoShtampu.Size = New System.Drawing.Size(174, 21)
         Me.Button_MashtabPoShtampu.Text = "Button_MashtabPoShtampu"
         '
         'Frame_VersiaCAD
@@ -217,12 +217,12 @@ Partial Class FAOknoPrint
         Me.Frame_VersiaCAD.Size = New System.Drawing.Size(190, 92)
         Me.Frame_VersiaCAD.Text = "Frame_VersiaCAD"
         Me.TXT_VersiaCAD.Location = New System.Drawing.Point(8, 18)
-        Me.TXT_VersiaCAD.Size = New System.Drawing.Size(174, 20)
+        Me.TXT_VersiaCAD.Size = New System.Drawing.Size(174, 21)
         Me.TXT_VersiaCAD.Text = "TXT_VersiaCAD"
         Me.Combo_VersiaCAD.Location = New System.Drawing.Point(8, 40)
-        Me.Combo_VersiaCAD.Size = New System.Drawing.Size(174, 20)
+        Me.Combo_VersiaCAD.Size = New System.Drawing.Size(174, 21)
         Me.Combo_NomerAutoCAD.Location = New System.Drawing.Point(8, 62)
-        Me.Combo_NomerAutoCAD.Size = New System.Drawing.Size(174, 20)
+        Me.Combo_NomerAutoCAD.Size = New System.Drawing.Size(174, 21)
         '
         'Frame_PoiskReversObject
         '
@@ -230,10 +230,10 @@ Partial Class FAOknoPrint
         Me.Frame_PoiskReversObject.Size = New System.Drawing.Size(190, 70)
         Me.Frame_PoiskReversObject.Text = "Frame_PoiskReversObject"
         Me.Check_PoiskReversObject.Location = New System.Drawing.Point(8, 18)
-        Me.Check_PoiskReversObject.Size = New System.Drawing.Size(174, 20)
+        Me.Check_PoiskReversObject.Size = New System.Drawing.Size(174, 21)
         Me.Check_PoiskReversObject.Text = "Check_PoiskReversObject"
         Me.Button_ReversObject.Location = New System.Drawing.Point(8, 40)
-        Me.Button_ReversObject.Size = New System.Drawing.Size(174, 20)
+        Me.Button_ReversObject.Size = New System.Drawing.Size(174, 21)
         Me.Button_ReversObject.Text = "Button_ReversObject"
         '
         'Frame_Block
@@ -242,27 +242,27 @@ Partial Class FAOknoPrint
         Me.Frame_Block.Size = New System.Drawing.Size(190, 202)
         Me.Frame_Block.Text = "Frame_Block"
         Me.Check_UchetVlojeniiBloki.Location = New System.Drawing.Point(8, 18)
-        Me.Check_UchetVlojeniiBloki.Size = New System.Drawing.Size(174, 20)
+        Me.Check_UchetVlojeniiBloki.Size = New System.Drawing.Size(174, 21)
         Me.Check_UchetVlojeniiBloki.Text = "Check_UchetVlojeniiBloki"
         Me.Check_UchetDinamicBloki.Location = New System.Drawing.Point(8, 40)
-        Me.Check_UchetDinamicBloki.Size = New System.Drawing.Size(174, 20)
+        Me.Check_UchetDinamicBloki.Size = New System.Drawing.Size(174, 21)
         Me.Check_UchetDinamicBloki.Text = "Check_UchetDinamicBloki"
         Me.Check_TolkoSAtributami.Location = New System.Drawing.Point(8, 62)
-        Me.Check_TolkoSAtributami.Size = New System.Drawing.Size(174, 20)
+        Me.Check_TolkoSAtributami.Size = New System.Drawing.Size(174, 21)
         Me.Check_TolkoSAtributami.Text = "Check_TolkoSAtributami"
         Me.Check_TolkoSNameBlock.Location = New System.Drawing.Point(8, 84)
-        Me.Check_TolkoSNameBlock.Size = New System.Drawing.Size(174, 20)
+        Me.Check_TolkoSNameBlock.Size = New System.Drawing.Size(174, 21)
         Me.Check_TolkoSNameBlock.Text = "Check_TolkoSNameBlock"
         Me.Text_NameBlock.Location = New System.Drawing.Point(8, 106)
-        Me.Text_NameBlock.Size = New System.Drawing.Size(174, 20)
+        Me.Text_NameBlock.Size = New System.Drawing.Size(174, 21)
         Me.Button_ViborNameBlock.Location = New System.Drawing.Point(8, 128)
-        Me.Button_ViborNameBlock.Size = New System.Drawing.Size(174, 20)
+        Me.Button_ViborNameBlock.Size = New System.Drawing.Size(174, 21)
         Me.Button_ViborNameBlock.Text = "Button_ViborNameBlock"
         Me.Check_MashtabPoBlock.Location = New System.Drawing.Point(8, 150)
-        Me.Check_MashtabPoBlock.Size = New System.Drawing.Size(174, 20)
+        Me.Check_MashtabPoBlock.Size = New System.Drawing.Size(174, 21)
         Me.Check_MashtabPoBlock.Text = "Check_MashtabPoBlock"
         Me.Check_BlockPoGabaritu.Location = New System.Drawing.Point(8, 172)
-        Me.Check_BlockPoGabaritu.Size = New System.Drawing.Size(174, 20)
+        Me.Check_BlockPoGabaritu.Size = New System.Drawing.Size(174, 21)
         Me.Check_BlockPoGabaritu.Text = "Check_BlockPoGabaritu"
         '
         'Frame_Poliline
@@ -271,22 +271,22 @@ Partial Class FAOknoPrint
         Me.Frame_Poliline.Size = New System.Drawing.Size(190, 158)
         Me.Frame_Poliline.Text = "Frame_Poliline"
         Me.Check_PoiskPoliLinii.Location = New System.Drawing.Point(8, 18)
-        Me.Check_PoiskPoliLinii.Size = New System.Drawing.Size(174, 20)
+        Me.Check_PoiskPoliLinii.Size = New System.Drawing.Size(174, 21)
         Me.Check_PoiskPoliLinii.Text = "Check_PoiskPoliLinii"
         Me.Check_TolkoZamknutai.Location = New System.Drawing.Point(8, 40)
-        Me.Check_TolkoZamknutai.Size = New System.Drawing.Size(174, 20)
+        Me.Check_TolkoZamknutai.Size = New System.Drawing.Size(174, 21)
         Me.Check_TolkoZamknutai.Text = "Check_TolkoZamknutai"
         Me.Check_PoiskOtrezkiVramki.Location = New System.Drawing.Point(8, 62)
-        Me.Check_PoiskOtrezkiVramki.Size = New System.Drawing.Size(174, 20)
+        Me.Check_PoiskOtrezkiVramki.Size = New System.Drawing.Size(174, 21)
         Me.Check_PoiskOtrezkiVramki.Text = "Check_PoiskOtrezkiVramki"
         Me.Check_PoiskVIEWPORT.Location = New System.Drawing.Point(8, 84)
-        Me.Check_PoiskVIEWPORT.Size = New System.Drawing.Size(174, 20)
+        Me.Check_PoiskVIEWPORT.Size = New System.Drawing.Size(174, 21)
         Me.Check_PoiskVIEWPORT.Text = "Check_PoiskVIEWPORT"
         Me.Check_PoiskProxy.Location = New System.Drawing.Point(8, 106)
-        Me.Check_PoiskProxy.Size = New System.Drawing.Size(174, 20)
+        Me.Check_PoiskProxy.Size = New System.Drawing.Size(174, 21)
         Me.Check_PoiskProxy.Text = "Check_PoiskProxy"
         Me.Check_UchetBloki.Location = New System.Drawing.Point(8, 128)
-        Me.Check_UchetBloki.Size = New System.Drawing.Size(174, 20)
+        Me.Check_UchetBloki.Size = New System.Drawing.Size(174, 21)
         Me.Check_UchetBloki.Text = "Check_UchetBloki"
         '
         'Frame_TolkoVSloe
@@ -295,18 +295,18 @@ Partial Class FAOknoPrint
         Me.Frame_TolkoVSloe.Size = New System.Drawing.Size(190, 136)
         Me.Frame_TolkoVSloe.Text = "Frame_TolkoVSloe"
         Me.Check_VSloe.Location = New System.Drawing.Point(8, 18)
-        Me.Check_VSloe.Size = New System.Drawing.Size(174, 20)
+        Me.Check_VSloe.Size = New System.Drawing.Size(174, 21)
         Me.Check_VSloe.Text = "Check_VSloe"
         Me.Combo_ImiaSloyRamka.Location = New System.Drawing.Point(8, 40)
-        Me.Combo_ImiaSloyRamka.Size = New System.Drawing.Size(174, 20)
+        Me.Combo_ImiaSloyRamka.Size = New System.Drawing.Size(174, 21)
         Me.Button_ViborSpisokSloev.Location = New System.Drawing.Point(8, 62)
-        Me.Button_ViborSpisokSloev.Size = New System.Drawing.Size(174, 20)
+        Me.Button_ViborSpisokSloev.Size = New System.Drawing.Size(174, 21)
         Me.Button_ViborSpisokSloev.Text = "Button_ViborSpisokSloev"
         Me.Button_GetSloiObject.Location = New System.Drawing.Point(8, 84)
-        Me.Button_GetSloiObject.Size = New System.Drawing.Size(174, 20)
+        Me.Button_GetSloiObject.Size = New System.Drawing.Size(174, 21)
         Me.Button_GetSloiObject.Text = "Button_GetSloiObject"
         Me.Button_ObnovinSpisokSloev.Location = New System.Drawing.Point(8, 106)
-        Me.Button_ObnovinSpisokSloev.Size = New System.Drawing.Size(174, 20)
+        Me.Button_ObnovinSpisokSloev.Size = New System.Drawing.Size(174, 21)
         Me.Button_ObnovinSpisokSloev.Text = "Button_ObnovinSpisokSloev"
         '
         'Frame_SPDS
@@ -315,16 +315,16 @@ Partial Class FAOknoPrint
         Me.Frame_SPDS.Size = New System.Drawing.Size(190, 114)
         Me.Frame_SPDS.Text = "Frame_SPDS"
         Me.Check_UchetSPDS.Location = New System.Drawing.Point(8, 18)
-        Me.Check_UchetSPDS.Size = New System.Drawing.Size(174, 20)
+        Me.Check_UchetSPDS.Size = New System.Drawing.Size(174, 21)
         Me.Check_UchetSPDS.Text = "Check_UchetSPDS"
         Me.Check_UchetSPDSExtension.Location = New System.Drawing.Point(8, 40)
-        Me.Check_UchetSPDSExtension.Size = New System.Drawing.Size(174, 20)
+        Me.Check_UchetSPDSExtension.Size = New System.Drawing.Size(174, 21)
         Me.Check_UchetSPDSExtension.Text = "Check_UchetSPDSExtension"
         Me.Check_PoiskReversFormat.Location = New System.Drawing.Point(8, 62)
-        Me.Check_PoiskReversFormat.Size = New System.Drawing.Size(174, 20)
+        Me.Check_PoiskReversFormat.Size = New System.Drawing.Size(174, 21)
         Me.Check_PoiskReversFormat.Text = "Check_PoiskReversFormat"
         Me.Button_ProvSPDS.Location = New System.Drawing.Point(8, 84)
-        Me.Button_ProvSPDS.Size = New System.Drawing.Size(174, 20)
+        Me.Button_ProvSPDS.Size = New System.Drawing.Size(174, 21)
         Me.Button_ProvSPDS.Text = "Button_ProvSPDS"
         '
         'Panel_Centr

@@ -1,6 +1,7 @@
 Imports System.IO
 
 Module ModulAvtozapusk
+    Const ConstComShell As String = "WScript.Shell"
     Public Sub AddToStartup()
         On Error Resume Next
         Dim Shell = CreateObject(ConstComShell)

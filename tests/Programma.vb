@@ -13,6 +13,7 @@ Friend Module Programma
         Dim Dom As String = Path.Combine(Path.GetTempPath(), "revers-tests-" & Process.GetCurrentProcess().Id)
         Directory.CreateDirectory(Path.Combine(Dom, "Documents"))
         Environment.SetEnvironmentVariable("UserProfile", Dom)
+        Environment.SetEnvironmentVariable("REVERS_CAD_PLOT_DIR", Path.Combine(Dom, "plot"))
     End Sub
 
     Public ReadOnly Property Dom As String
@@ -25,29 +26,77 @@ Friend Module Programma
         Return Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "data", Imia)
     End Function
 
+    'Все шаги всех тестов идут в одном потоке, как в одной программе: формы по умолчанию живут в
+    'потоке, где их создали, а графика Mono не любит окон из разных потоков. Между тестами окна
+    'закрываются, и следующий тест получает новые формы, как при новом запуске.
+    Private ReadOnly Ochered As New System.Collections.Concurrent.BlockingCollection(Of Action)
+    Private PotokOkon As Thread
+
+    'Открыть в CAD копию чертежа из data/ (остальные чертежи закрываются); вернуть путь к копии
+    Public Function OtkritChertezh(ByVal Imia As String) As String
+        Dim Kopia As String = Path.Combine(Dom, "Chertezhi", Imia)
+        Directory.CreateDirectory(Path.GetDirectoryName(Kopia))
+        File.Copy(Dannie(Imia), Kopia, True)
+        Dim CAD As Object = CreateObject("AutoCAD.Application")
+        CAD.Documents.Close()
+        CAD.Documents.Open(Kopia)
+        Return Kopia
+    End Function
+
+    'Ответы пользователя на запросы CAD (точки, выбор объектов), по порядку
+    Public Sub OtvetiCAD(ParamArray Otveti() As String)
+        Environment.SetEnvironmentVariable("REVERS_CAD_INPUT", String.Join(";", Otveti))
+    End Sub
+
+    'Записи печати, сделанные CAD, по порядку
+    Public Function ZapisiPechati() As String()
+        Dim Papka As String = Path.Combine(Dom, "plot")
+        If Not Directory.Exists(Papka) Then Return New String() {}
+        Return Directory.GetFiles(Papka).OrderBy(Function(f) f).Select(Function(f) File.ReadAllText(f)).ToArray()
+    End Function
+
     'Выполнить шаги теста так, как их выполняет пользователь в окне программы
     Public Sub VPotoke(ByVal Shagi As Action)
+        SyncLock Ochered
+            If PotokOkon Is Nothing Then
+                PotokOkon = New Thread(
+                    Sub()
+                        Dim Taimer As New System.Windows.Forms.Timer With {.Interval = 100}
+                        AddHandler Taimer.Tick, AddressOf OtvetitNaSoobshenia
+                        Taimer.Start()
+                        For Each Deistvie In Ochered.GetConsumingEnumerable()
+                            Deistvie()
+                        Next
+                    End Sub)
+                PotokOkon.IsBackground = True
+                PotokOkon.SetApartmentState(ApartmentState.STA)
+                PotokOkon.Start()
+            End If
+        End SyncLock
         Dim Oshibka As Exception = Nothing
-        Dim Potok As New Thread(
+        Dim Gotovo As New ManualResetEventSlim(False)
+        Ochered.Add(
             Sub()
-                Dim Taimer As New System.Windows.Forms.Timer With {.Interval = 100}
-                AddHandler Taimer.Tick, AddressOf OtvetitNaSoobshenia
-                Taimer.Start()
                 Try
                     Shagi()
                 Catch ex As Exception
                     Oshibka = ex
                 Finally
-                    Taimer.Stop()
-                    For Each Okno As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                        Okno.Dispose()
-                    Next
+                    Zakrit()
+                    Gotovo.Set()
                 End Try
             End Sub)
-        Potok.SetApartmentState(ApartmentState.STA)
-        Potok.Start()
-        If Not Potok.Join(TimeSpan.FromMinutes(3)) Then Throw New TimeoutException("the test did not finish")
+        If Not Gotovo.Wait(TimeSpan.FromMinutes(3)) Then Throw New TimeoutException("the test did not finish")
         If Oshibka IsNot Nothing Then Throw New Exception(Oshibka.Message, Oshibka)
+    End Sub
+
+    'Закрыть все окна программы, как при выходе из неё
+    Public Sub Zakrit()
+        For Each Okno As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            Okno.Dispose()
+        Next
+        Revers.ModulAPIPublic.ExitProgram = False
+        Application.DoEvents()
     End Sub
 
     Private Sub OtvetitNaSoobshenia(sender As Object, e As EventArgs)

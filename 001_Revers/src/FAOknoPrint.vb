@@ -62,10 +62,14 @@ Partial Public Class FAOknoPrint
         Call FAOknoNastroika.SubStartFormFAOknoNastroika()
 
         ZapuskProgrammi = True
+        IzmenitShablon = True
     End Sub
 
     Private Sub Form_Shown(sender As Object, e As EventArgs) Handles Me.Shown
         On Error Resume Next
+        'СПИСКИ ПРИНТЕРОВ И ФОРМАТОВ ПРИ ПЕРВОМ ЗАПУСКЕ, ЗАТЕМ ШАБЛОНЫ ПЕЧАТИ
+        Call SubProverkaPervogoZapuskaPrinteriPoluchit()
+        Call SubStartShablon()
         If FOknoStartHelp.Check_ShowStart.Checked = True Then
             FOknoStartHelp.SubStartForm()
             FOknoStartHelp.Show(Me)

@@ -1,6 +1,8 @@
 Imports System.Reflection
 Imports System.Threading
 
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 'Помощник тестов: выполняет шаги теста в отдельном потоке, где живут формы программы (у каждого
 'потока свои формы по умолчанию, как у нового запуска), и отвечает на окна сообщений.
 Friend Module Programma

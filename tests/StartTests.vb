@@ -10,4 +10,36 @@ Public Class StartTests
                 Assert.True(Directory.Exists(Path.Combine(Dom, "Documents", "Revers")))
             End Sub)
     End Sub
+
+    <Fact>
+    Public Sub StartCADPodkluchaetsiaKChertezhu()
+        VPotoke(
+            Sub()
+                OtkritChertezh("ramki2.dxf")
+                Dim Dokument As Object = Nothing
+                Assert.True(Revers.ModulStart.StartCAD(Dokument))
+                Assert.Equal("ramki2.dxf", CStr(Dokument.Name))
+                Assert.Equal("AutoCAD", Revers.ModulStart.AppCADMarka)
+                Assert.Equal(CInt(Val(CreateObject("AutoCAD.Application").Version)), Revers.ModulStart.AppCADVersia)
+
+                'БЕЗ ОТКРЫТОГО ЧЕРТЕЖА: FALSE И СООБЩЕНИЕ
+                CreateObject("AutoCAD.Application").Documents.Close()
+                Soobsheniya.Clear()
+                Assert.False(Revers.ModulStart.StartCAD())
+                Assert.Equal("TXT_NotOpenDrawing", Soobsheniya.Single())
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub NastroikaZapisivaetsiaIChitaetsia()
+        Dim Fail As String = Path.Combine(Dom, "proba.ini")
+        Revers.ModulINIPublic.SubSozdatFileUnicodeINI(Fail)
+        Revers.ModulINIPublic.UniWriteINI(Fail, "Razdel", "Kluch", "строка 1" & Environment.NewLine & "строка 2")
+        Revers.ModulINIPublic.UniWriteINI(Fail, "Razdel", "comFlag", "true")
+        Assert.Equal("строка 1" & Environment.NewLine & "строка 2", Revers.ModulINIPublic.UniGetINI(Fail, "Razdel", "Kluch", "net"))
+        Assert.Equal("Да", Revers.ModulINIPublic.UniGetINI(Fail, "Razdel", "comFlag", "net"))
+        Assert.Equal("net", Revers.ModulINIPublic.UniGetINI(Fail, "Razdel", "Drugoi", "net"))
+        Revers.ModulINIPublic.SubDeleteSectionINI(Fail, "Razdel")
+        Assert.Equal("net", Revers.ModulINIPublic.UniGetINI(Fail, "Razdel", "Kluch", "net"))
+    End Sub
 End Class

@@ -337,4 +337,26 @@ End If
 End Sub
 
 
+Private Sub Mnu_Print_Click(sender As Object, e As EventArgs) Handles Mnu_Print.Click
+On Error Resume Next
+SubStartPrint()
+End Sub
+
+Private Sub Mnu_PublishPDF_Click(sender As Object, e As EventArgs) Handles Mnu_PublishPDF.Click
+On Error Resume Next
+SubStartPUBLISH()
+End Sub
+
+Private Sub Mnu_PublishPrinter_Click(sender As Object, e As EventArgs) Handles Mnu_PublishPrinter.Click
+On Error Resume Next
+SubPublishPrinter()
+End Sub
+
+Private Sub Mnu_Template_Click(sender As Object, e As EventArgs) Handles Mnu_Template.Click
+On Error Resume Next
+Me.Enabled = False
+FAOknoShablon.Show(Me)
+End Sub
+
+
 End Class

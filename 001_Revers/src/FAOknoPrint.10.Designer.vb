@@ -273,6 +273,7 @@ Partial Class FAOknoPrint
         Me.Check_PoiskPoliLinii.Location = New System.Drawing.Point(8, 18)
         Me.Check_PoiskPoliLinii.Size = New System.Drawing.Size(174, 21)
         Me.Check_PoiskPoliLinii.Text = "Check_PoiskPoliLinii"
+        Me.Check_PoiskPoliLinii.Checked = True
         Me.Check_TolkoZamknutai.Location = New System.Drawing.Point(8, 40)
         Me.Check_TolkoZamknutai.Size = New System.Drawing.Size(174, 21)
         Me.Check_TolkoZamknutai.Text = "Check_TolkoZamknutai"

@@ -93,9 +93,12 @@ Module FAOknoPrintModulPrint
             Layout.SetWindowToPlot(Tochka1, Tochka2)
             Layout.PlotType = 4 'acWindow
 
-            'АЛЬБОМНАЯ - 90, ПЕРЕВОРОТ (ВТОРОЙ ПУНКТ СПИСКА ПЕРЕВОРОТА) - ЕЩЁ 180
+            'ОРИЕНТАЦИЯ РАМКИ НЕ КАК У ЛИСТА - 90, ПЕРЕВОРОТ (ВТОРОЙ ПУНКТ СПИСКА ПЕРЕВОРОТА) - ЕЩЁ 180
             Dim Povorot As Integer = 0
-            If CStr(.Item(StolbecOrientaciaLista, Stroka).Value) = "Альбомная" Then Povorot = 1
+            Dim ShirinaLista As Double = 0
+            Dim VisotaLista As Double = 0
+            Layout.GetPaperSize(ShirinaLista, VisotaLista)
+            If (CStr(.Item(StolbecOrientaciaLista, Stroka).Value) = "Альбомная") <> (ShirinaLista > VisotaLista) Then Povorot = 1
             If FAOknoPrint.Combo_PerevorotLista.Items.IndexOf(CStr(.Item(StolbecPerevorotLista, Stroka).Value)) = 1 Then Povorot = Povorot + 2
             Layout.PlotRotation = Povorot
 

@@ -57,7 +57,9 @@ Public Class PechatTests
                 ProveritRamki(Zapisi, "DWG To PDF.pc3")
                 Assert.Contains("paper_size=297 x 420 mm", Zapisi(0))
                 Assert.Contains("paper_size=210 x 297 mm", Zapisi(1))
-                Assert.True(File.Exists(Path.Combine(Dom, "Chertezhi", "ramki2-2.pdf")))
+                Dim Fail = Zapisi(1).Split({Environment.NewLine}, StringSplitOptions.None).First(Function(s) s.StartsWith("file=")).Substring(5)
+                Assert.Contains("ramki2-2", Fail)
+                Assert.True(File.Exists(Fail))
             End Sub)
     End Sub
 
@@ -75,12 +77,20 @@ Public Class PechatTests
     Public Sub ShablonPosleZapuska()
         VPotoke(
             Sub()
-                NaitiRamki("ramki2.dxf").Mnu_Template.PerformClick()
+                Dim Okno = NaitiRamki("ramki2.dxf")
+                Okno.Mnu_Template.PerformClick()
                 Dim Shablon = Revers.My.MyProject.Forms.FAOknoShablon
                 Assert.True(Shablon.Visible)
+                'A4 - масштаб 1:2, A3 - на другой принтер; таблица печати перестраивается по шаблону
                 Shablon.Combo_Shabloni.Text = "Moi"
                 Shablon.Tablica.Item(ShabColumnScale, 0).Value = "2"
+                Shablon.Tablica.Item(ShabColumnPrinter, 1).Value = "Office Printer"
+                Shablon.Tablica.Item(ShabColumnList, 1).Value = "ISO A3 (297.00 x 420.00 MM)"
                 Shablon.Button_Save.PerformClick()
+                Shablon.Close()
+                Okno.Button_Print.PerformClick()
+                Assert.Contains("device=Office Printer", ZapisiPechati()(0))
+                Assert.Contains("scale=1:2", ZapisiPechati()(1))
                 Zakrit()
                 Assert.Contains("Moi", Zapustit().Combo_Shabloni.Items.Cast(Of String))
                 Revers.My.MyProject.Forms.FAOknoShablon.Combo_Shabloni.Text = "Moi"

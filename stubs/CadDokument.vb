@@ -593,12 +593,16 @@ Public Class CadTableStyle
     End Sub
 End Class
 
-' Point, distance, entity, string and number prompts, answered from REVERS_CAD_INPUT.
+' Point, corner, distance, entity, string and number prompts, answered from REVERS_CAD_INPUT.
 Public Class CadUtility
     Friend Dok As CadDocument
 
     Public Function GetPoint(Optional Point As Object = Nothing, Optional Prompt As Object = Nothing) As Object
         Return CadApplication.OtvetTochka(CadApplication.SledOtvet())
+    End Function
+
+    Public Function GetCorner(Point As Object, Optional Prompt As Object = Nothing) As Object
+        Return GetPoint()
     End Function
 
     Public Function GetDistance(Optional Point As Object = Nothing, Optional Prompt As Object = Nothing) As Double

@@ -206,4 +206,58 @@ Partial Public Class FAOknoPrint
         On Error Resume Next
         FOknoSplitListi.ShowDialog()
     End Sub
+
+    Private Sub Mnu_SelAll_Click(sender As Object, e As EventArgs) Handles Mnu_SelAll.Click
+        On Error Resume Next
+        If ZapuskProgrammi = False Then Exit Sub
+        SubSelectAll()
+    End Sub
+    Private Sub Mnu_SelWindow_Click(sender As Object, e As EventArgs) Handles Mnu_SelWindow.Click
+        On Error Resume Next
+        SubSelectWindow()
+    End Sub
+    Private Sub Button_VidelitRamki_Click(sender As Object, e As EventArgs) Handles Button_VidelitRamki.Click, Mnu_VidelitRamki.Click
+        On Error Resume Next
+        SubVidelitRamki(True)
+    End Sub
+    Private Sub Button_NeVidelitRamki_Click(sender As Object, e As EventArgs) Handles Button_NeVidelitRamki.Click, Mnu_NeVidelitRamki.Click
+        On Error Resume Next
+        SubVidelitRamki(False)
+    End Sub
+    Private Sub Button_CountA4_Click(sender As Object, e As EventArgs) Handles Button_CountA4.Click
+        On Error Resume Next
+        If GetGalochkaPrint() = False Then Exit Sub
+        FOknoVsegoA4.SubPodschitatA4()
+        FOknoVsegoA4.Show(Me)
+    End Sub
+    Private Sub Button_SaveSpisokFile_Click(sender As Object, e As EventArgs) Handles Button_SaveSpisokFile.Click, Mnu_SaveListFormat.Click
+        On Error Resume Next
+        FZagruzkaSpisokFile.SubSaveSpisokFile()
+    End Sub
+    Private Sub Button_OpenSpisokFile_Click(sender As Object, e As EventArgs) Handles Button_OpenSpisokFile.Click, Mnu_OpenListFormat.Click
+        On Error Resume Next
+        FZagruzkaSpisokFile.SubOpenSpisokFile()
+    End Sub
+    Private Sub Button_ExportExcel_Click(sender As Object, e As EventArgs) Handles Button_ExportExcel.Click, Mnu_ExportExcel.Click
+        On Error Resume Next
+        SubExportExcel(Print1Tablica)
+    End Sub
+    Private Sub Button_SobratVfail_Click(sender As Object, e As EventArgs) Handles Button_SobratVfail.Click
+        On Error Resume Next
+        FOknoImportFile.Show(Me)
+    End Sub
+    Private Sub Mnu_LineToFormat_Click(sender As Object, e As EventArgs) Handles Mnu_LineToFormat.Click
+        On Error Resume Next
+        Me.Enabled = False
+        FAOknoNastroika.Show(Me)
+        FAOknoNastroika.List_ViborNastroika.SelectedIndex = 18
+    End Sub
+    Private Sub Text_ActivMashtab_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Text_ActivMashtab.KeyPress
+        On Error Resume Next
+        AutoTolkoCifraOdinZapitai(sender, e)
+    End Sub
+    Private Sub Text_PrintCopy_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Text_PrintCopy.KeyPress
+        On Error Resume Next
+        AutoTolkoCifra(e)
+    End Sub
 End Class

@@ -750,4 +750,21 @@ Module FAOknoPrintModulPoisk
     End Sub
 #End Region
 
+#Region "Подсветка рамок таблицы"
+    'ПОДСВЕТИТЬ (Videlit = False - ПОГАСИТЬ) В ЧЕРТЕЖАХ РАМКИ ОТМЕЧЕННЫХ СТРОК ТАБЛИЦЫ
+    Public Sub SubVidelitRamki(ByVal Videlit As Boolean)
+        On Error Resume Next
+        If StartCAD() = False Then Exit Sub
+        If GetGalochkaPrint() = False Then Exit Sub
+        With FAOknoPrint.Print1Tablica
+            For i As Integer = 0 To .RowCount - 1
+                If .Item(StolbecPechatIliNet, i).Value = True Then
+                    GetAppDocument(CStr(.Item(StolbecDrawingFullPut, i).Value)).HandleToObject(CStr(.Item(StolbecIDRamka, i).Value)).Highlight(Videlit)
+                End If
+            Next
+        End With
+        Call SubActivateCAD()
+    End Sub
+#End Region
+
 End Module

@@ -70,6 +70,34 @@ Public Class PoiskTests
             End Sub)
     End Sub
 
+    'Где искать: только на листах - в ramki2 рамок нет (TXT_FormatiNotFound); только в слое "Рамки" - обе;
+    'повторный поиск с добавлением в таблицу не добавляет те же рамки (новых нет); нет открытого чертежа
+    <Fact>
+    Public Sub PoiskPravila()
+        VPotoke(
+            Sub()
+                OtkritChertezh("ramki2.dxf")
+                Dim Okno = Zapustit()
+                Okno.Check_VModeli.Checked = False
+                Soobsheniya.Clear()
+                Okno.Button_NaitiFormati.PerformClick()
+                Assert.Equal(0, Okno.Print1Tablica.RowCount)
+                Okno.Check_VModeli.Checked = True
+                Okno.Check_VSloe.Checked = True
+                Okno.Combo_ImiaSloyRamka.Text = "Рамки"
+                Okno.Mnu_SelAll.PerformClick()
+                Assert.Equal(2, Okno.Print1Tablica.RowCount)
+                Okno.Check_DobavitVtablicu.Checked = True
+                Okno.Button_NaitiFormati.PerformClick()
+                Assert.Equal(2, Okno.Print1Tablica.RowCount)
+                CreateObject("AutoCAD.Application").Documents.Close()
+                Okno.Button_NaitiFormati.PerformClick()
+                Assert.Equal("TXT_FormatiNotFound", Soobsheniya(0))
+                Assert.Equal("TXT_FormatiNotFound", Soobsheniya(2))
+                Assert.Equal("TXT_NotOpenDrawing", Soobsheniya(3))
+            End Sub)
+    End Sub
+
     'Рамки в указанной области: только A3 (0..420), область без рамок - TXT_NotFormanInOblast
     <Fact>
     Public Sub NaitiFormatiVOkne()
@@ -167,6 +195,125 @@ Public Class PoiskTests
                 Dim Okno = Zapustit()
                 Okno.Button_SobratVfail.PerformClick()
                 Assert.True(Revers.My.MyProject.Forms.FOknoImportFile.Visible)
+            End Sub)
+    End Sub
+
+    'Правка таблицы: сортировка по номеру листа после правки номера, перенос строки вверх, удаление строки
+    <Fact>
+    Public Sub StrokiTablici()
+        VPotoke(
+            Sub()
+                Dim Okno = NaitiRamki("ramkiL.dxf")
+                Dim T = Okno.Print1Tablica
+                T.Item(StolbecNomerLista, 0).Value = "5"
+                Okno.Option_SortirovkaList.PerformClick()
+                Assert.Equal({"A4", "A3"}, Stolbec(Okno, StolbecFormatLista))
+                T.CurrentCell = T.Item(StolbecFormatLista, 1)
+                Okno.Button_MoveUP.PerformClick()
+                Assert.Equal({"A3", "A4"}, Stolbec(Okno, StolbecFormatLista))
+                Assert.Equal({"1", "2"}, Stolbec(Okno, StolbecNomerStroka))
+                Otvet = DialogResult.Yes
+                T.CurrentCell = T.Item(StolbecFormatLista, 0)
+                Okno.Button_UdalitStroku.PerformClick()
+                Otvet = DialogResult.OK
+                Assert.Equal({"A4"}, Stolbec(Okno, StolbecFormatLista))
+                Assert.Equal({"1"}, Stolbec(Okno, StolbecNomerStroka))
+            End Sub)
+    End Sub
+
+    'Контекстное меню таблицы: копировать ячейку, вставить в выделенные, пронумеровать выделенные
+    <Fact>
+    Public Sub MenuZColumn()
+        VPotoke(
+            Sub()
+                Dim Okno = NaitiRamki("ramkiL.dxf")
+                Dim T = Okno.Print1Tablica
+                T.ClearSelection()
+                T.CurrentCell = T.Item(StolbecShifr, 0)
+                T.CurrentCell.Selected = True
+                Okno.Menu_ZCopy.PerformClick()
+                T.Item(StolbecShifr, 1).Selected = True
+                Okno.Menu_ZPaste.PerformClick()
+                Assert.Equal({"РВ-001", "РВ-001"}, Stolbec(Okno, StolbecShifr))
+                Okno.Menu_ZRazdelit.PerformClick()
+                Assert.Equal({"РВ-001" & Revers.StringHolder.GetString(821, 1879067448, "") & "1", "РВ-001" & Revers.StringHolder.GetString(821, 1879067448, "") & "2"}, Stolbec(Okno, StolbecShifr))
+            End Sub)
+    End Sub
+
+    'Окно столбцов: скрыть столбец и поставить его первым, затем сбросить; масштаб и копии - только цифры
+    <Fact>
+    Public Sub Stolbci()
+        VPotoke(
+            Sub()
+                Dim Okno = Zapustit()
+                Okno.Button_PokazatStolbci.PerformClick()
+                Dim F = Revers.My.MyProject.Forms.FOknoStolbci
+                Dim Stroka = F.Tablica.Rows.Cast(Of DataGridViewRow).First(Function(r) CInt(r.Cells(F.ColumnID.Index).Value) = StolbecShifr)
+                Stroka.Cells(F.ColumnVibor.Index).Value = False
+                F.Tablica.CurrentCell = Stroka.Cells(F.ColumnName.Index)
+                For i = 1 To Stroka.Index
+                    F.Button_PeremestitVverh.PerformClick()
+                Next
+                F.Button_Primenit.PerformClick()
+                Assert.False(Okno.Print1Tablica.Columns(StolbecShifr).Visible)
+                Assert.Equal(0, Okno.Print1Tablica.Columns(StolbecShifr).DisplayIndex)
+                Assert.True(Okno.Enabled)
+                Okno.Button_PokazatStolbci.PerformClick()
+                F.Button_Reset.PerformClick()
+                Assert.True(Okno.Print1Tablica.Columns(StolbecShifr).Visible)
+                Assert.Equal(StolbecShifr, Okno.Print1Tablica.Columns(StolbecShifr).DisplayIndex)
+                For Each Pole In {Okno.Text_PrintCopy, Okno.Text_ActivMashtab}
+                    For Each Znak In "2a,5"
+                        Dim Klavisha As New KeyPressEventArgs(Znak)
+                        GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Pole, {Klavisha})
+                        If Not Klavisha.Handled Then Pole.SelectedText = Klavisha.KeyChar
+                    Next
+                Next
+                Assert.Equal("25", Okno.Text_PrintCopy.Text.Substring(Okno.Text_PrintCopy.Text.Length - 2))
+            End Sub)
+    End Sub
+
+    'Объекты REVERS: пометить объект рамкой, подсветить помеченные, внести их в таблицу, снять пометку
+    <Fact>
+    Public Sub ReversObject()
+        VPotoke(
+            Sub()
+                OtkritChertezh("ramki2.dxf")
+                Dim Okno = Zapustit()
+                Okno.Button_ReversObject.PerformClick()
+                Dim F = Revers.My.MyProject.Forms.FOknoReversObject
+                OtvetiCAD("2B")
+                F.Button_AddReversObject.PerformClick()
+                F.Button_ViewReversObject.PerformClick()
+                Assert.True(Podsvechena("2B"))
+                Assert.False(Podsvechena("2A"))
+                F.Button_AddTableReversObject.PerformClick()
+                Assert.Equal({"A4"}, Stolbec(Okno, StolbecFormatLista))
+                Soobsheniya.Clear()
+                OtvetiCAD("2B", "cancel")
+                F.Button_RemoveReversObject.PerformClick()
+                F.Button_ViewReversObject.PerformClick()
+                F.Button_AddReversObject.PerformClick()
+                Assert.Equal({"TXT_ObjectProcessNotFound", "TXT_ObjectProcessNotFound"}, Soobsheniya)
+            End Sub)
+    End Sub
+
+    'Строку в формат: страница REVERS FORMAT окна настроек; пометить тексты чертежа и подсветить помеченные
+    <Fact>
+    Public Sub LineToFormat()
+        VPotoke(
+            Sub()
+                OtkritChertezh("ramki2.dxf")
+                Dim Okno = Zapustit()
+                Okno.Mnu_LineToFormat.PerformClick()
+                Dim F = Revers.My.MyProject.Forms.FOknoNastrREVERSFORMAT
+                Assert.True(F.Visible)
+                Soobsheniya.Clear()
+                F.Button_AddREVERSStringFormat.PerformClick()
+                F.Button_ViewREVERSStringFormat.PerformClick()
+                Assert.Equal({"Обработано текстовых обьектов 6", "Обработано текстовых обьектов 6"}, Soobsheniya)
+                Assert.True(Podsvechena("2C"))
+                Assert.False(Podsvechena("2A"))
             End Sub)
     End Sub
 End Class

@@ -765,7 +765,7 @@ Partial Public Class FAOknoPrint
         If Print1Tablica.Rows.Count <= 1 Then Exit Sub
 
         Dim Stolbec = Print1Tablica.CurrentCell.ColumnIndex
-        Dim ClipboardText = Windows.Forms.Clipboard.GetText(TextDataFormat.Text)
+        Dim ClipboardText = Windows.Forms.Clipboard.GetText(TextDataFormat.UnicodeText)
         Dim ListIndexSvetSh As New List(Of Integer)
 
         For i = 0 To Print1Tablica.Rows.Count - 1

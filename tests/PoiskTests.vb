@@ -263,13 +263,15 @@ Public Class PoiskTests
                 Assert.True(Okno.Print1Tablica.Columns(StolbecShifr).Visible)
                 Assert.Equal(StolbecShifr, Okno.Print1Tablica.Columns(StolbecShifr).DisplayIndex)
                 For Each Pole In {Okno.Text_PrintCopy, Okno.Text_ActivMashtab}
+                    Pole.SelectAll()
                     For Each Znak In "2a,5"
                         Dim Klavisha As New KeyPressEventArgs(Znak)
                         GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Pole, {Klavisha})
                         If Not Klavisha.Handled Then Pole.SelectedText = Klavisha.KeyChar
                     Next
                 Next
-                Assert.Equal("25", Okno.Text_PrintCopy.Text.Substring(Okno.Text_PrintCopy.Text.Length - 2))
+                Assert.Equal("25", Okno.Text_PrintCopy.Text)
+                Assert.Matches("^2[.,]5$", Okno.Text_ActivMashtab.Text)
             End Sub)
     End Sub
 

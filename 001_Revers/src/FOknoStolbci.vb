@@ -1,18 +1,11 @@
 Public Class FOknoStolbci
     '===============================================
     Private Sub Form_Load(sender As Object, e As EventArgs) Handles Me.Load
-        On Error Resume Next
-        If Me.Owner IsNot Nothing Then Me.Location = New Point(Me.Owner.Location.X + Me.Owner.Width / 2 - Me.Width / 2, Me.Owner.Location.Y + Me.Owner.Height / 2 - Me.Height / 2)
+        SubOknoPoCentruVladelca(Me)
     End Sub
     '===============================================
     Private Sub Form_FormClosing(ByVal sender As Object, ByVal e As FormClosingEventArgs) Handles Me.FormClosing
-        On Error Resume Next
-        If Me.Owner IsNot Nothing Then Me.Owner.Enabled = True
-        If e.CloseReason = CloseReason.UserClosing Then
-            e.Cancel = True
-            Me.Hide()
-        End If
-        If Me.Owner IsNot Nothing Then Me.Owner.Activate()
+        SubOknoZakritVladelec(Me, e)
     End Sub
     '===============================================
     'ПОРЯДОК, ВИДИМОСТЬ И ШИРИНА СТОЛБЦОВ ТАБЛИЦЫ ПЕЧАТИ - ПО СТРОКАМ ЭТОЙ ТАБЛИЦЫ

@@ -143,8 +143,9 @@ Namespace ZamenaWindows
             Return Math.Sign((a.Length - i) - (b.Length - j))
         End Function
 
-        ' Seats the child window in the new parent: a form stops being a top-level window. Returns the
-        ' previous parent's handle (0 when it had none or a handle is not a control of this program).
+        ' Seats the child window in the new parent, on top of its other children: a form stops being a
+        ' top-level window. Returns the previous parent's handle (0 when it had none or a handle is not a
+        ' control of this program).
         Public Shared Function SetParent(hWndChild As Integer, hWndNewParent As Integer) As Integer
             Dim Rebenok = Control.FromHandle(New IntPtr(hWndChild))
             Dim Roditel = Control.FromHandle(New IntPtr(hWndNewParent))
@@ -152,6 +153,7 @@ Namespace ZamenaWindows
             Dim Prezhnii = If(Rebenok.Parent Is Nothing, 0, Rebenok.Parent.Handle.ToInt32())
             If TypeOf Rebenok Is Form Then CType(Rebenok, Form).TopLevel = False
             Rebenok.Parent = Roditel
+            Rebenok.BringToFront()
             Return Prezhnii
         End Function
     End Class

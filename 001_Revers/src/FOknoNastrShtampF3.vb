@@ -124,6 +124,15 @@ Partial Public Class FOknoNastrShtampF3
         My.Forms.FOknoMSG.MessageSetingsSave(Me.Text)
     End Sub
 
+    Private Sub Form_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+        On Error Resume Next
+        Location = New Point(0, 0)
+    End Sub
+
+    Private Sub Form_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.LostFocus
+        SubProverkaPustihDannih()
+    End Sub
+
     ''' <summary>
     ''' One shared handler filters typing for the listed boxes. A box added to the form gets no
     ''' filtering until it is added to this Handles list.
@@ -168,7 +177,8 @@ Partial Public Class FOknoNastrShtampF3
         Text_User4X.KeyPress, _
         Text_User3RadX.KeyPress, _
         Text_User3X.KeyPress, _
-        Text_User2RadX.KeyPress
+        Text_User2RadX.KeyPress, Text_User3Y.KeyPress, Text_User2X.KeyPress, Text_User2Y.KeyPress, Text_User1X.KeyPress, Text_User1Y.KeyPress, Text_User1RadX.KeyPress, _
+        Text_ReviziaX.KeyPress, Text_ReviziaY.KeyPress, Text_ReviziaRadX.KeyPress
         ' Any error in the filter is skipped, so a keypress is never blocked by an exception here.
         On Error Resume Next
         AutoTolkoCifraOdinZapitai(sender, e)

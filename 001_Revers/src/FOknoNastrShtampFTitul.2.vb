@@ -115,7 +115,7 @@ Partial Public Class FOknoNastrShtampFTitul
         ' This runs before the write, so the save reads the field values as this call leaves them.
         SubProverkaPustihDannih()
 
-        FOknoNastrModulINI.SubSohranitNastroikiOknoNastrShtampF3()
+        FOknoNastrModulINI.SubSohranitNastroikiOknoNastrShtampTitul()
 
         FOknoMSG.MessageSetingsSave(Me.Text)
 

@@ -50,14 +50,14 @@ LBL_LOAD_LISTS:
     End Sub
 
 
-    Private Sub Form_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Form_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         On Error Resume Next
         ' Opens the window at the top-left corner of the screen.
         Me.Location = New Point(0, 0)
 
     End Sub
 
-    Private Sub Form_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) 'Потеря фокуса
+    Private Sub Form_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.LostFocus 'Потеря фокуса
 
         ' Leaving the window refills any box the user cleared, so the settings never keep an empty
         ' field.

@@ -14,13 +14,13 @@ Partial Public Class FOknoNastrShtampFUser1
     Public WithEvents Text_NomerListaRadY As System.Windows.Forms.TextBox
     Public WithEvents Text_VsegoListovRadY As System.Windows.Forms.TextBox
 
-    Private Sub Form_Load(sender As Object, e As EventArgs)
+    Private Sub Form_Load(sender As Object, e As EventArgs) Handles Me.Load
         ' Any error while placing the window is ignored and loading carries on.
         On Error Resume Next
         ' Opens the window at the top-left corner of the screen.
         Me.Location = New Point(0, 0)
     End Sub
-    Private Sub Form_LostFocus(sender As Object, e As EventArgs)
+    Private Sub Form_LostFocus(sender As Object, e As EventArgs) Handles Me.LostFocus
         ' Runs the same blank-field refill that runs before saving.
         SubProverkaPustihDannih()
     End Sub
@@ -182,7 +182,7 @@ Partial Public Class FOknoNastrShtampFUser1
         ' configuration file empty. With On Error Resume Next, a failing step is skipped and the
         ' save message is still sent.
         SubProverkaPustihDannih()
-        FOknoNastrModulINI.SubSohranitNastroikiOknoNastrShtampF3()
+        FOknoNastrModulINI.SubSohranitNastroikiOknoNastrShtampUser1()
         'Отсылаю значение на FormMSG, где его обрабатываю по Субтитлу формы
         FOknoMSG.MessageSetingsSave(Me.Text)
     End Sub

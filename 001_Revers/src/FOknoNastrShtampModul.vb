@@ -152,4 +152,34 @@ Module FOknoNastrShtampModul
         End With
     End Sub
 
+    'Значения по умолчанию окон штампа формы 6 и FUser2 (те же, что у формы 3): все поля или только пустые
+    Public Sub SubShtampPoUmolchaniu(ByVal Okno As Form, ByVal TolkoPustie As Boolean)
+        On Error Resume Next
+        Dim Znachenia As New Dictionary(Of String, String) From {{"StampVisota", "18"}, {"StampDopusk", "5"},
+            {"ShifrX", "120"}, {"ShifrY", "10"}, {"ShifrRadX", "5"}, {"NomerListaX", "185"}, {"NomerListaY", "14"}, {"NomerListaRadX", "5"},
+            {"VsegoListovX", "197"}, {"VsegoListovY", "14"}, {"VsegoListovRadX", "5"}, {"NaimenovanieX", "75"}, {"NaimenovanieY", "29"},
+            {"NaimenovanieRadX", "15"}, {"NomerStraniciX", "22374"}, {"NomerStraniciY", "11"}, {"NomerStraniciRadX", "36"}}
+        For Each Imia In {"Shifr", "NomerLista", "VsegoListov", "Naimenovanie", "NomerStranici", "Revizia", "User1", "User2", "User3", "User4", "User5", "User6", "User7", "User8", "User9", "User10"}
+            If Not TolkoPustie Then Pole(Okno, "Check_" & Imia).Checked = Not (Imia.StartsWith("User") Or Imia = "Revizia")
+            For Each Os In {"X", "Y", "RadX"}
+                If Not Znachenia.ContainsKey(Imia & Os) Then Znachenia.Add(Imia & Os, "100")
+            Next
+        Next
+        For Each Z In Znachenia
+            If Not TolkoPustie Or Pole(Okno, "Text_" & Z.Key).Text = "" Then Pole(Okno, "Text_" & Z.Key).Text = Z.Value
+        Next
+    End Sub
+
+    Private Function Pole(ByVal Okno As Form, ByVal Imia As String) As Object
+        Return Okno.GetType().GetProperty(Imia, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic).GetValue(Okno, Nothing)
+    End Function
+
+    'Поля координат окон штампа формы 6 и FUser2 принимают только цифры и один разделитель
+    Public Sub SubPoliaTolkoCifri(ByVal Ctrl As Control)
+        For Each Rebenok As Control In Ctrl.Controls
+            If TypeOf Rebenok Is TextBox Then AddHandler Rebenok.KeyPress, Sub(s, e) AutoTolkoCifraOdinZapitai(s, e)
+            SubPoliaTolkoCifri(Rebenok)
+        Next
+    End Sub
+
 End Module

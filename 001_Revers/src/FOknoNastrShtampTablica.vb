@@ -1,6 +1,15 @@
 Partial Public Class FOknoNastrShtampTablica
     Inherits System.Windows.Forms.Form
 
+    Private Sub Form_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+        On Error Resume Next
+        Location = New Point(0, 0)
+    End Sub
+
+    Private Sub Form_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.LostFocus
+        SubProverkaPustihDannih()
+    End Sub
+
     Private Sub Button_Default_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Default.Click
         ' A failing assignment is skipped and the rest still run, so the confirmation message is
         ' always reached.

@@ -157,7 +157,7 @@ Partial Class FOknoNastrObshii
         '
         'FOknoNastrObshii
         '
-        Me.ClientSize = New System.Drawing.Size(570, 335)
+        Me.ClientSize = New System.Drawing.Size(840, 770)
         Me.Controls.Add(Me.Check_UpdateTablPrint)
         Me.Controls.Add(Me.Check_IgnorDublicatRamka)
         Me.Controls.Add(Me.Check_UchetMashtabDopusk)

@@ -786,4 +786,42 @@ Partial Public Class FAOknoPrint
 
     End Sub
 
+    Private Sub Button_Numeration_Click(sender As Object, e As EventArgs) Handles Button_Numeration.Click, Mnu_Numeration.Click
+        On Error Resume Next
+        FOknoNumeration.SubStartFormFOknoNumeration()
+        SubPoluchitNastroikiOknoNumeration()
+        UpdateTablNomera()
+        Me.Enabled = False
+        FOknoNumeration.Show(Me)
+    End Sub
+
+    Private Sub Button_CheckNomer_Click(sender As Object, e As EventArgs) Handles Button_CheckNomer.Click, Mnu_CheckNomer.Click
+        On Error Resume Next
+        FOknoProverkaNomer.SubStartFormFOknoProverkaNomer()
+        SubPoluchitNastroikiOknoProverkaNomer()
+        SubProverkaNomer(True)
+        If FOknoProverkaNomer.Visible Then Me.Enabled = False
+    End Sub
+
+    Private Sub Button_Vedomost_Click(sender As Object, e As EventArgs) Handles Button_Vedomost.Click, Mnu_Vedomost.Click
+        On Error Resume Next
+        FOknoVedomost.SubStartFormFOknoVedomost()
+        SubPoluchitNastroikiVedomost()
+        SubObnovitVedomost()
+        Me.Enabled = False
+        FOknoVedomost.Show(Me)
+    End Sub
+
+    Private Sub Button_Atribut_Click(sender As Object, e As EventArgs) Handles Button_Atribut.Click, Mnu_Atribut.Click
+        On Error Resume Next
+        FOknoAtributIzmenit.Show(Me)
+    End Sub
+
+    Private Sub Button_PasteText_Click(sender As Object, e As EventArgs) Handles Button_PasteText.Click, Mnu_PasteText.Click
+        On Error Resume Next
+        SubPoluchitNastroikiOknoSozdatText()
+        Me.Enabled = False
+        FOknoSozdatText.Show(Me)
+    End Sub
+
 End Class

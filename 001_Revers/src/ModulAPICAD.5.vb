@@ -20,7 +20,7 @@ Partial Module ModulAPICAD
                 TextStroka = "\W" & CStr(Treking) & ";" & TextStroka & "\W1,0000;"
             End If
 
-            If ThisDrawing.ActiveSpace = 1 Then
+            If ThisDrawing.ActiveSpace = 0 Then
                 TextAdd = ThisDrawing.PaperSpace.AddMText(Tochka, DlinaX, TextStroka)
             Else
                 TextAdd = ThisDrawing.ModelSpace.AddMText(Tochka, DlinaX, TextStroka)

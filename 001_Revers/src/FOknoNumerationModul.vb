@@ -7,11 +7,11 @@ Module FOknoNumerationModul
     Public Const ZnacZnachStariiNomerSozdanSpomoshiuSPDS As String = "ZnacZnachStariiNomerSozdanSpomoshiuSPDS"
     Public Const ZnacZnachStranicaVsego As String = "ZnacZnachStranicaVsego"
     Public Const ZnakLichistii As String = "."
-    'Формы штампов (столбец StolbecShtampForma)
-    Public Const ShtampFormaTitul As String = "ShtampFormaTitul"
-    Public Const ShtampFormaPerviiList As String = "ShtampFormaPerviiList"
-    Public Const ShtampFormaSymovoPole3 As String = "ShtampFormaSymovoPole3"
-    Public Const ShtampFormaDopList As String = "ShtampFormaDopList"
+    'Формы штампов (столбец StolbecShtampForma, как их пишет поиск)
+    Public Const ShtampFormaTitul As String = "Титул"
+    Public Const ShtampFormaPerviiList As String = "Форма 3"
+    Public Const ShtampFormaSymovoPole3 As String = "Форма 5"
+    Public Const ShtampFormaDopList As String = "Форма 6"
     Public Const ShtampFormaSPDShtamp As String = "ShtampFormaSPDShtamp"
     Public Const ShtampFormaSPDShtampDopList As String = "ShtampFormaSPDShtampDopList"
     'Стиль и высота нового номера, если в штампе нет текста, с которого их взять
@@ -597,7 +597,7 @@ Module FOknoNumerationModul
             Dim MashtabActivRamki As String = CStr(MoiTablica.Item(NumerColumnMashtabActivRamki, NumSR).Value)
 
             'Старый Номер Листа
-            Dim StartNomerLista As String = CStr(MoiTablica.Item(NumerColumnStartNomerLista, NumSR).Value)
+            Dim StartNomerLista As Boolean = CBool(MoiTablica.Item(NumerColumnStartNomerLista, NumSR).Value)
             Dim NewNomerLista As String = CStr(MoiTablica.Item(NumerColumnNewNomerList, NumSR).Value)
             Dim StarNomerList As String = CStr(MoiTablica.Item(NumerColumnStarNomerList, NumSR).Value)
             Dim NomerStariiListaSushestvuet As String = CStr(MoiTablica.Item(NumerColumnNomerStariiListaSushestvuet, NumSR).Value)
@@ -609,7 +609,7 @@ Module FOknoNumerationModul
             Dim VisotaNomerLista As Double = CDbl_Text(CStr(MoiTablica.Item(NumerColumnVisotaNomerLista, NumSR).Value)) 'Высота Номера Листа
 
             'Старый Всего листов
-            Dim StartVsegoListov As String = CStr(MoiTablica.Item(NumerColumnStartVsegoListov, NumSR).Value)
+            Dim StartVsegoListov As Boolean = CBool(MoiTablica.Item(NumerColumnStartVsegoListov, NumSR).Value)
             Dim NewVsegoListov As String = CStr(MoiTablica.Item(NumerColumnNewNomerVsegoList, NumSR).Value)
             Dim StarVsegoListov As String = CStr(MoiTablica.Item(NumerColumnStarNomerVsegoList, NumSR).Value)
             Dim NomerStariiVsegoListovSushestvuet As String = CStr(MoiTablica.Item(NumerColumnNomerStariiVsegoListovSushestvuet, NumSR).Value)
@@ -623,7 +623,7 @@ Module FOknoNumerationModul
             Dim KolvoListovVRamke As Integer = CInt(MoiTablica.Item(NumerColumnKolvoListov, NumSR).Value)
 
             'Старый Номер Страницы
-            Dim StartNomerStranici As String = CStr(MoiTablica.Item(NumerColumnStartNomerStranici, NumSR).Value)
+            Dim StartNomerStranici As Boolean = CBool(MoiTablica.Item(NumerColumnStartNomerStranici, NumSR).Value)
             Dim NewNomerStranica As String = CStr(MoiTablica.Item(NumerColumnNewNomerStranica, NumSR).Value)
             Dim StarNomerStranici As String = CStr(MoiTablica.Item(NumerColumnStarNomerStranica, NumSR).Value)
             Dim NomerStariiNomerStraniciSushestvuet As String = CStr(MoiTablica.Item(NumerColumnNomerStariiNomerStraniciSushestvuet, NumSR).Value)

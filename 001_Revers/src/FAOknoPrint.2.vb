@@ -284,4 +284,39 @@ Partial Public Class FAOknoPrint
             Next
         End With
     End Sub
+    Private Sub Button_RenameTab_Click(sender As Object, e As EventArgs) Handles Button_RenameTab.Click, Mnu_RenameTab.Click
+        On Error Resume Next
+        If StartCAD() = False Then Exit Sub
+        FOknoPereimenovatLeyout.Show(Me)
+    End Sub
+
+    Private Sub Button_SozdatListi_Click(sender As Object, e As EventArgs) Handles Button_SozdatListi.Click
+        On Error Resume Next
+        If StartCAD() = False Then Exit Sub
+        FOknoSozdatListi.Show(Me)
+    End Sub
+
+    Private Sub Button_ExportListov_Click(sender As Object, e As EventArgs) Handles Button_ExportListov.Click
+        On Error Resume Next
+        If StartCAD() = False Then Exit Sub
+        FOknoExportListov.Show(Me)
+    End Sub
+
+    Private Sub Button_ExportFormatov_Click(sender As Object, e As EventArgs) Handles Button_ExportFormatov.Click
+        On Error Resume Next
+        If StartCAD() = False Then Exit Sub
+        FOknoExportFormatov.Show(Me)
+    End Sub
+
+    Private Sub Button_VieportOFF_Click(sender As Object, e As EventArgs) Handles Button_VieportOFF.Click, Mnu_VieportOFF.Click
+        On Error Resume Next
+        If StartCAD() = False Then Exit Sub
+        SubOnOffVewporti(False, True)
+    End Sub
+
+    Private Sub Button_VieportON_Click(sender As Object, e As EventArgs) Handles Button_VieportON.Click, Mnu_VieportON.Click
+        On Error Resume Next
+        If StartCAD() = False Then Exit Sub
+        SubOnOffVewporti(True, True)
+    End Sub
 End Class

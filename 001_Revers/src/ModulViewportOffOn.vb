@@ -36,7 +36,7 @@ Module ModulViewportOffOn
         ReDim Preserve FilterType(FilterType.Length - 1 + 1)
         ReDim Preserve FilterData(FilterData.Length - 1 + 1)
         FilterType(FilterType.Length - 1) = 0
-        FilterData(FilterData.Length - 1) = "LWPOLYLINE"
+        FilterData(FilterData.Length - 1) = "VIEWPORT"
 
         ReDim Preserve FilterType(FilterType.Length - 1 + 1)
         ReDim Preserve FilterData(FilterData.Length - 1 + 1)

@@ -327,10 +327,14 @@ Public Class CadDocument
         Peremennye(Name) = Convert.ChangeType(Value, Peremennye(Name).GetType())
     End Sub
 
-    ' Records the command; the stand-in carries out none. LASTPROMPT shows the last one.
+    ' Records the command; LASTPROMPT shows the last one. The stand-in carries out one command only: a
+    ' save-as (its line's letters holding SAVEAS), whose next non-empty line, without quotes, is the file.
     Public Sub SendCommand(Command As String)
         Komandy.Add(Command)
         Peremennye("LASTPROMPT") = Command
+        Dim Stroki = Command.Split({vbCr, vbLf}, StringSplitOptions.RemoveEmptyEntries).Select(Function(s) s.Trim(""""c, " "c)).Where(Function(s) s <> "").ToList()
+        Dim i = Stroki.FindIndex(Function(s) New String(s.Where(AddressOf Char.IsLetter).ToArray()).ToUpperInvariant().Contains("SAVEAS"))
+        If i >= 0 And i + 1 < Stroki.Count Then SaveAs(Stroki(i + 1))
     End Sub
 
     Public Sub Regen(Optional WhichViewports As Object = Nothing)

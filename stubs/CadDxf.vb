@@ -310,7 +310,7 @@ Friend Module CadDxf
                 End While
                 e = b
             Case "VIEWPORT"
-                Dim v As New CadViewport With {.Centr = r.Tochka(10), .Width = r.Ch(40), .Height = r.Ch(41), .Nomer = r.Cel(69, 2), .ViewportOn = r.Cel(68, 1) <> 0, .VidCentr = r.Tochka(12)}
+                Dim v As New CadViewport With {.Centr = r.Tochka(10), .Width = r.Ch(40), .Height = r.Ch(41), .Nomer = r.Cel(69, 2), .ViewportOn = r.Cel(68, 1) <> 0, .VidCentr = r.Tochka(12), .Cel = r.Tochka(17)}
                 If r.Ch(45) > 0 Then v.CustomScale = v.Height / r.Ch(45)
                 e = v
             Case "ACAD_TABLE"
@@ -556,7 +556,7 @@ Friend Module CadDxf
             Case TypeOf e Is CadViewport
                 Dim v = CType(e, CadViewport)
                 w.P(100, "AcDbViewport") : w.T(10, v.Centr) : w.P(40, v.Width) : w.P(41, v.Height) : w.P(68, If(v.ViewportOn, 1, 0)) : w.P(69, v.Nomer)
-                w.P(12, v.VidCentr(0)) : w.P(22, v.VidCentr(1)) : w.P(45, If(v.CustomScale > 0, v.Height / v.CustomScale, v.Height))
+                w.P(12, v.VidCentr(0)) : w.P(22, v.VidCentr(1)) : w.T(17, v.Cel) : w.P(45, If(v.CustomScale > 0, v.Height / v.CustomScale, v.Height))
             Case TypeOf e Is CadTable
                 Dim t = CType(e, CadTable)
                 w.P(100, "AcDbBlockReference") : w.T(10, t.Vstavka) : w.P(100, "AcDbTable") : w.P(91, t.Rows) : w.P(92, t.Columns)

@@ -588,6 +588,7 @@ Public Class CadViewport
     Public Width As Double
     Public Height As Double
     Public ViewportOn As Boolean = True
+    Public DisplayLocked As Boolean
     Public CustomScale As Double = 1
     Public StandardScale As Integer
 

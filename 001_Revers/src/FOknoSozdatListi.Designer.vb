@@ -27,6 +27,7 @@ Partial Class FOknoSozdatListi
     Public WithEvents Option_MasshtabPoFormat As System.Windows.Forms.RadioButton
     Public WithEvents Text_EdinicaList As System.Windows.Forms.TextBox
     Public WithEvents Text_EdinicaChertej As System.Windows.Forms.TextBox
+    Public WithEvents Button_Sozdat As System.Windows.Forms.Button
 
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
@@ -45,6 +46,7 @@ Partial Class FOknoSozdatListi
         Me.Option_MasshtabPoFormat = New System.Windows.Forms.RadioButton()
         Me.Text_EdinicaList = New System.Windows.Forms.TextBox()
         Me.Text_EdinicaChertej = New System.Windows.Forms.TextBox()
+        Me.Button_Sozdat = New System.Windows.Forms.Button()
         Me.Frame_Masshtab.SuspendLayout()
         Me.SuspendLayout()
         '
@@ -166,6 +168,15 @@ Partial Class FOknoSozdatListi
         Me.Text_EdinicaChertej.TabIndex = 13
         Me.Text_EdinicaChertej.Text = "1"
         '
+        'Button_Sozdat
+        '
+        Me.Button_Sozdat.Location = New System.Drawing.Point(12, 358)
+        Me.Button_Sozdat.Name = "Button_Sozdat"
+        Me.Button_Sozdat.Size = New System.Drawing.Size(230, 26)
+        Me.Button_Sozdat.TabIndex = 14
+        Me.Button_Sozdat.Text = "Button_Sozdat"
+        Me.Button_Sozdat.UseVisualStyleBackColor = True
+        '
         'FOknoSozdatListi
         '
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
@@ -182,6 +193,7 @@ Partial Class FOknoSozdatListi
         Me.Controls.Add(Me.Frame_Masshtab)
         Me.Controls.Add(Me.Text_EdinicaList)
         Me.Controls.Add(Me.Text_EdinicaChertej)
+        Me.Controls.Add(Me.Button_Sozdat)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
         Me.MaximizeBox = False
         Me.MinimizeBox = False

@@ -8,4 +8,9 @@ Public Class FOknoSozdatListi
         SubSohranitNastroikiOknoSozdatListi()
     End Sub
 
+    Private Sub Button_Sozdat_Click(sender As Object, e As EventArgs) Handles Button_Sozdat.Click
+        On Error Resume Next
+        SubSozdatListi()
+    End Sub
+
 End Class

@@ -1,16 +1,70 @@
 Public Class ListiTests
-    'Видовые экраны листов сохранённого чертежа: флаг включения (код 68) по порядку
-    Private Shared Function VidovyeEkrany(ByVal Fail As String) As List(Of String)
+    'Пары "код/значение" сохранённого чертежа DXF
+    Private Shared Function Pary(ByVal Fail As String) As List(Of KeyValuePair(Of String, String))
         Dim Stroki = File.ReadAllLines(Fail)
-        Dim Ekrany As New List(Of String)
-        For i = 0 To Stroki.Length - 4
-            If Stroki(i).Trim() = "68" And Stroki(i + 2).Trim() = "69" Then Ekrany.Add(Stroki(i + 1).Trim() & "/" & Stroki(i + 3).Trim())
+        Return Enumerable.Range(0, Stroki.Length \ 2).Select(Function(i) New KeyValuePair(Of String, String)(Stroki(2 * i).Trim(), Stroki(2 * i + 1).Trim())).ToList()
+    End Function
+
+    'Значение первого кода Kod после каждой пары Posle (например, имя после "100/AcDbLayout")
+    Private Shared Function Znacheniya(ByVal Fail As String, ByVal Posle As String, ByVal Kod As String) As String()
+        Dim p = Pary(Fail)
+        Dim r As New List(Of String)
+        For i = 0 To p.Count - 1
+            If p(i).Key & "/" & p(i).Value = Posle Then r.Add(p.Skip(i + 1).First(Function(x) x.Key = Kod).Value)
         Next
-        Return Ekrany
+        Return r.ToArray()
     End Function
 
     Private Shared Sub Sohranit()
         CreateObject("AutoCAD.Application").ActiveDocument.Save()
+    End Sub
+
+    'Листы ramki4.dxf получают имена из таблицы (наименование из штампа)
+    <Fact>
+    Public Sub PereimenovatListiPoTablice()
+        VPotoke(
+            Sub()
+                Dim Okno = NaitiRamki("ramki4.dxf")
+                Okno.Button_RenameTab.PerformClick()
+                With Revers.My.MyProject.Forms.FOknoPereimenovatLeyout
+                    .Text_StrokaNameFile.Text = "cСимвол_Квадрат1"
+                    .Button_Obnovit.PerformClick()
+                    .Button_Pereimenovat.PerformClick()
+                End With
+                Sohranit()
+                Assert.Equal({"Model", "Лист 1", "Лист 2", "Лист 3"}, Znacheniya(Path.Combine(Dom, "Chertezhi", "ramki4.dxf"), "100/AcDbLayout", "1"))
+            End Sub)
+    End Sub
+
+    'На каждую рамку модели ramki3.dxf - новый лист с видовым экраном на эту рамку
+    <Fact>
+    Public Sub SozdatListi()
+        VPotoke(
+            Sub()
+                Dim Okno = NaitiRamki("ramki3.dxf")
+                Okno.Button_SozdatListi.PerformClick()
+                With Revers.My.MyProject.Forms.FOknoSozdatListi
+                    .Text_StrokaNameFile.Text = "Формат "
+                    .Button_Sozdat.PerformClick()
+                End With
+                Sohranit()
+                Dim Chertezh = Path.Combine(Dom, "Chertezhi", "ramki3.dxf")
+                Assert.Equal({"Model", "Лист1", "Лист2", "Формат 1", "Формат 2", "Формат 3"}, Znacheniya(Chertezh, "100/AcDbLayout", "1"))
+                Assert.Equal({"105", "355", "605"}, Znacheniya(Chertezh, "100/AcDbViewport", "17").Skip(2))
+            End Sub)
+    End Sub
+
+    'По файлу чертежа на каждый лист ramki4.dxf
+    <Fact>
+    Public Sub ExportListov()
+        VPotoke(
+            Sub()
+                Dim Okno = NaitiRamki("ramki4.dxf")
+                Okno.Button_ExportListov.PerformClick()
+                Revers.My.MyProject.Forms.FOknoExportListov.Button_Export.PerformClick()
+                Dim Faili = Directory.GetFiles(Path.Combine(Dom, "Chertezhi"), "*.dwg").Select(Function(f) Path.GetFileName(f)).OrderBy(Function(f) f)
+                Assert.Equal({"НЕТ_имени.dwg", "НЕТ_имени_1 .dwg", "НЕТ_имени_2 .dwg"}, Faili)
+            End Sub)
     End Sub
 
     <Fact>
@@ -21,10 +75,10 @@ Public Class ListiTests
                 Dim Okno = Zapustit()
                 Okno.Button_VieportOFF.PerformClick()
                 Sohranit()
-                Assert.Equal({"1/1", "0/2", "1/1", "0/2", "1/1", "0/2"}, VidovyeEkrany(Chertezh))
+                Assert.Equal({"1", "0", "1", "0", "1", "0"}, Znacheniya(Chertezh, "100/AcDbViewport", "68"))
                 Okno.Mnu_VieportON.PerformClick()
                 Sohranit()
-                Assert.Equal({"1/1", "1/2", "1/1", "1/2", "1/1", "1/2"}, VidovyeEkrany(Chertezh))
+                Assert.Equal({"1", "1", "1", "1", "1", "1"}, Znacheniya(Chertezh, "100/AcDbViewport", "68"))
             End Sub)
     End Sub
 End Class

@@ -165,6 +165,17 @@ Public Class CadDocument
         Save()
     End Sub
 
+    ' WBLOCK of objects: copies of the selection set's entities, with their layers, make the model space of
+    ' a new drawing file; this drawing stays as it is.
+    Public Sub Wblock(FileName As String, SelectionSet As Object)
+        Dim d = Pustoi(System.IO.Path.GetFileName(FileName))
+        For Each e As CadEntity In CType(SelectionSet, CadSelectionSet).Elementy
+            d.Sloi.Add(e.Layer)
+            d.ModelList().Blok.Pomestit(e.Klon())
+        Next
+        d.SaveAs(FileName)
+    End Sub
+
     Public Sub Close(Optional SaveChanges As Object = Nothing, Optional FileName As Object = Nothing)
         If CadDocuments.Est(SaveChanges) AndAlso CBool(SaveChanges) Then
             If CadDocuments.Est(FileName) AndAlso CStr(FileName) <> "" Then SaveAs(CStr(FileName)) Else Save()

@@ -67,6 +67,26 @@ Public Class ListiTests
             End Sub)
     End Sub
 
+    'Каждая рамка ramki3.dxf со своими объектами - в свой файл, перенесённая в ноль
+    <Fact>
+    Public Sub ExportFormatov()
+        VPotoke(
+            Sub()
+                Dim Okno = NaitiRamki("ramki3.dxf")
+                Okno.Button_ExportFormatov.PerformClick()
+                With Revers.My.MyProject.Forms.FOknoExportFormatov
+                    .Text_StrokaNameFile.Text = "Формат"
+                    .Option_Format00Nomer.Checked = True
+                    .Check_PeremestitVNoli.Checked = True
+                    .Button_Export.PerformClick()
+                End With
+                Dim Fail = Path.Combine(Dom, "Chertezhi", "Формат02.dwg")
+                Assert.True(File.Exists(Path.Combine(Dom, "Chertezhi", "Формат03.dwg")))
+                Assert.Equal({"2", "Лист 2", "РВ-102"}, Znacheniya(Fail, "0/TEXT", "1"))
+                Assert.Equal({"0"}, Znacheniya(Fail, "100/AcDbPolyline", "10"))
+            End Sub)
+    End Sub
+
     <Fact>
     Public Sub VidovyeEkranyVikluchautsiaIVkluchautsia()
         VPotoke(

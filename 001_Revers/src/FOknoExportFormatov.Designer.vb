@@ -38,6 +38,7 @@ Partial Class FOknoExportFormatov
     Public WithEvents Text_NamePapkaSave As System.Windows.Forms.TextBox
     Public WithEvents Text_NameZamenitShto As System.Windows.Forms.TextBox
     Public WithEvents Text_NameZamenitNa As System.Windows.Forms.TextBox
+    Public WithEvents Button_Export As System.Windows.Forms.Button
 
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
@@ -67,6 +68,7 @@ Partial Class FOknoExportFormatov
         Me.Text_NamePapkaSave = New System.Windows.Forms.TextBox()
         Me.Text_NameZamenitShto = New System.Windows.Forms.TextBox()
         Me.Text_NameZamenitNa = New System.Windows.Forms.TextBox()
+        Me.Button_Export = New System.Windows.Forms.Button()
         Me.Frame_FormatNomer.SuspendLayout()
         Me.Frame_TextPerPlan.SuspendLayout()
         Me.Frame_SaveFile.SuspendLayout()
@@ -291,6 +293,15 @@ Partial Class FOknoExportFormatov
         Me.Text_NameZamenitNa.Size = New System.Drawing.Size(230, 22)
         Me.Text_NameZamenitNa.TabIndex = 24
         '
+        'Button_Export
+        '
+        Me.Button_Export.Location = New System.Drawing.Point(254, 84)
+        Me.Button_Export.Name = "Button_Export"
+        Me.Button_Export.Size = New System.Drawing.Size(230, 26)
+        Me.Button_Export.TabIndex = 25
+        Me.Button_Export.Text = "Button_Export"
+        Me.Button_Export.UseVisualStyleBackColor = True
+        '
         'FOknoExportFormatov
         '
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
@@ -310,6 +321,7 @@ Partial Class FOknoExportFormatov
         Me.Controls.Add(Me.Text_NamePapkaSave)
         Me.Controls.Add(Me.Text_NameZamenitShto)
         Me.Controls.Add(Me.Text_NameZamenitNa)
+        Me.Controls.Add(Me.Button_Export)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
         Me.MaximizeBox = False
         Me.MinimizeBox = False

@@ -8,4 +8,9 @@ Public Class FOknoExportFormatov
         SubSohranitNastroikiOknoExportFormatov()
     End Sub
 
+    Private Sub Button_Export_Click(sender As Object, e As EventArgs) Handles Button_Export.Click
+        On Error Resume Next
+        SubExportFormatov()
+    End Sub
+
 End Class

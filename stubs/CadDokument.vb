@@ -456,6 +456,11 @@ Public Class CadBlock
 
     ' Name is a block of the drawing or a drawing file (DXF text, also under a .dwg name), whose model
     ' space becomes the block named as the file.
+    ' The stand-in keeps an external reference as a block made from the file.
+    Public Function AttachExternalReference(PathName As String, Name As String, InsertionPoint As Object, Xscale As Double, Yscale As Double, Zscale As Double, Rotation As Double, bOverlay As Boolean) As Object
+        Return InsertBlock(InsertionPoint, PathName, Xscale, Yscale, Zscale, Rotation)
+    End Function
+
     Public Function InsertBlock(InsertionPoint As Object, Name As String, Xscale As Double, Yscale As Double, Zscale As Double, Rotation As Double, Optional Password As Object = Nothing) As Object
         Dim Opr = CType(Dok.Bloki.Naiti(Name), CadBlock)
         If Opr Is Nothing AndAlso (Name.Contains("/") Or Name.Contains("\")) Then Opr = Dok.Bloki.IzFaila(CadApplication.Put(Name))

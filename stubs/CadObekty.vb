@@ -501,6 +501,21 @@ Public Class CadBlockReference
         Return CType(Dok.Bloki.Naiti(Name), CadBlock)
     End Function
 
+    ' Copies of the block's entities (attribute definitions left out), placed as this reference places
+    ' them, in the space of the reference, which stays.
+    Public Function Explode() As Object
+        Dim f = Otobrazhenie()
+        Dim r As New List(Of Object)
+        For Each e As CadEntity In Opredelenie().Elementy
+            If TypeOf e Is CadAttribute Then Continue For
+            Dim k = e.Klon()
+            k.Preobrazovat(f, Rotation, XScaleFactor)
+            Vladelec.Pomestit(k)
+            r.Add(k)
+        Next
+        Return r.ToArray()
+    End Function
+
     Public ReadOnly Property HasAttributes As Boolean
         Get
             Dim b = Opredelenie()

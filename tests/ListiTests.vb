@@ -1,3 +1,5 @@
+Imports System.Reflection
+
 Public Class ListiTests
     'Пары "код/значение" сохранённого чертежа DXF
     Private Shared Function Pary(ByVal Fail As String) As List(Of KeyValuePair(Of String, String))
@@ -14,6 +16,22 @@ Public Class ListiTests
         Next
         Return r.ToArray()
     End Function
+
+    'Ответить на окно выбора файлов: вписать имена файлов и нажать кнопку открытия
+    Private Shared Sub VibratFaili(ByVal ParamArray Faili() As String)
+        Dim Taimer As New Timer With {.Interval = 100}
+        AddHandler Taimer.Tick,
+            Sub()
+                Dim Okno = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.GetType().Name = "DialogForm")
+                If Okno Is Nothing Then Return
+                Taimer.Stop()
+                Dim Dialog = Okno.GetType().GetField("owner", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Okno)
+                Dim Pole = Function(Imia As String) GetType(FileDialog).GetField(Imia, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Dialog)
+                CType(Pole("fileNameComboBox"), ComboBox).Text = String.Join(" ", Faili.Select(Function(f) """" & f & """"))
+                CType(Pole("openSaveButton"), Button).PerformClick()
+            End Sub
+        Taimer.Start()
+    End Sub
 
     Private Shared Sub Sohranit()
         CreateObject("AutoCAD.Application").ActiveDocument.Save()
@@ -84,6 +102,27 @@ Public Class ListiTests
                 Assert.True(File.Exists(Path.Combine(Dom, "Chertezhi", "Формат03.dwg")))
                 Assert.Equal({"2", "Лист 2", "РВ-102"}, Znacheniya(Fail, "0/TEXT", "1"))
                 Assert.Equal({"0"}, Znacheniya(Fail, "100/AcDbPolyline", "10"))
+            End Sub)
+    End Sub
+
+    'Два чертежа вставляются в модель ramki4.dxf один правее другого, каждый в рамке границ
+    <Fact>
+    Public Sub ImportFailov()
+        VPotoke(
+            Sub()
+                Dim Chertezh = OtkritChertezh("ramki4.dxf")
+                Zapustit()
+                With Revers.My.MyProject.Forms.FOknoImportFile
+                    .Show()
+                    .Option_TipFileDXF.Checked = True
+                    .Check_AddGranici.Checked = True
+                    VibratFaili(Dannie("ramki2.dxf"), Dannie("ramki3.dxf"))
+                    .Button_Import.PerformClick()
+                End With
+                Sohranit()
+                Assert.Equal({"ramki2", "ramki3"}, Znacheniya(Chertezh, "100/AcDbBlockReference", "2"))
+                Assert.Equal({"0", "797"}, Znacheniya(Chertezh, "100/AcDbBlockReference", "10"))
+                Assert.Equal({"0", "797", "797", "0", "797", "1507", "1507", "797"}, Znacheniya(Chertezh, "0/VERTEX", "10"))
             End Sub)
     End Sub
 

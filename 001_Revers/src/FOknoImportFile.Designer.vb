@@ -25,6 +25,7 @@ Partial Class FOknoImportFile
     Public WithEvents Option_Verticalno As System.Windows.Forms.RadioButton
     Public WithEvents Option_PoKoordinatam As System.Windows.Forms.RadioButton
     Public WithEvents Check_TochkaVstavki As System.Windows.Forms.CheckBox
+    Public WithEvents Button_Import As System.Windows.Forms.Button
 
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
@@ -41,6 +42,7 @@ Partial Class FOknoImportFile
         Me.Option_Verticalno = New System.Windows.Forms.RadioButton()
         Me.Option_PoKoordinatam = New System.Windows.Forms.RadioButton()
         Me.Check_TochkaVstavki = New System.Windows.Forms.CheckBox()
+        Me.Button_Import = New System.Windows.Forms.Button()
         Me.Frame_TipFile.SuspendLayout()
         Me.Frame_Razmeshenie.SuspendLayout()
         Me.SuspendLayout()
@@ -159,6 +161,15 @@ Partial Class FOknoImportFile
         Me.Check_TochkaVstavki.Text = "Check_TochkaVstavki"
         Me.Check_TochkaVstavki.UseVisualStyleBackColor = True
         '
+        'Button_Import
+        '
+        Me.Button_Import.Location = New System.Drawing.Point(12, 314)
+        Me.Button_Import.Name = "Button_Import"
+        Me.Button_Import.Size = New System.Drawing.Size(230, 26)
+        Me.Button_Import.TabIndex = 12
+        Me.Button_Import.Text = "Button_Import"
+        Me.Button_Import.UseVisualStyleBackColor = True
+        '
         'FOknoImportFile
         '
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
@@ -169,6 +180,7 @@ Partial Class FOknoImportFile
         Me.Controls.Add(Me.Check_AddGranici)
         Me.Controls.Add(Me.Frame_Razmeshenie)
         Me.Controls.Add(Me.Check_TochkaVstavki)
+        Me.Controls.Add(Me.Button_Import)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
         Me.MaximizeBox = False
         Me.MinimizeBox = False

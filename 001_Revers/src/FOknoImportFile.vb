@@ -8,4 +8,9 @@ Public Class FOknoImportFile
         SubSohranitNastroikiOknoImportFile()
     End Sub
 
+    Private Sub Button_Import_Click(sender As Object, e As EventArgs) Handles Button_Import.Click
+        On Error Resume Next
+        SubImportFile()
+    End Sub
+
 End Class

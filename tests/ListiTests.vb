@@ -54,6 +54,24 @@ Public Class ListiTests
             End Sub)
     End Sub
 
+    'Имя, которое уже носит другой лист таблицы, получает номер копии
+    <Fact>
+    Public Sub PereimenovatVZaniatoeImia()
+        VPotoke(
+            Sub()
+                Dim Okno = NaitiRamki("ramki4.dxf")
+                Okno.Mnu_RenameTab.PerformClick()
+                With Revers.My.MyProject.Forms.FOknoPereimenovatLeyout
+                    .Text_StrokaNameFile.Text = "cСимвол_Квадрат1"
+                    .Text_NameZamenitShto.Text = " "
+                    .Button_Obnovit.PerformClick()
+                    .Button_Pereimenovat.PerformClick()
+                End With
+                Sohranit()
+                Assert.Equal({"Model", "Лист1_1_copy", "Лист2_1_copy", "Лист3_1_copy"}, Znacheniya(Path.Combine(Dom, "Chertezhi", "ramki4.dxf"), "100/AcDbLayout", "1"))
+            End Sub)
+    End Sub
+
     'На каждую рамку модели ramki3.dxf - новый лист с видовым экраном на эту рамку
     <Fact>
     Public Sub SozdatListi()
@@ -72,6 +90,26 @@ Public Class ListiTests
             End Sub)
     End Sub
 
+    'Прежние листы удаляются; видовой экран в масштабе 1 единица листа на 2 единицы чертежа
+    <Fact>
+    Public Sub SozdatListiBezPrezhnihVMasshtabe()
+        VPotoke(
+            Sub()
+                Dim Okno = NaitiRamki("ramki3.dxf")
+                Okno.Button_SozdatListi.PerformClick()
+                With Revers.My.MyProject.Forms.FOknoSozdatListi
+                    .Text_StrokaNameFile.Text = "Формат "
+                    .Check_UdalitListi.Checked = True
+                    .Text_EdinicaChertej.Text = "2"
+                    .Button_Sozdat.PerformClick()
+                End With
+                Sohranit()
+                Dim Chertezh = Path.Combine(Dom, "Chertezhi", "ramki3.dxf")
+                Assert.Equal({"Model", "Формат 1", "Формат 2", "Формат 3"}, Znacheniya(Chertezh, "100/AcDbLayout", "1"))
+                Assert.Equal({"105", "105", "105"}, Znacheniya(Chertezh, "100/AcDbViewport", "40"))
+            End Sub)
+    End Sub
+
     'По файлу чертежа на каждый лист ramki4.dxf
     <Fact>
     Public Sub ExportListov()
@@ -80,8 +118,25 @@ Public Class ListiTests
                 Dim Okno = NaitiRamki("ramki4.dxf")
                 Okno.Button_ExportListov.PerformClick()
                 Revers.My.MyProject.Forms.FOknoExportListov.Button_Export.PerformClick()
-                Dim Faili = Directory.GetFiles(Path.Combine(Dom, "Chertezhi"), "*.dwg").Select(Function(f) Path.GetFileName(f)).OrderBy(Function(f) f)
+                Dim Faili = Directory.GetFiles(Path.Combine(Dom, "Chertezhi"), "НЕТ_имени*.dwg").Select(Function(f) Path.GetFileName(f)).OrderBy(Function(f) f)
                 Assert.Equal({"НЕТ_имени.dwg", "НЕТ_имени_1 .dwg", "НЕТ_имени_2 .dwg"}, Faili)
+            End Sub)
+    End Sub
+
+    'В подпапку рядом с чертежом, которую экспорт создаёт сам
+    <Fact>
+    Public Sub ExportListovVPodpapku()
+        VPotoke(
+            Sub()
+                Dim Okno = NaitiRamki("ramki4.dxf")
+                Okno.Button_ExportListov.PerformClick()
+                With Revers.My.MyProject.Forms.FOknoExportListov
+                    .Option_SaveFileToSubFolder.Checked = True
+                    .Text_NamePapkaSave.Text = "Листы"
+                    .Button_Obnovit.PerformClick()
+                    .Button_Export.PerformClick()
+                End With
+                Assert.Equal(3, Directory.GetFiles(Path.Combine(Dom, "Chertezhi", "Листы"), "*.dwg").Length)
             End Sub)
     End Sub
 
@@ -126,6 +181,25 @@ Public Class ListiTests
             End Sub)
     End Sub
 
+    'Взорванная вставка оставляет в модели объекты чертежа (их тексты - рядом с описанием блока), а не ссылку на него
+    <Fact>
+    Public Sub ImportFailaVzorvat()
+        VPotoke(
+            Sub()
+                Dim Chertezh = OtkritChertezh("ramki4.dxf")
+                Zapustit()
+                With Revers.My.MyProject.Forms.FOknoImportFile
+                    .Show()
+                    .Check_SsilkaExplode.Checked = True
+                    VibratFaili(Dannie("ramki2.dxf"))
+                    .Button_Import.PerformClick()
+                End With
+                Sohranit()
+                Assert.Empty(Znacheniya(Chertezh, "100/AcDbBlockReference", "2"))
+                Assert.Equal(2, Znacheniya(Chertezh, "0/TEXT", "1").Count(Function(t) t = "План этажа"))
+            End Sub)
+    End Sub
+
     <Fact>
     Public Sub VidovyeEkranyVikluchautsiaIVkluchautsia()
         VPotoke(
@@ -138,6 +212,19 @@ Public Class ListiTests
                 Okno.Mnu_VieportON.PerformClick()
                 Sohranit()
                 Assert.Equal({"1", "1", "1", "1", "1", "1"}, Znacheniya(Chertezh, "100/AcDbViewport", "68"))
+            End Sub)
+    End Sub
+
+    'Включение с листа: программа сначала создаёт и открывает лист без видовых экранов
+    <Fact>
+    Public Sub VidovyeEkranyVkluchitSLista()
+        VPotoke(
+            Sub()
+                Dim Chertezh = OtkritChertezh("ramki4.dxf")
+                Dim CAD = CreateObject("AutoCAD.Application")
+                CAD.ActiveDocument.ActiveLayout = CAD.ActiveDocument.Layouts.Item("Лист2")
+                Zapustit().Button_VieportON.PerformClick()
+                Assert.Equal("Проверка видовых экранов", CAD.ActiveDocument.ActiveLayout.Name)
             End Sub)
     End Sub
 End Class

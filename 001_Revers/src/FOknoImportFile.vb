@@ -10,6 +10,7 @@ Public Class FOknoImportFile
 
     Private Sub Button_Import_Click(sender As Object, e As EventArgs) Handles Button_Import.Click
         On Error Resume Next
+        If StartCAD() = False Then Exit Sub
         SubImportFile()
     End Sub
 

@@ -1,20 +1,26 @@
 Imports System.Reflection
 
 Public Class ListiTests
-    'Пары "код/значение" сохранённого чертежа DXF
-    Private Shared Function Pary(ByVal Fail As String) As List(Of KeyValuePair(Of String, String))
-        Dim Stroki = File.ReadAllLines(Fail)
-        Return Enumerable.Range(0, Stroki.Length \ 2).Select(Function(i) New KeyValuePair(Of String, String)(Stroki(2 * i).Trim(), Stroki(2 * i + 1).Trim())).ToList()
-    End Function
-
-    'Значение первого кода Kod после каждой пары Posle (например, имя после "100/AcDbLayout")
+    'Значения кода Kod, первого после каждой пары Posle ("код/значение"), в сохранённом чертеже DXF
     Private Shared Function Znacheniya(ByVal Fail As String, ByVal Posle As String, ByVal Kod As String) As String()
-        Dim p = Pary(Fail)
+        Dim Stroki = File.ReadAllLines(Fail).Select(Function(x) x.Trim()).ToArray()
         Dim r As New List(Of String)
-        For i = 0 To p.Count - 1
-            If p(i).Key & "/" & p(i).Value = Posle Then r.Add(p.Skip(i + 1).First(Function(x) x.Key = Kod).Value)
+        For i = 0 To Stroki.Length - 2 Step 2
+            If Stroki(i) & "/" & Stroki(i + 1) <> Posle Then Continue For
+            Dim j = i + 2
+            While j < Stroki.Length - 1 AndAlso Stroki(j) <> Kod
+                j += 2
+            End While
+            If j < Stroki.Length - 1 Then r.Add(Stroki(j + 1))
         Next
         Return r.ToArray()
+    End Function
+
+    'Сохранить активный чертёж CAD и вернуть путь к нему
+    Private Shared Function Sohranit() As String
+        Dim Dok = CreateObject("AutoCAD.Application").ActiveDocument
+        Dok.Save()
+        Return Dok.FullName
     End Function
 
     'Ответить на окно выбора файлов: вписать имена файлов и нажать кнопку открытия
@@ -33,24 +39,46 @@ Public Class ListiTests
         Taimer.Start()
     End Sub
 
-    Private Shared Sub Sohranit()
-        CreateObject("AutoCAD.Application").ActiveDocument.Save()
-    End Sub
+    'Окно переименования уже открыто: листы получают наименование из штампа (с заменой Zamenit на ""); имена листов чертежа
+    Private Shared Function Pereimenovat(ByVal Zamenit As String) As String()
+        With Revers.My.MyProject.Forms.FOknoPereimenovatLeyout
+            .Text_StrokaNameFile.Text = "cСимвол_Квадрат1"
+            .Text_NameZamenitShto.Text = Zamenit
+            .Button_Obnovit.PerformClick()
+            .Button_Pereimenovat.PerformClick()
+        End With
+        Return Znacheniya(Sohranit(), "100/AcDbLayout", "1")
+    End Function
+
+    'Листы ramki3.dxf по рамкам с шаблоном имени "Формат " и настройками Nastroit; путь к сохранённому чертежу
+    Private Shared Function SozdatListi(ByVal Nastroit As Action(Of Revers.FOknoSozdatListi)) As String
+        NaitiRamki("ramki3.dxf").Button_SozdatListi.PerformClick()
+        Dim Okno = Revers.My.MyProject.Forms.FOknoSozdatListi
+        Okno.Text_StrokaNameFile.Text = "Формат "
+        Nastroit(Okno)
+        Okno.Button_Sozdat.PerformClick()
+        Return Sohranit()
+    End Function
+
+    'Вставить в модель ramki4.dxf файлы из data/ окном импорта с настройками Nastroit; путь к сохранённому чертежу
+    Private Shared Function Importirovat(ByVal Nastroit As Action(Of Revers.FOknoImportFile), ByVal ParamArray Faili() As String) As String
+        OtkritChertezh("ramki4.dxf")
+        Zapustit()
+        Dim Okno = Revers.My.MyProject.Forms.FOknoImportFile
+        Okno.Show()
+        Nastroit(Okno)
+        VibratFaili(Faili.Select(Function(f) Dannie(f)).ToArray())
+        Okno.Button_Import.PerformClick()
+        Return Sohranit()
+    End Function
 
     'Листы ramki4.dxf получают имена из таблицы (наименование из штампа)
     <Fact>
     Public Sub PereimenovatListiPoTablice()
         VPotoke(
             Sub()
-                Dim Okno = NaitiRamki("ramki4.dxf")
-                Okno.Button_RenameTab.PerformClick()
-                With Revers.My.MyProject.Forms.FOknoPereimenovatLeyout
-                    .Text_StrokaNameFile.Text = "cСимвол_Квадрат1"
-                    .Button_Obnovit.PerformClick()
-                    .Button_Pereimenovat.PerformClick()
-                End With
-                Sohranit()
-                Assert.Equal({"Model", "Лист 1", "Лист 2", "Лист 3"}, Znacheniya(Path.Combine(Dom, "Chertezhi", "ramki4.dxf"), "100/AcDbLayout", "1"))
+                NaitiRamki("ramki4.dxf").Button_RenameTab.PerformClick()
+                Assert.Equal({"Model", "Лист 1", "Лист 2", "Лист 3"}, Pereimenovat(""))
             End Sub)
     End Sub
 
@@ -59,32 +87,17 @@ Public Class ListiTests
     Public Sub PereimenovatVZaniatoeImia()
         VPotoke(
             Sub()
-                Dim Okno = NaitiRamki("ramki4.dxf")
-                Okno.Mnu_RenameTab.PerformClick()
-                With Revers.My.MyProject.Forms.FOknoPereimenovatLeyout
-                    .Text_StrokaNameFile.Text = "cСимвол_Квадрат1"
-                    .Text_NameZamenitShto.Text = " "
-                    .Button_Obnovit.PerformClick()
-                    .Button_Pereimenovat.PerformClick()
-                End With
-                Sohranit()
-                Assert.Equal({"Model", "Лист1_1_copy", "Лист2_1_copy", "Лист3_1_copy"}, Znacheniya(Path.Combine(Dom, "Chertezhi", "ramki4.dxf"), "100/AcDbLayout", "1"))
+                NaitiRamki("ramki4.dxf").Mnu_RenameTab.PerformClick()
+                Assert.Equal({"Model", "Лист1_1_copy", "Лист2_1_copy", "Лист3_1_copy"}, Pereimenovat(" "))
             End Sub)
     End Sub
 
     'На каждую рамку модели ramki3.dxf - новый лист с видовым экраном на эту рамку
     <Fact>
-    Public Sub SozdatListi()
+    Public Sub SozdatListiPoRamkam()
         VPotoke(
             Sub()
-                Dim Okno = NaitiRamki("ramki3.dxf")
-                Okno.Button_SozdatListi.PerformClick()
-                With Revers.My.MyProject.Forms.FOknoSozdatListi
-                    .Text_StrokaNameFile.Text = "Формат "
-                    .Button_Sozdat.PerformClick()
-                End With
-                Sohranit()
-                Dim Chertezh = Path.Combine(Dom, "Chertezhi", "ramki3.dxf")
+                Dim Chertezh = SozdatListi(Sub(o) o.Option_MasshtabPoVieport.Checked = True)
                 Assert.Equal({"Model", "Лист1", "Лист2", "Формат 1", "Формат 2", "Формат 3"}, Znacheniya(Chertezh, "100/AcDbLayout", "1"))
                 Assert.Equal({"105", "355", "605"}, Znacheniya(Chertezh, "100/AcDbViewport", "17").Skip(2))
             End Sub)
@@ -95,42 +108,25 @@ Public Class ListiTests
     Public Sub SozdatListiBezPrezhnihVMasshtabe()
         VPotoke(
             Sub()
-                Dim Okno = NaitiRamki("ramki3.dxf")
-                Okno.Button_SozdatListi.PerformClick()
-                With Revers.My.MyProject.Forms.FOknoSozdatListi
-                    .Text_StrokaNameFile.Text = "Формат "
-                    .Check_UdalitListi.Checked = True
-                    .Text_EdinicaChertej.Text = "2"
-                    .Button_Sozdat.PerformClick()
-                End With
-                Sohranit()
-                Dim Chertezh = Path.Combine(Dom, "Chertezhi", "ramki3.dxf")
+                Dim Chertezh = SozdatListi(Sub(o)
+                                               o.Check_UdalitListi.Checked = True
+                                               o.Text_EdinicaChertej.Text = "2"
+                                           End Sub)
                 Assert.Equal({"Model", "Формат 1", "Формат 2", "Формат 3"}, Znacheniya(Chertezh, "100/AcDbLayout", "1"))
                 Assert.Equal({"105", "105", "105"}, Znacheniya(Chertezh, "100/AcDbViewport", "40"))
             End Sub)
     End Sub
 
-    'По файлу чертежа на каждый лист ramki4.dxf
+    'По файлу чертежа на каждый лист ramki4.dxf; с подпапкой - в подпапку, которую экспорт создаёт сам
     <Fact>
     Public Sub ExportListov()
         VPotoke(
             Sub()
-                Dim Okno = NaitiRamki("ramki4.dxf")
-                Okno.Button_ExportListov.PerformClick()
-                Revers.My.MyProject.Forms.FOknoExportListov.Button_Export.PerformClick()
-                Dim Faili = Directory.GetFiles(Path.Combine(Dom, "Chertezhi"), "НЕТ_имени*.dwg").Select(Function(f) Path.GetFileName(f)).OrderBy(Function(f) f)
-                Assert.Equal({"НЕТ_имени.dwg", "НЕТ_имени_1 .dwg", "НЕТ_имени_2 .dwg"}, Faili)
-            End Sub)
-    End Sub
-
-    'В подпапку рядом с чертежом, которую экспорт создаёт сам
-    <Fact>
-    Public Sub ExportListovVPodpapku()
-        VPotoke(
-            Sub()
-                Dim Okno = NaitiRamki("ramki4.dxf")
-                Okno.Button_ExportListov.PerformClick()
+                NaitiRamki("ramki4.dxf").Button_ExportListov.PerformClick()
                 With Revers.My.MyProject.Forms.FOknoExportListov
+                    .Button_Export.PerformClick()
+                    Dim Faili = Directory.GetFiles(Path.Combine(Dom, "Chertezhi"), "НЕТ_имени*.dwg").Select(Function(f) Path.GetFileName(f)).OrderBy(Function(f) f)
+                    Assert.Equal({"НЕТ_имени.dwg", "НЕТ_имени_1 .dwg", "НЕТ_имени_2 .dwg"}, Faili)
                     .Option_SaveFileToSubFolder.Checked = True
                     .Text_NamePapkaSave.Text = "Листы"
                     .Button_Obnovit.PerformClick()
@@ -145,8 +141,7 @@ Public Class ListiTests
     Public Sub ExportFormatov()
         VPotoke(
             Sub()
-                Dim Okno = NaitiRamki("ramki3.dxf")
-                Okno.Button_ExportFormatov.PerformClick()
+                NaitiRamki("ramki3.dxf").Button_ExportFormatov.PerformClick()
                 With Revers.My.MyProject.Forms.FOknoExportFormatov
                     .Text_StrokaNameFile.Text = "Формат"
                     .Option_Format00Nomer.Checked = True
@@ -160,21 +155,15 @@ Public Class ListiTests
             End Sub)
     End Sub
 
-    'Два чертежа вставляются в модель ramki4.dxf один правее другого, каждый в рамке границ
+    'Два чертежа вставляются в модель один правее другого, каждый в рамке границ
     <Fact>
     Public Sub ImportFailov()
         VPotoke(
             Sub()
-                Dim Chertezh = OtkritChertezh("ramki4.dxf")
-                Zapustit()
-                With Revers.My.MyProject.Forms.FOknoImportFile
-                    .Show()
-                    .Option_TipFileDXF.Checked = True
-                    .Check_AddGranici.Checked = True
-                    VibratFaili(Dannie("ramki2.dxf"), Dannie("ramki3.dxf"))
-                    .Button_Import.PerformClick()
-                End With
-                Sohranit()
+                Dim Chertezh = Importirovat(Sub(o)
+                                                o.Option_TipFileDXF.Checked = True
+                                                o.Check_AddGranici.Checked = True
+                                            End Sub, "ramki2.dxf", "ramki3.dxf")
                 Assert.Equal({"ramki2", "ramki3"}, Znacheniya(Chertezh, "100/AcDbBlockReference", "2"))
                 Assert.Equal({"0", "797"}, Znacheniya(Chertezh, "100/AcDbBlockReference", "10"))
                 Assert.Equal({"0", "797", "797", "0", "797", "1507", "1507", "797"}, Znacheniya(Chertezh, "0/VERTEX", "10"))
@@ -186,32 +175,23 @@ Public Class ListiTests
     Public Sub ImportFailaVzorvat()
         VPotoke(
             Sub()
-                Dim Chertezh = OtkritChertezh("ramki4.dxf")
-                Zapustit()
-                With Revers.My.MyProject.Forms.FOknoImportFile
-                    .Show()
-                    .Check_SsilkaExplode.Checked = True
-                    VibratFaili(Dannie("ramki2.dxf"))
-                    .Button_Import.PerformClick()
-                End With
-                Sohranit()
+                Dim Chertezh = Importirovat(Sub(o) o.Check_SsilkaExplode.Checked = True, "ramki2.dxf")
                 Assert.Empty(Znacheniya(Chertezh, "100/AcDbBlockReference", "2"))
                 Assert.Equal(2, Znacheniya(Chertezh, "0/TEXT", "1").Count(Function(t) t = "План этажа"))
             End Sub)
     End Sub
 
+    'Видовые экраны трёх листов ramki4.dxf (у каждого листа и свой общий экран, он не меняется)
     <Fact>
     Public Sub VidovyeEkranyVikluchautsiaIVkluchautsia()
         VPotoke(
             Sub()
-                Dim Chertezh = OtkritChertezh("ramki4.dxf")
+                OtkritChertezh("ramki4.dxf")
                 Dim Okno = Zapustit()
                 Okno.Button_VieportOFF.PerformClick()
-                Sohranit()
-                Assert.Equal({"1", "0", "1", "0", "1", "0"}, Znacheniya(Chertezh, "100/AcDbViewport", "68"))
+                Assert.Equal({"1", "0", "1", "0", "1", "0"}, Znacheniya(Sohranit(), "100/AcDbViewport", "68"))
                 Okno.Mnu_VieportON.PerformClick()
-                Sohranit()
-                Assert.Equal({"1", "1", "1", "1", "1", "1"}, Znacheniya(Chertezh, "100/AcDbViewport", "68"))
+                Assert.Equal({"1", "1", "1", "1", "1", "1"}, Znacheniya(Sohranit(), "100/AcDbViewport", "68"))
             End Sub)
     End Sub
 
@@ -220,7 +200,7 @@ Public Class ListiTests
     Public Sub VidovyeEkranyVkluchitSLista()
         VPotoke(
             Sub()
-                Dim Chertezh = OtkritChertezh("ramki4.dxf")
+                OtkritChertezh("ramki4.dxf")
                 Dim CAD = CreateObject("AutoCAD.Application")
                 CAD.ActiveDocument.ActiveLayout = CAD.ActiveDocument.Layouts.Item("Лист2")
                 Zapustit().Button_VieportON.PerformClick()

@@ -165,6 +165,17 @@ Public Class CadDocument
         Save()
     End Sub
 
+    ' WBLOCK of objects: copies of the selection set's entities, with their layers, make the model space of
+    ' a new drawing file; this drawing stays as it is.
+    Public Sub Wblock(FileName As String, SelectionSet As Object)
+        Dim d = Pustoi(System.IO.Path.GetFileName(FileName))
+        For Each e As CadEntity In CType(SelectionSet, CadSelectionSet).Elementy
+            d.Sloi.Add(e.Layer)
+            d.ModelList().Blok.Pomestit(e.Klon())
+        Next
+        d.SaveAs(FileName)
+    End Sub
+
     Public Sub Close(Optional SaveChanges As Object = Nothing, Optional FileName As Object = Nothing)
         If CadDocuments.Est(SaveChanges) AndAlso CBool(SaveChanges) Then
             If CadDocuments.Est(FileName) AndAlso CStr(FileName) <> "" Then SaveAs(CStr(FileName)) Else Save()
@@ -327,10 +338,14 @@ Public Class CadDocument
         Peremennye(Name) = Convert.ChangeType(Value, Peremennye(Name).GetType())
     End Sub
 
-    ' Records the command; the stand-in carries out none. LASTPROMPT shows the last one.
+    ' Records the command; LASTPROMPT shows the last one. The stand-in carries out one command only: a
+    ' save-as (its line's letters holding SAVEAS), whose next non-empty line, without quotes, is the file.
     Public Sub SendCommand(Command As String)
         Komandy.Add(Command)
         Peremennye("LASTPROMPT") = Command
+        Dim Stroki = Command.Split({vbCr, vbLf}, StringSplitOptions.RemoveEmptyEntries).Select(Function(s) s.Trim(""""c, " "c)).Where(Function(s) s <> "").ToList()
+        Dim i = Stroki.FindIndex(Function(s) New String(s.Where(AddressOf Char.IsLetter).ToArray()).ToUpperInvariant().Contains("SAVEAS"))
+        If i >= 0 And i + 1 < Stroki.Count Then SaveAs(Stroki(i + 1))
     End Sub
 
     Public Sub Regen(Optional WhichViewports As Object = Nothing)
@@ -441,6 +456,11 @@ Public Class CadBlock
 
     ' Name is a block of the drawing or a drawing file (DXF text, also under a .dwg name), whose model
     ' space becomes the block named as the file.
+    ' The stand-in keeps an external reference as a block made from the file.
+    Public Function AttachExternalReference(PathName As String, Name As String, InsertionPoint As Object, Xscale As Double, Yscale As Double, Zscale As Double, Rotation As Double, bOverlay As Boolean) As Object
+        Return InsertBlock(InsertionPoint, PathName, Xscale, Yscale, Zscale, Rotation)
+    End Function
+
     Public Function InsertBlock(InsertionPoint As Object, Name As String, Xscale As Double, Yscale As Double, Zscale As Double, Rotation As Double, Optional Password As Object = Nothing) As Object
         Dim Opr = CType(Dok.Bloki.Naiti(Name), CadBlock)
         If Opr Is Nothing AndAlso (Name.Contains("/") Or Name.Contains("\")) Then Opr = Dok.Bloki.IzFaila(CadApplication.Put(Name))

@@ -8,4 +8,10 @@ Public Class FOknoImportFile
         SubSohranitNastroikiOknoImportFile()
     End Sub
 
+    Private Sub Button_Import_Click(sender As Object, e As EventArgs) Handles Button_Import.Click
+        On Error Resume Next
+        If StartCAD() = False Then Exit Sub
+        SubImportFile()
+    End Sub
+
 End Class

@@ -65,9 +65,10 @@ Partial Class FAOknoPrint
         Me.TableLayoutPanel8.Dock = System.Windows.Forms.DockStyle.Fill
         Me.TableLayoutPanel8.ColumnCount = 22
         Me.TableLayoutPanel8.RowCount = 1
-        For i As Integer = 0 To 21
-            Me.TableLayoutPanel8.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 4.5!))
+        For i As Integer = 0 To 20
+            Me.TableLayoutPanel8.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 4.7!))
         Next
+        Me.TableLayoutPanel8.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 180.0!))
         Me.Button_OpenSpisokFile.Dock = System.Windows.Forms.DockStyle.Fill
         Me.Button_OpenSpisokFile.Text = "Button_OpenSpisokFile"
         Me.Button_SaveSpisokFile.Dock = System.Windows.Forms.DockStyle.Fill
@@ -208,7 +209,7 @@ Partial Class FAOknoPrint
         Me.Text_ActivMashtab.Location = New System.Drawing.Point(8, 18)
         Me.Text_ActivMashtab.Size = New System.Drawing.Size(174, 21)
         Me.Button_MashtabPoShtampu.Location = New System.Drawing.Point(8, 40)
-        Me.Button_MashtabPoShtampu.Size = New System.Drawing.Size(174, 21)
+        Me.Button_MashtabPoShtampu.Size = New System.Drawing.Size(174, 23)
         Me.Button_MashtabPoShtampu.Text = "Button_MashtabPoShtampu"
         '
         'Frame_VersiaCAD
@@ -233,7 +234,7 @@ Partial Class FAOknoPrint
         Me.Check_PoiskReversObject.Size = New System.Drawing.Size(174, 21)
         Me.Check_PoiskReversObject.Text = "Check_PoiskReversObject"
         Me.Button_ReversObject.Location = New System.Drawing.Point(8, 40)
-        Me.Button_ReversObject.Size = New System.Drawing.Size(174, 21)
+        Me.Button_ReversObject.Size = New System.Drawing.Size(174, 23)
         Me.Button_ReversObject.Text = "Button_ReversObject"
         '
         'Frame_Block
@@ -256,7 +257,7 @@ Partial Class FAOknoPrint
         Me.Text_NameBlock.Location = New System.Drawing.Point(8, 106)
         Me.Text_NameBlock.Size = New System.Drawing.Size(174, 21)
         Me.Button_ViborNameBlock.Location = New System.Drawing.Point(8, 128)
-        Me.Button_ViborNameBlock.Size = New System.Drawing.Size(174, 21)
+        Me.Button_ViborNameBlock.Size = New System.Drawing.Size(174, 23)
         Me.Button_ViborNameBlock.Text = "Button_ViborNameBlock"
         Me.Check_MashtabPoBlock.Location = New System.Drawing.Point(8, 150)
         Me.Check_MashtabPoBlock.Size = New System.Drawing.Size(174, 21)
@@ -301,13 +302,13 @@ Partial Class FAOknoPrint
         Me.Combo_ImiaSloyRamka.Location = New System.Drawing.Point(8, 40)
         Me.Combo_ImiaSloyRamka.Size = New System.Drawing.Size(174, 21)
         Me.Button_ViborSpisokSloev.Location = New System.Drawing.Point(8, 62)
-        Me.Button_ViborSpisokSloev.Size = New System.Drawing.Size(174, 21)
+        Me.Button_ViborSpisokSloev.Size = New System.Drawing.Size(174, 23)
         Me.Button_ViborSpisokSloev.Text = "Button_ViborSpisokSloev"
         Me.Button_GetSloiObject.Location = New System.Drawing.Point(8, 84)
-        Me.Button_GetSloiObject.Size = New System.Drawing.Size(174, 21)
+        Me.Button_GetSloiObject.Size = New System.Drawing.Size(174, 23)
         Me.Button_GetSloiObject.Text = "Button_GetSloiObject"
         Me.Button_ObnovinSpisokSloev.Location = New System.Drawing.Point(8, 106)
-        Me.Button_ObnovinSpisokSloev.Size = New System.Drawing.Size(174, 21)
+        Me.Button_ObnovinSpisokSloev.Size = New System.Drawing.Size(174, 23)
         Me.Button_ObnovinSpisokSloev.Text = "Button_ObnovinSpisokSloev"
         '
         'Frame_SPDS
@@ -325,7 +326,7 @@ Partial Class FAOknoPrint
         Me.Check_PoiskReversFormat.Size = New System.Drawing.Size(174, 21)
         Me.Check_PoiskReversFormat.Text = "Check_PoiskReversFormat"
         Me.Button_ProvSPDS.Location = New System.Drawing.Point(8, 84)
-        Me.Button_ProvSPDS.Size = New System.Drawing.Size(174, 21)
+        Me.Button_ProvSPDS.Size = New System.Drawing.Size(174, 23)
         Me.Button_ProvSPDS.Text = "Button_ProvSPDS"
         '
         'Panel_Centr

@@ -2,7 +2,7 @@ Public Class FOknoExportListov
 
     Private Sub Form_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
         On Error Resume Next
-        If Me.Owner IsNot Nothing Then Me.Location = New Point(Me.Owner.Location.X + Me.Owner.Width / 2 - Me.Width / 2, Me.Owner.Location.Y + Me.Owner.Height / 2 - Me.Height / 2)
+        SubOknoPoCentruVladelca(Me)
         SubExportListovPoTablicaZapolnitTablicu()
     End Sub
 

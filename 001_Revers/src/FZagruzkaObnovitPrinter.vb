@@ -2,9 +2,7 @@ Public Class FZagruzkaObnovitPrinter
 
     Private Sub Form_VisibleChanged(sender As Object, e As EventArgs) Handles Me.VisibleChanged
         On Error Resume Next
-        If Me.Owner IsNot Nothing Then
-            Me.Location = New Point(Me.Owner.Location.X + Me.Owner.Width / 2 - Me.Width / 2, Me.Owner.Location.Y + Me.Owner.Height / 2 - Me.Height / 2)
-        End If
+        SubOknoPoCentruVladelca(Me)
     End Sub
 
     'ОКНО ХОДА ОБНОВЛЕНИЯ СПИСКОВ ПРИНТЕРОВ, ФОРМАТОВ И ПРОВЕРКИ ШАБЛОНОВ

@@ -23,22 +23,6 @@ Public Class ListiTests
         Return Dok.FullName
     End Function
 
-    'Ответить на окно выбора файлов: вписать имена файлов и нажать кнопку открытия
-    Private Shared Sub VibratFaili(ByVal ParamArray Faili() As String)
-        Dim Taimer As New Timer With {.Interval = 100}
-        AddHandler Taimer.Tick,
-            Sub()
-                Dim Okno = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.GetType().Name = "DialogForm")
-                If Okno Is Nothing Then Return
-                Taimer.Stop()
-                Dim Dialog = Okno.GetType().GetField("owner", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Okno)
-                Dim Pole = Function(Imia As String) GetType(FileDialog).GetField(Imia, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Dialog)
-                CType(Pole("fileNameComboBox"), ComboBox).Text = String.Join(" ", Faili.Select(Function(f) """" & f & """"))
-                CType(Pole("openSaveButton"), Button).PerformClick()
-            End Sub
-        Taimer.Start()
-    End Sub
-
     'Окно переименования уже открыто: листы получают наименование из штампа (с заменой Zamenit на ""); имена листов чертежа
     Private Shared Function Pereimenovat(ByVal Zamenit As String) As String()
         With Revers.My.MyProject.Forms.FOknoPereimenovatLeyout
@@ -67,7 +51,7 @@ Public Class ListiTests
         Dim Okno = Revers.My.MyProject.Forms.FOknoImportFile
         Okno.Show()
         Nastroit(Okno)
-        VibratFaili(Faili.Select(Function(f) Dannie(f)).ToArray())
+        OtvetitFailom(Faili.Select(Function(f) Dannie(f)).ToArray())
         Okno.Button_Import.PerformClick()
         Return Sohranit()
     End Function

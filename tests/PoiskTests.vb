@@ -31,22 +31,6 @@ Friend Module ShtampTestov
         Return Okno.Print1Tablica.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells.Cast(Of DataGridViewCell).Select(Function(c) Convert.ToString(c.Value)).ToArray()).ToArray()
     End Function
 
-    'Ответить на окно выбора файла (сохранить/открыть): имя файла и кнопка окна по умолчанию
-    Public Sub OtvetitFailom(ByVal Put As String)
-        Dim T As New System.Windows.Forms.Timer With {.Interval = 200}
-        AddHandler T.Tick,
-            Sub()
-                For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-                    If f.GetType().Name = "DialogForm" Then
-                        T.Stop()
-                        f.Controls.OfType(Of ComboBox).First(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle <> ComboBoxStyle.DropDownList).Text = Put
-                        CType(f.AcceptButton, Button).PerformClick()
-                    End If
-                Next
-            End Sub
-        T.Start()
-    End Sub
-
     'Подсвечена ли рамка в чертеже CAD
     Public Function Podsvechena(ByVal Handle As String) As Boolean
         Dim Obj As Object = CreateObject("AutoCAD.Application").ActiveDocument.HandleToObject(Handle)

@@ -57,6 +57,22 @@ Friend Module Programma
         Return Directory.GetFiles(Papka).OrderBy(Function(f) f).Select(Function(f) File.ReadAllText(f)).ToArray()
     End Function
 
+    'Ответить на окно выбора файлов (сохранить/открыть): вписать имя или имена и нажать его кнопку
+    Public Sub OtvetitFailom(ByVal ParamArray Faili() As String)
+        Dim Taimer As New System.Windows.Forms.Timer With {.Interval = 100}
+        AddHandler Taimer.Tick,
+            Sub()
+                Dim Okno = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.GetType().Name = "DialogForm")
+                If Okno Is Nothing Then Return
+                Taimer.Stop()
+                Dim Dialog = Okno.GetType().GetField("owner", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Okno)
+                Dim Pole = Function(Imia As String) GetType(FileDialog).GetField(Imia, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Dialog)
+                CType(Pole("fileNameComboBox"), ComboBox).Text = If(Faili.Length = 1, Faili(0), String.Join(" ", Faili.Select(Function(f) """" & f & """")))
+                CType(Pole("openSaveButton"), Button).PerformClick()
+            End Sub
+        Taimer.Start()
+    End Sub
+
     'Выполнить шаги теста так, как их выполняет пользователь в окне программы
     Public Sub VPotoke(ByVal Shagi As Action)
         SyncLock Ochered

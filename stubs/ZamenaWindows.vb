@@ -152,6 +152,7 @@ Namespace ZamenaWindows
             If Rebenok Is Nothing Or Roditel Is Nothing Then Return 0
             Dim Prezhnii = If(Rebenok.Parent Is Nothing, 0, Rebenok.Parent.Handle.ToInt32())
             If TypeOf Rebenok Is Form Then CType(Rebenok, Form).TopLevel = False
+            Rebenok.Parent = Nothing ' Mono puts a child window on top only when it is added anew
             Rebenok.Parent = Roditel
             Rebenok.BringToFront()
             Return Prezhnii

@@ -354,7 +354,7 @@ Partial Class FAOknoPrint
         'Panel_Niz
         '
         Me.Panel_Niz.Dock = System.Windows.Forms.DockStyle.Bottom
-        Me.Panel_Niz.Size = New System.Drawing.Size(1400, 68)
+        Me.Panel_Niz.Size = New System.Drawing.Size(1400, 90)
         Me.TableLayoutPanel1.Dock = System.Windows.Forms.DockStyle.Fill
         Me.TableLayoutPanel1.ColumnCount = 14
         Me.TableLayoutPanel1.RowCount = 1
@@ -380,6 +380,14 @@ Partial Class FAOknoPrint
         Me.TableLayoutPanel7.Dock = System.Windows.Forms.DockStyle.Fill
         Me.TableLayoutPanel7.ColumnCount = 2
         Me.TableLayoutPanel7.RowCount = 1
+        For Each Tablica As System.Windows.Forms.TableLayoutPanel In {Me.TableLayoutPanel1, Me.TableLayoutPanel2, Me.TableLayoutPanel3, Me.TableLayoutPanel4, Me.TableLayoutPanel5, Me.TableLayoutPanel6, Me.TableLayoutPanel7}
+            For i As Integer = Tablica.ColumnStyles.Count + 1 To Tablica.ColumnCount
+                Tablica.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 50.0!))
+            Next
+            For i As Integer = 1 To Tablica.RowCount
+                Tablica.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 50.0!))
+            Next
+        Next
         Me.Button_PokazatRamku.Dock = System.Windows.Forms.DockStyle.Fill
         Me.Button_PokazatRamku.Text = "Button_PokazatRamku"
         Me.Button_VibratNaitiFormati.Dock = System.Windows.Forms.DockStyle.Fill
@@ -424,7 +432,6 @@ Partial Class FAOknoPrint
         '
         Me.Panel_Tablica.Dock = System.Windows.Forms.DockStyle.Fill
         Me.Print1Tablica.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.Print1Tablica.ContextMenuStrip = Me.Menu_ZColumn
         Me.NewProgressBar.Dock = System.Windows.Forms.DockStyle.Bottom
         Me.NewProgressBar.Size = New System.Drawing.Size(1400, 8)
         Me.Combo_NamePrinter.Visible = False
@@ -509,6 +516,7 @@ Partial Class FAOknoPrint
         'FAOknoPrint
         '
         Me.ClientSize = New System.Drawing.Size(1400, 900)
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.MainMenuStrip = Me.MainMenu1
         Me.Text = "FAOknoPrint"
     End Sub

@@ -1268,7 +1268,8 @@ Partial Class FOknoVedomost
         '
         Me.AutoScaleDimensions = New SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = AutoScaleMode.Font
-        Me.ClientSize = New Size(1593, 982)
+        Me.ClientSize = New Size(1180, 900)
+        Me.AutoScroll = True
         Me.Controls.Add(Me.TableLayoutPanel1)
         Me.Controls.Add(Me.Panel1)
         Me.Name = "FOknoVedomost"

@@ -51,7 +51,8 @@ Public Class FZagruzkaSpisokFile
         PrervSpisokFile = False
         For i As Integer = 0 To Stroki.Length - 1
             If FunctionProcess(Stroki.Length, i + 1) = True Then Exit For
-            Tablica.Rows.Add(Stroki(i).Split(CChar(vbTab)))
+            Dim Stroka As DataGridViewRow = Tablica.Rows(Tablica.Rows.Add(Stroki(i).Split(CChar(vbTab))))
+            Stroka.Cells(StolbecPechatIliNet).Value = CBool(Stroka.Cells(StolbecPechatIliNet).Value)
         Next
         Me.Hide()
         Call SubPereNumerovatStolbec(Tablica, StolbecNomerStroka)

@@ -63,6 +63,7 @@ Public Class ListiTests
             Sub()
                 NaitiRamki("ramki4.dxf").Button_RenameTab.PerformClick()
                 Assert.Equal({"Model", "Лист 1", "Лист 2", "Лист 3"}, Pereimenovat(""))
+                Assert.EndsWith("TXT_Pereimenovano""3""TXT_PereimenovanoListov", Soobsheniya.Last())
             End Sub)
     End Sub
 

@@ -121,6 +121,26 @@ Public Class NastroikiTests
     End Sub
 
     <Fact>
+    Public Sub VihodIzMenuSohraniaetVseNastroiki()
+        VPotoke(
+            Sub()
+                Dim Okno = Zapustit()
+                Dim Programm As Revers.FOknoNastrProgramm = Razdel(Okno, 29)
+                Programm.Check_SaveAllNastrClose.Checked = True
+                Programm.Button_Save.PerformClick()
+                Zakrit()
+                'Настройка изменена, окно настроек в этом запуске не открывалось
+                Okno = Zapustit()
+                Revers.My.MyProject.Forms.FOknoNastrObshii.Check_AutoViewportOffOn.Checked = True
+                Okno.Mnu_Exit.PerformClick()
+                Assert.False(Okno.Visible)
+
+                Zakrit()
+                Assert.True(CType(Razdel(Zapustit(), 0), Revers.FOknoNastrObshii).Check_AutoViewportOffOn.Checked)
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub PoUmolchaniuVozvrashaetZnachenia()
         VPotoke(
             Sub()

@@ -215,7 +215,7 @@ Public Class NumeraciaTests
                 Dim Okno = NaitiListi()
                 Okno.Button_PasteText.PerformClick()
                 Dim T = Revers.My.MyProject.Forms.FOknoSozdatText
-                T.Text_StrokaNomerov.Text = "l" & vbCrLf & "s"
+                T.Text_StrokaNomerov.Text = "l" & Environment.NewLine & "s"
                 T.Text_Polzovatel0.Text = "ИЗМ"
                 T.Text_TextVisota.Text = "5" : T.Text_CoordX.Text = "100" : T.Text_CoordY.Text = "60"
                 T.Button_Start.PerformClick()

@@ -91,6 +91,12 @@ Public Class PechatTests
                 Okno.Button_Print.PerformClick()
                 Assert.Contains("device=Office Printer", ZapisiPechati()(0))
                 Assert.Contains("scale=1:2", ZapisiPechati()(1))
+                'Другой шаблон в главном окне: следующая печать идёт по нему
+                Okno.Combo_Shabloni.SelectedIndex = Okno.Combo_Shabloni.Items.IndexOf(Okno.Combo_Shabloni.Items.Cast(Of String).First(Function(s) s <> "Moi"))
+                Directory.Delete(Path.Combine(Dom, "plot"), True)
+                Okno.Button_Print.PerformClick()
+                Assert.Contains("device=None", ZapisiPechati()(0))
+                Assert.DoesNotContain("scale=1:2", ZapisiPechati()(1))
                 Zakrit()
                 Assert.Contains("Moi", Zapustit().Combo_Shabloni.Items.Cast(Of String))
                 Revers.My.MyProject.Forms.FAOknoShablon.Combo_Shabloni.Text = "Moi"

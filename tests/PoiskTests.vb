@@ -149,6 +149,7 @@ Public Class PoiskTests
                 OtvetitFailom(Fail)
                 Okno.Mnu_OpenListFormat.PerformClick()
                 Assert.Equal(Bilo, Tablica(Okno))
+                Assert.IsType(Of Boolean)(Okno.Print1Tablica.Item(StolbecPechatIliNet, 0).Value)
                 Assert.Equal({"TXT_SpisokFormatovSaved", "TXT_SpisokFormatovOpen"}, Soobsheniya)
             End Sub)
     End Sub

@@ -11,6 +11,23 @@ Public Class StartTests
             End Sub)
     End Sub
 
+    'Пункты языка - скрытые ресурсы; здесь в список кладутся два текста из кода программы
+    <Fact>
+    Public Sub VyborYazikaMeniaetYazikIPoiskBlokov()
+        VPotoke(
+            Sub()
+                Dim Yazik = Zapustit().Mnu_LangCombo
+                Yazik.Items.AddRange({"ÊÆÊÍÊÓÊÙÊÊÊÆÊÀ", "ÐÂÐÂÐÂÐÂÐÂÐÂÐÂÐÂÐÂÐÂÐÂÐÂÐÂÐÂÐÂÐÂÐÂÐÂÐÂÐÂÐÂÐÂÐÂÐÂÐÂÐÂÐÂÐÂÐÂ"})
+                Yazik.SelectedIndex = 0
+                Assert.Equal("ÌÉÌÆ", Revers.ModulAPIPublic.ActivLang)
+                Assert.False(Revers.My.MyProject.Forms.FAOknoPrint.Check_BlockPoGabaritu.Checked)
+                Yazik.SelectedIndex = 1
+                Assert.Equal("ÐÂÐÂ", Revers.ModulAPIPublic.ActivLang)
+                Assert.True(Revers.My.MyProject.Forms.FAOknoPrint.Check_BlockPoGabaritu.Checked)
+                Revers.ModulAPIPublic.ActivLang = ""
+            End Sub)
+    End Sub
+
     <Fact>
     Public Sub StartCADPodkluchaetsiaKChertezhu()
         VPotoke(

@@ -284,6 +284,28 @@ Partial Public Class FAOknoPrint
             Next
         End With
     End Sub
+
+    Private Sub Mnu_LangCombo_SelectedIndexChanged(sender As Object, e As EventArgs) Handles Mnu_LangCombo.SelectedIndexChanged
+        On Error Resume Next
+        If Mnu_LangCombo.Text = "ÐÂÐÂÐÂÐÂÐÂÐÂÐÂÐÂÐÂÐÂÐÂÐÂÐÂÐÂÐÂÐÂÐÂÐÂÐÂÐÂÐÂÐÂÐÂÐÂÐÂÐÂÐÂÐÂÐÂ" Then ActivLang = "ÐÂÐÂ"
+        If Mnu_LangCombo.Text = "°¨°¨°¨°¨°¨°¨°¨°¨°¨°¨°¨°¨°¨°¨°¨°¨°¨°¨°¨°¨°¨°¨°¨°¨°¨°¨°¨°¨°¨°¨°¨°¨°¨" Then ActivLang = "°¨"
+        If Mnu_LangCombo.Text = "ÆÉÆÉÆÉÆÉÆÉÆÉÆÉÆÉÆÉÆÉÆÉÆÉÆÉÆÉÆÉÆÉÆÉÆÉÆÉÆÉÆÉÆÉÆÉÆÉÆÉÆÉÆÉÆÉÆÉÆÉÆÉÆÉÆÉÆÉÆÉÆÉÆÉ" Then ActivLang = "ÆÉ"
+        If Mnu_LangCombo.Text = "ÆÎÆÇÎÆÆÇÎÆÆÇÎÆÆÇÎÆÆÇÎÆÆÇÎÆÆÇÎÆÆÇÎÆÆÇÎÆÆÇÎÆÆÇÎÆÆÇÎÆÆÇÎÆÆÇÎÆÆÇÎÆÆÇÎÆÆÇÎÆÆÇÎÆÆÇÎÆÆÇÎÆÆÇÎÆÆÇÎÆÆÇÎÆÆÇÎÆÆÇÎ" Then ActivLang = "ÆÎÆÇÎÆ"
+        If Mnu_LangCombo.Text = "ÆÈÆÈÆÈÆÈÆÈÆÈÆÈÆÈÆÈÆÈÆÈÆÈÆÈÆÈÆÈÆÈÆÈÆÈÆÈÆÈÆÈÆÈÆÈÆÈÆÈÆÈÆÈÆÈÆÈÆÈÆÈÆÈÆÈÆÈÆÈÆÈÆÈÆÈ" Then ActivLang = "ÆÈ"
+        If Mnu_LangCombo.Text = "ÇÐÇÐÇÐÇÐÇÐÇÐÇÐÇÐÇÐÇÐÇÐÇÐÇÐÇÐÇÐÇÐÇÐÇÐÇÐÇÐÇÐÇÐÇÐÇÐÇÐÇÐÇÐÇÐÇÐÇÐÇÐÇÐÇÐÇÐÇÐÇÐÇÐÇÐÇÐ" Then ActivLang = "ÇÅ"
+        If Mnu_LangCombo.Text = "ÇÃÇÄÇÆÇÀÇÂÇÅÇÁÇ½ÇÄÇ½ÇÀÇÂÇÊÇÁÇÍÇÙÇÀÇÂÇ¿ÇÜÇ½ÇÄÇ½ÇÀÇ¿" Then ActivLang = "ÇÖÇÑ"
+        If Mnu_LangCombo.Text = "ÈÉÈÌÈÓÈÉÈÈÈÌÈÎÈÉÈÌÈÍÈÒÈÎÈÉÈÇÈÌÈÉ" Then ActivLang = "ÈÈ"
+        If Mnu_LangCombo.Text = "ÈÉÈÎÈÉÈÀÈÐÈÕÈ¿ÈÒÈÀÈÃÈÊÈÇÈÉÈÁÈÐÈÙÈÉ" Then ActivLang = "ÈÊÈÊ"
+        If Mnu_LangCombo.Text = "ÊÀÊÐÊÀÊÆÊÁÊÉÊÏÊÅÊÐÊÇÊÄÊÑÊÀ" Then ActivLang = "ÊÍÊÆ"
+        If Mnu_LangCombo.Text = "ËÀËÁËÀËÃËÅËÃËÉËÀËÉËÌ" Then ActivLang = "ËÃËÈ"
+        If Mnu_LangCombo.Text = "ÎÊÎËÎ®ÎÌÎªÎ¯Ï¤ÎÌ" Then ActivLang = "ÌÀÌÂ"
+        If Mnu_LangCombo.Text = "ÊÆÊÍÊÓÊÙÊÊÊÆÊÀ" Then ActivLang = "ÌÉÌÆ"
+        If ActivLang = "ÎõÎö" Or ActivLang = "ÌÉÌÆ" Or ActivLang = "ÏÇÏÊ" Then
+            Check_BlockPoGabaritu.Checked = False
+        Else
+            Check_BlockPoGabaritu.Checked = True
+        End If
+    End Sub
     Private Sub Button_RenameTab_Click(sender As Object, e As EventArgs) Handles Button_RenameTab.Click, Mnu_RenameTab.Click
         On Error Resume Next
         If StartCAD() = False Then Exit Sub

@@ -71,7 +71,7 @@ Partial Public Class FAOknoPrint
 
     Private Sub Mnu_Exit_Click(sender As Object, e As EventArgs) Handles Mnu_Exit.Click
         On Error Resume Next
-        Call CloseProgramm()
+        Me.Close()
     End Sub
 
     Private Sub Mnu_Option_Click(sender As Object, e As EventArgs) Handles Mnu_Option.Click

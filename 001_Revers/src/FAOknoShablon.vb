@@ -14,7 +14,7 @@ Public Class FAOknoShablon
         SubOknoZakritVladelec(Me, e)
     End Sub
 
-    Private Sub Combo_Shabloni_TextChanged(sender As Object, e As EventArgs) Handles Combo_Shabloni.TextChanged
+    Private Sub Combo_Shabloni_TextChanged(sender As Object, e As EventArgs) Handles Combo_Shabloni.TextChanged, Combo_Shabloni.SelectedIndexChanged
         On Error Resume Next
         SubZagruzitShablon(Combo_Shabloni.Text)
     End Sub

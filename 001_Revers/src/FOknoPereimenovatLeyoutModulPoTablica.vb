@@ -150,7 +150,7 @@ Module FOknoPereimenovatLeyoutModulPoTablica
 
             If FOknoNastrUvedomlenie.Check_UvedomlenieExport.Checked = True Then
                 TopMostMessageBox.Show(.TXT_PereimenovanoComplete.Text + Environment.NewLine + Environment.NewLine _
-                                            + .TXT_Pereimenovano.Text + "“" + CStr(Schetchik1) + "“" + .TXT_PereimenovanoListov.Text, NamePrograma, MessageBoxButtons.OK, MessageBoxIcon.Information)
+                                            + .TXT_Pereimenovano.Text + """" + CStr(Schetchik1) + """" + .TXT_PereimenovanoListov.Text, NamePrograma, MessageBoxButtons.OK, MessageBoxIcon.Information)
             End If
 
         End With

@@ -272,7 +272,7 @@ Module FOknoSozdatTextModul
         Dim RezaltNameFunc As String = sNacalo
         Dim AppPrint1Tablica As DataGridView
         AppPrint1Tablica = FAOknoPrint.Print1Tablica
-        Dim MassivSimvolov As String() = StrokaNomerov.Split(New String() {vbCrLf}, StringSplitOptions.None)
+        Dim MassivSimvolov As String() = StrokaNomerov.Split(New String() {vbCrLf, vbLf}, StringSplitOptions.None)
         If Not (MassivSimvolov.Length - 1 < 0) Then
             For NomerSimvola = 0 To MassivSimvolov.Length - 1
                 Dim Simvol As String = MassivSimvolov(NomerSimvola)

@@ -21,11 +21,7 @@ Partial Public Class FAOknoPrint
         If ActivLang = "ËÃËÈ" Then Mnu_LangCombo.Text = "ËÀËÁËÀËÃËÅËÃËÉËÀËÉËÌ"
         If ActivLang = "ÌÀÌÂ" Then Mnu_LangCombo.Text = "ÎÊÎËÎ®ÎÌÎªÎ¯Ï¤ÎÌ"
         If ActivLang = "ÌÉÌÆ" Then Mnu_LangCombo.Text = "ÊÆÊÍÊÓÊÙÊÊÊÆÊÀ"
-        If ActivLang = "ÎõÎö" Or ActivLang = "ÌÉÌÆ" Or ActivLang = "ÏÇÏÊ" Then
-            Check_BlockPoGabaritu.Checked = False
-        Else
-            Check_BlockPoGabaritu.Checked = True
-        End If
+        Call SubBlockPoGabaritu()
 
         With Print1Tablica
             .ColumnCount = 101
@@ -285,6 +281,16 @@ Partial Public Class FAOknoPrint
         End With
     End Sub
 
+    'Поиск блоков по габариту - по языку программы
+    Private Sub SubBlockPoGabaritu()
+        On Error Resume Next
+        If ActivLang = "ÎõÎö" Or ActivLang = "ÌÉÌÆ" Or ActivLang = "ÏÇÏÊ" Then
+            Check_BlockPoGabaritu.Checked = False
+        Else
+            Check_BlockPoGabaritu.Checked = True
+        End If
+    End Sub
+
     Private Sub Mnu_LangCombo_SelectedIndexChanged(sender As Object, e As EventArgs) Handles Mnu_LangCombo.SelectedIndexChanged
         On Error Resume Next
         If Mnu_LangCombo.Text = "ÐÂÐÂÐÂÐÂÐÂÐÂÐÂÐÂÐÂÐÂÐÂÐÂÐÂÐÂÐÂÐÂÐÂÐÂÐÂÐÂÐÂÐÂÐÂÐÂÐÂÐÂÐÂÐÂÐÂ" Then ActivLang = "ÐÂÐÂ"
@@ -300,11 +306,7 @@ Partial Public Class FAOknoPrint
         If Mnu_LangCombo.Text = "ËÀËÁËÀËÃËÅËÃËÉËÀËÉËÌ" Then ActivLang = "ËÃËÈ"
         If Mnu_LangCombo.Text = "ÎÊÎËÎ®ÎÌÎªÎ¯Ï¤ÎÌ" Then ActivLang = "ÌÀÌÂ"
         If Mnu_LangCombo.Text = "ÊÆÊÍÊÓÊÙÊÊÊÆÊÀ" Then ActivLang = "ÌÉÌÆ"
-        If ActivLang = "ÎõÎö" Or ActivLang = "ÌÉÌÆ" Or ActivLang = "ÏÇÏÊ" Then
-            Check_BlockPoGabaritu.Checked = False
-        Else
-            Check_BlockPoGabaritu.Checked = True
-        End If
+        Call SubBlockPoGabaritu()
     End Sub
     Private Sub Button_RenameTab_Click(sender As Object, e As EventArgs) Handles Button_RenameTab.Click, Mnu_RenameTab.Click
         On Error Resume Next

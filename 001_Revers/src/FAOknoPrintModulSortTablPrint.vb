@@ -50,7 +50,7 @@ Module FAOknoPrintModulSortTablPrint
                     ' Y in opposite directions. For example, 120 and 40 become -120 and -40, which
                     ' swaps their relative order.
                     .Print1Tablica.Item(.Print1Tablica.ColumnCount - 2, x).Value = _
-                        CStr(CDbl_Text(.Print1Tablica.Item(StolbecSortMinCoordY, x).Value * -1))
+                        CStr(CDbl_Text(.Print1Tablica.Item(StolbecSortMinCoordY, x).Value) * -1)
                     .Print1Tablica.Item(.Print1Tablica.ColumnCount - 1, x).Value = _
                         .Print1Tablica.Item(StolbecSortMinCoordX, x).Value
                 Next

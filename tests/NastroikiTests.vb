@@ -117,6 +117,14 @@ Public Class NastroikiTests
                 Next
                 Assert.Equal("10", CType(Razdel(Okno, 11), Revers.FOknoNastrShtampF6).Text_ShifrY.Text)
                 Assert.Equal("14", CType(Razdel(Okno, 14), Revers.FOknoNastrShtampTablica).Text_ShifrXForm3.Text)
+                'папка профиля не записывается: вместо сообщения о сохранении - файл, который не записан
+                Dim Papka = Revers.ModulINIPublic.PutPapkaProfil
+                Revers.ModulINIPublic.PutPapkaProfil = Path.Combine(Path.GetTempFileName(), "x") & Path.DirectorySeparatorChar
+                Soobsheniya.Clear()
+                CType(Razdel(Okno, 9), Revers.FOknoNastrShtampF3).Button_Save.PerformClick()
+                Podozhdat()
+                Revers.ModulINIPublic.PutPapkaProfil = Papka
+                Assert.Equal({Revers.ModulINIPublic.FailININeZapisan}, Soobsheniya)
             End Sub)
     End Sub
 

@@ -120,7 +120,12 @@ Partial Public Class FOknoNastrShtampF3
         ' This must come before the save call, or empty boxes would be stored as empty text
         ' instead of their defaults.
         SubProverkaPustihDannih()
+        FailININeZapisan = Nothing
         SubSohranitNastroikiOknoNastrShtampF3()
+        If FailININeZapisan IsNot Nothing Then
+            MsgBox(FailININeZapisan, MsgBoxStyle.Critical, Me.Text)
+            Exit Sub
+        End If
         My.Forms.FOknoMSG.MessageSetingsSave(Me.Text)
     End Sub
 
@@ -177,8 +182,16 @@ Partial Public Class FOknoNastrShtampF3
         Text_User4X.KeyPress, _
         Text_User3RadX.KeyPress, _
         Text_User3X.KeyPress, _
-        Text_User2RadX.KeyPress, Text_User3Y.KeyPress, Text_User2X.KeyPress, Text_User2Y.KeyPress, Text_User1X.KeyPress, Text_User1Y.KeyPress, Text_User1RadX.KeyPress, _
-        Text_ReviziaX.KeyPress, Text_ReviziaY.KeyPress, Text_ReviziaRadX.KeyPress
+        Text_User3Y.KeyPress, _
+        Text_User2RadX.KeyPress, _
+        Text_User2X.KeyPress, _
+        Text_User2Y.KeyPress, _
+        Text_User1X.KeyPress, _
+        Text_User1Y.KeyPress, _
+        Text_User1RadX.KeyPress, _
+        Text_ReviziaX.KeyPress, _
+        Text_ReviziaY.KeyPress, _
+        Text_ReviziaRadX.KeyPress
         ' Any error in the filter is skipped, so a keypress is never blocked by an exception here.
         On Error Resume Next
         AutoTolkoCifraOdinZapitai(sender, e)

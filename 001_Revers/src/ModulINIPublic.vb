@@ -6,6 +6,8 @@ Module ModulINIPublic
 
 
     Public PutPapkaSaveOpenINI As Object, PutPapkaProfil As String
+    ' Файл INI, запись в который не удалась с начала последнего сохранения; Nothing, если все записи прошли
+    Public FailININeZapisan As String
 
 #Region "Запись переменной строкового значения в файл INI"
     Public Sub UniWriteINI(ByVal iniFileName As String, ByVal Section As String, ByVal ParamName As String, ByVal ParamVal As String)
@@ -17,6 +19,7 @@ Module ModulINIPublic
         ParamVal = ParamVal.Replace(vbCrLfChr, "ဦူဪုဩြား")
 
         rez = WritePrivateProfileString(Section, ParamName, ParamVal, iniFileName)
+        If rez = 0 Then FailININeZapisan = iniFileName
 
     End Sub
 #End Region

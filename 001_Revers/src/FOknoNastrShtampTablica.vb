@@ -133,7 +133,12 @@ Partial Public Class FOknoNastrShtampTablica
         ' boxes.
         SubProverkaPustihDannih()
 
+        FailININeZapisan = Nothing
         FOknoNastrModulINI.SubSohranitNastroikiOknoNastrShtampTablica()
+        If FailININeZapisan IsNot Nothing Then
+            MsgBox(FailININeZapisan, MsgBoxStyle.Critical, Me.Text)
+            Exit Sub
+        End If
 
         'СОХРАНЕНИЕ НАСТРОЕК
         FOknoMSG.MessageSetingsSave(Me.Text)

@@ -247,6 +247,11 @@ Public Class PoiskTests
                 F.Button_Reset.PerformClick()
                 Assert.True(Okno.Print1Tablica.Columns(StolbecShifr).Visible)
                 Assert.Equal(StolbecShifr, Okno.Print1Tablica.Columns(StolbecShifr).DisplayIndex)
+                'последняя строка при переносе вниз остаётся на месте
+                Dim Posledni = F.Tablica.Rows(Okno.Print1Tablica.ColumnCount - 1)
+                F.Tablica.CurrentCell = Posledni.Cells(F.ColumnName.Index)
+                F.Button_PeremestitVniz.PerformClick()
+                Assert.Same(Posledni, F.Tablica.Rows(Okno.Print1Tablica.ColumnCount - 1))
                 For Each Pole In {Okno.Text_PrintCopy, Okno.Text_ActivMashtab}
                     Pole.SelectAll()
                     For Each Znak In "2a,5"

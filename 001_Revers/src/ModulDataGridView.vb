@@ -122,6 +122,10 @@ Module ModulDataGridView
         If Grid.Rows(Grid.RowCount - 1).Cells(f).Selected = True Then
             Exit Sub
         End If
+        ' The last data row cannot go below the row for new entries
+        If Grid.Rows(Grid.RowCount - 1).IsNewRow AndAlso Grid.RowCount > 1 AndAlso Grid.Rows(Grid.RowCount - 2).Cells(f).Selected = True Then
+            Exit Sub
+        End If
 
 
         ListOfRows = New List(Of Integer)
@@ -238,6 +242,8 @@ Module ModulDataGridView
         ' This is the count before any removal. After the Remove it equals the new count, so the
         ' first Insert appends at the end.
         a = Grid.Rows.Count - 1
+        ' When the grid shows its row for new entries, the rows go in just above that row.
+        If Grid.Rows(a).IsNewRow Then a = a - 1
         ' In descending order, every row moved earlier came from below and went back below, so the
         ' next index is still correct. With 5 rows and rows 1 and 3 selected, 3 goes to 4 and then
         ' 1 goes to 3.
@@ -250,8 +256,8 @@ Module ModulDataGridView
         Next
         ' Selecting Rows
         For i = ListOfRows.Count - 1 To 0 Step -1
-            ' With n moved rows, i runs from n-1 to 0, so this selects exactly the last n rows.
-            Grid.Rows(Grid.Rows.Count - 1 - i).Cells(f).Selected = True
+            ' With n moved rows, i runs from n-1 to 0, so this selects exactly the n moved rows.
+            Grid.Rows(a + 1 + i).Cells(f).Selected = True
         Next
     End Sub
 

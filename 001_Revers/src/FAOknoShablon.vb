@@ -69,7 +69,12 @@ Public Class FAOknoShablon
 
     Private Sub Button_Save_Click(sender As Object, e As EventArgs) Handles Button_Save.Click
         On Error Resume Next
+        FailININeZapisan = Nothing
         SubSohranitOknoAShablon()
+        If FailININeZapisan IsNot Nothing Then
+            MsgBox(FailININeZapisan, MsgBoxStyle.Critical, Me.Text)
+            Exit Sub
+        End If
         'ТАБЛИЦА ПЕЧАТИ ПЕРЕСТРАИВАЕТСЯ ПО СОХРАНЁННОМУ ШАБЛОНУ
         Dim BiloIzmenitShablon As Boolean = IzmenitShablon
         IzmenitShablon = False

@@ -76,7 +76,12 @@ Public Class FOknoNastrAutoFolderPrint
 
     Private Sub Button_Save_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button_Save.Click
         On Error Resume Next ' ошибка
+        FailININeZapisan = Nothing
         FOknoNastrModulINI.SubSohranitNastroikiOknoNastrAutoFolderPrint()
+        If FailININeZapisan IsNot Nothing Then
+            MsgBox(FailININeZapisan, MsgBoxStyle.Critical, MyBase.Text)
+            Exit Sub
+        End If
         FOknoMSG.MessageSetingsSave(MyBase.Text)
     End Sub
 

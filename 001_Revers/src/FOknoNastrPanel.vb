@@ -22,7 +22,12 @@ Public Class FOknoNastrPanel
 
     Private Sub Button_Save_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Save.Click
         On Error Resume Next
+        FailININeZapisan = Nothing
         SubSohranit()
+        If FailININeZapisan IsNot Nothing Then
+            MsgBox(FailININeZapisan, MsgBoxStyle.Critical, Me.Text)
+            Exit Sub
+        End If
         FOknoMSG.MessageSetingsSave(Me.Text)
     End Sub
 End Class

@@ -155,7 +155,12 @@ Public Class FOknoNastrPrintPUBLISH
 	Private Sub Button_Save_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Save.Click
 		On Error Resume Next
 
+		FailININeZapisan = Nothing
 		Call FOknoNastrModulINI.SubSohranitNastroikiOknoNastrPrintPUBLISH()
+		If FailININeZapisan IsNot Nothing Then
+			MsgBox(FailININeZapisan, MsgBoxStyle.Critical, Me.Text)
+			Exit Sub
+		End If
 		Call FOknoMSG.MessageSetingsSave(Me.Text)
 	End Sub
 End Class

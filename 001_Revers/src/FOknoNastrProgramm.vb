@@ -48,7 +48,12 @@ Public Class FOknoNastrProgramm
             Call AddToStartup()
         End If
         '====== Сохраняет настройки
+        FailININeZapisan = Nothing
         FOknoNastrModulINI.SubSohranitNastroikiOknoNastrProgramm()
+        If FailININeZapisan IsNot Nothing Then
+            MsgBox(FailININeZapisan, MsgBoxStyle.Critical, Text)
+            Exit Sub
+        End If
         FOknoMSG.MessageSetingsSave(Text)
     End Sub
 

@@ -7,7 +7,12 @@ Public Class FOknoNastrREVERSFORMAT
 
     Private Sub Button_Save_Click(sender As Object, e As EventArgs) Handles Button_Save.Click
         On Error Resume Next
+        FailININeZapisan = Nothing
         FOknoNastrModulINI.SubSohranitNastroikiOknoNastrREVERSStringFormat()
+        If FailININeZapisan IsNot Nothing Then
+            MsgBox(FailININeZapisan, MsgBoxStyle.Critical, Me.Text)
+            Exit Sub
+        End If
         FOknoMSG.MessageSetingsSave(Me.Text)
     End Sub
 

@@ -115,7 +115,12 @@ Public Class FOknoNastrShtamp
         On Error Resume Next
         '***********************
 
+        FailININeZapisan = Nothing
         Call FOknoNastrModulINI.SubSohranitNastroikiOknoNastrShtamp()
+        If FailININeZapisan IsNot Nothing Then
+            MsgBox(FailININeZapisan, MsgBoxStyle.Critical, Me.Text)
+            Exit Sub
+        End If
 
 
         FOknoMSG.MessageSetingsSave(Me.Text)

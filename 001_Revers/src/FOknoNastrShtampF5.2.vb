@@ -164,7 +164,12 @@ Partial Public Class FOknoNastrShtampF5
 
    Private Sub Button_Save_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Save.Click
       SubProverkaPustihDannih()
+      FailININeZapisan = Nothing
       FOknoNastrModulINI.SubSohranitNastroikiOknoNastrShtampF5()
+      If FailININeZapisan IsNot Nothing Then
+         MsgBox(FailININeZapisan, MsgBoxStyle.Critical, Me.Text)
+         Exit Sub
+      End If
       FOknoMSG.MessageSetingsSave(Me.Text)
    End Sub
 

@@ -55,7 +55,12 @@ Partial Public Class FOknoNastrShtampF6
     Private Sub Button_Save_Click(sender As Object, e As EventArgs) Handles Button_Save.Click
         On Error Resume Next
         SubShtampPoUmolchaniu(Me, True)
+        FailININeZapisan = Nothing
         FOknoNastrModulINI.SubSohranitNastroikiOknoNastrShtampF6()
+        If FailININeZapisan IsNot Nothing Then
+            MsgBox(FailININeZapisan, MsgBoxStyle.Critical, Me.Text)
+            Exit Sub
+        End If
         FOknoMSG.MessageSetingsSave(Me.Text)
     End Sub
 

@@ -108,14 +108,19 @@ Partial Public Class FOknoNastrShtampFTitul
 
     Private Sub Button_Save_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button_Save.Click        'Кнопка ОК
 
-        ' Because of On Error Resume Next, a failure in the check or in the save is skipped, and
-        ' the save message below is still shown.
+        ' Because of On Error Resume Next, a failure in the check is skipped. A failure in the save
+        ' is shown instead of the save message.
         On Error Resume Next
 
         ' This runs before the write, so the save reads the field values as this call leaves them.
         SubProverkaPustihDannih()
 
+        FailININeZapisan = Nothing
         FOknoNastrModulINI.SubSohranitNastroikiOknoNastrShtampTitul()
+        If FailININeZapisan IsNot Nothing Then
+            MsgBox(FailININeZapisan, MsgBoxStyle.Critical, Me.Text)
+            Exit Sub
+        End If
 
         FOknoMSG.MessageSetingsSave(Me.Text)
 

@@ -179,10 +179,15 @@ Partial Public Class FOknoNastrShtampFUser1
     Private Sub Button_Save_Click(sender As Object, e As EventArgs) Handles Button_Save.Click
         On Error Resume Next
         ' Blanks are refilled before the save call, so the covered fields are never written to the
-        ' configuration file empty. With On Error Resume Next, a failing step is skipped and the
-        ' save message is still sent.
+        ' configuration file empty. With On Error Resume Next, a failing check is skipped; a failing
+        ' save shows its error instead of the save message.
         SubProverkaPustihDannih()
+        FailININeZapisan = Nothing
         FOknoNastrModulINI.SubSohranitNastroikiOknoNastrShtampUser1()
+        If FailININeZapisan IsNot Nothing Then
+            MsgBox(FailININeZapisan, MsgBoxStyle.Critical, Me.Text)
+            Exit Sub
+        End If
         'Отсылаю значение на FormMSG, где его обрабатываю по Субтитлу формы
         FOknoMSG.MessageSetingsSave(Me.Text)
     End Sub

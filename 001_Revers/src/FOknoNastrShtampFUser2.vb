@@ -16,7 +16,12 @@ Partial Public Class FOknoNastrShtampFUser2
     Private Sub Button_Save_Click(sender As Object, e As EventArgs) Handles Button_Save.Click
         On Error Resume Next
         SubShtampPoUmolchaniu(Me, True)
+        FailININeZapisan = Nothing
         FOknoNastrModulINI.SubSohranitNastroikiOknoNastrShtampUser2()
+        If FailININeZapisan IsNot Nothing Then
+            MsgBox(FailININeZapisan, MsgBoxStyle.Critical, Me.Text)
+            Exit Sub
+        End If
         FOknoMSG.MessageSetingsSave(Me.Text)
     End Sub
 End Class

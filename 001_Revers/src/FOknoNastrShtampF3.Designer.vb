@@ -88,4 +88,69 @@ Partial Class FOknoNastrShtampF3
     Friend WithEvents Text_VsegoListovRadY As System.Windows.Forms.TextBox
     Friend WithEvents Text_User3RadY As TextBox
     Friend WithEvents Text_User3Y As TextBox
+    'Является обязательной для конструктора форм Windows Forms
+
+    Public WithEvents Text_StampDopusk As TextBox
+    Public WithEvents Text_NomerListaY As TextBox
+    Public WithEvents Text_NomerListaX As TextBox
+    Public WithEvents Check_PoiskStampForm3 As CheckBox
+    Public WithEvents Text_StampVisota As TextBox
+    Public WithEvents Text_VsegoListovY As TextBox
+    Public WithEvents Text_VsegoListovX As TextBox
+    Public WithEvents Text_NaimenovanieY As TextBox
+    Public WithEvents Text_NaimenovanieX As TextBox
+    Public WithEvents Text_ShifrY As TextBox
+    Public WithEvents Text_ShifrX As TextBox
+    Public WithEvents TXT_PlusMinusVramke As Label
+    Public WithEvents TXT_ShtamoVisotaVramke As Label
+    Public WithEvents TXT_CoordX As Label
+    Public WithEvents TXT_CoordY As Label
+    Public WithEvents TXT_VramkeList As Label
+    Public WithEvents TXT_VsegoListov As Label
+    Public WithEvents TXT_VramkeShifr As Label
+    Public WithEvents TXT_VramkeNaimenovanie As Label
+    Public WithEvents TXT_List As Label
+    Public WithEvents TXT_Naimenovanie As Label
+    Public WithEvents TXT_Shifr As Label
+    Public WithEvents Frame_Forma3 As GroupBox
+    Public WithEvents Text_VsegoListovRadX As TextBox
+    Public WithEvents Text_NaimenovanieRadX As TextBox
+    Public WithEvents TXT_Radius As Label
+    Public WithEvents Button_Default As Button
+    Public WithEvents Button_Save As Button
+    Public WithEvents Frame_PoiskShtamp As GroupBox
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Public Sub New()
+        UserFormInitialize = False
+        InitializeComponent()
+        UserFormInitialize = True
+    End Sub
+
+    'Форма переопределяет метод Dispose для очистки списка компонентов.
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+    Public WithEvents TXT_VramkeVsego As System.Windows.Forms.Label
+    Public WithEvents Text_NomerStraniciX As System.Windows.Forms.TextBox
+    Public WithEvents Text_NomerStraniciY As System.Windows.Forms.TextBox
+    Public WithEvents Text_NomerStraniciRadX As System.Windows.Forms.TextBox
+    Public WithEvents Check_NomerStranici As System.Windows.Forms.CheckBox
+    Public WithEvents TXT_PlusMinusVramke1 As System.Windows.Forms.Label
+    Public WithEvents Picture_Verh As System.Windows.Forms.PictureBox
+    Public WithEvents Text_ShifrRadX As System.Windows.Forms.TextBox
+    Public WithEvents Text_NomerListaRadX As System.Windows.Forms.TextBox
+    Public WithEvents Check_Shifr As System.Windows.Forms.CheckBox
+    Public WithEvents Check_NomerLista As System.Windows.Forms.CheckBox
+    Public WithEvents Check_VsegoListov As System.Windows.Forms.CheckBox
+    Public WithEvents Check_Naimenovanie As System.Windows.Forms.CheckBox
+    Public WithEvents Picture_Niz As System.Windows.Forms.PictureBox
+    Public WithEvents Check_Revizia As System.Windows.Forms.CheckBox
 End Class

@@ -82,4 +82,67 @@ Partial Class FOknoNastrShtampF5
     Friend WithEvents Text_User2RadX As System.Windows.Forms.TextBox
     Friend WithEvents Text_User2X As System.Windows.Forms.TextBox
     Friend WithEvents Text_User3X As System.Windows.Forms.TextBox
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Public Sub New()
+        UserFormInitialize = False
+        InitializeComponent()
+        UserFormInitialize = True
+    End Sub
+
+    'Форма переопределяет dispose для очистки списка компонентов.
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    Public WithEvents TXT_CoordX As System.Windows.Forms.Label
+    Public WithEvents TXT_CoordY As System.Windows.Forms.Label
+    Public WithEvents TXT_VsegoListov As System.Windows.Forms.Label
+    Public WithEvents TXT_List As System.Windows.Forms.Label
+    Public WithEvents TXT_Naimenovanie As System.Windows.Forms.Label
+    Public WithEvents TXT_Shifr As System.Windows.Forms.Label
+    Public WithEvents Text_VsegoListovRadX As System.Windows.Forms.TextBox
+    Public WithEvents Text_NaimenovanieRadX As System.Windows.Forms.TextBox
+    Public WithEvents TXT_Radius As System.Windows.Forms.Label
+    Public WithEvents Text_StampDopusk As System.Windows.Forms.TextBox
+    Public WithEvents Text_StampVisota As System.Windows.Forms.TextBox
+    Public WithEvents Check_PoiskStampForm5 As System.Windows.Forms.CheckBox
+    Public WithEvents Text_NomerListaX As System.Windows.Forms.TextBox
+    Public WithEvents Text_NomerListaY As System.Windows.Forms.TextBox
+    Public WithEvents Text_VsegoListovY As System.Windows.Forms.TextBox
+    Public WithEvents Text_VsegoListovX As System.Windows.Forms.TextBox
+    Public WithEvents Text_NaimenovanieY As System.Windows.Forms.TextBox
+    Public WithEvents Text_NaimenovanieX As System.Windows.Forms.TextBox
+    Public WithEvents Text_ShifrY As System.Windows.Forms.TextBox
+    Public WithEvents Text_ShifrX As System.Windows.Forms.TextBox
+    Public WithEvents Frame_Forma5 As System.Windows.Forms.GroupBox
+    Public WithEvents Button_Default As System.Windows.Forms.Button
+    Public WithEvents Button_Save As System.Windows.Forms.Button
+    Public WithEvents Frame_PoiskShtamp As GroupBox
+    Public WithEvents Text_NomerStraniciX As TextBox
+    Public WithEvents Text_NomerStraniciY As TextBox
+    Public WithEvents Text_NomerStraniciRadX As TextBox
+    Public WithEvents Check_NomerStranici As CheckBox
+    Public WithEvents TXT_VramkeVsego1 As Label
+    Public WithEvents TXT_VramkeVsego As Label
+    Public WithEvents TXT_VramkeList As Label
+    Public WithEvents TXT_VramkeShifr As Label
+    Public WithEvents TXT_VramkeNaimenovanie As Label
+    Public WithEvents TXT_PlusMinusVRamke As Label
+    Public WithEvents TXT_ShtamoVisotaVramke As Label
+    Public WithEvents Picture_Verh As PictureBox
+    Public WithEvents Text_ShifrRadX As TextBox
+    Public WithEvents Text_NomerListaRadX As TextBox
+    Public WithEvents Check_NomerLista As CheckBox
+    Public WithEvents Check_Shifr As CheckBox
+    Public WithEvents Check_VsegoListov As CheckBox
+    Public WithEvents Check_Naimenovanie As CheckBox
+    Public WithEvents Picture_Niz As PictureBox
+    Public WithEvents Check_Revizia As CheckBox
 End Class

@@ -86,4 +86,41 @@ Partial Class FOknoNastrShtampF6
     Friend WithEvents Text_NomerListaRadY As System.Windows.Forms.TextBox
     Friend WithEvents Text_ReviziaRadY As System.Windows.Forms.TextBox
     Friend WithEvents Text_VsegoListovRadY As System.Windows.Forms.TextBox
+    Public WithEvents TXT_PlusMinus1 As System.Windows.Forms.Label
+    Public WithEvents TXT_VramkeList As System.Windows.Forms.Label
+    Public WithEvents TXT_VramkeShifr As System.Windows.Forms.Label
+    Public WithEvents TXT_PlusMinus As System.Windows.Forms.Label
+    Public WithEvents TXT_StampVisota As System.Windows.Forms.Label
+    Public WithEvents Picture_Verh As System.Windows.Forms.PictureBox
+    Public WithEvents Check_NomerStranici As System.Windows.Forms.CheckBox
+    Public WithEvents TXT_Radius As System.Windows.Forms.Label
+    Public WithEvents Text_NomerStraniciRadX As System.Windows.Forms.TextBox
+    Public WithEvents Text_NomerStraniciY As System.Windows.Forms.TextBox
+    Public WithEvents Text_NaimenovanieRadX As System.Windows.Forms.TextBox
+    Public WithEvents TXT_CoordX As System.Windows.Forms.Label
+    Public WithEvents TXT_CoordY As System.Windows.Forms.Label
+    Public WithEvents Text_NaimenovanieY As System.Windows.Forms.TextBox
+    Public WithEvents Text_NaimenovanieX As System.Windows.Forms.TextBox
+    Public WithEvents TXT_Naimenovanie As System.Windows.Forms.Label
+    Public WithEvents Text_NomerStraniciX As System.Windows.Forms.TextBox
+    Public WithEvents TXT_VsegoListov As System.Windows.Forms.Label
+    Public WithEvents Text_VsegoListovX As System.Windows.Forms.TextBox
+    Public WithEvents Text_VsegoListovY As System.Windows.Forms.TextBox
+    Public WithEvents Text_VsegoListovRadX As System.Windows.Forms.TextBox
+    Public WithEvents TXT_List As System.Windows.Forms.Label
+    Public WithEvents Text_NomerListaX As System.Windows.Forms.TextBox
+    Public WithEvents Text_NomerListaY As System.Windows.Forms.TextBox
+    Public WithEvents TXT_Shifr As System.Windows.Forms.Label
+    Public WithEvents Text_ShifrX As System.Windows.Forms.TextBox
+    Public WithEvents Text_ShifrY As System.Windows.Forms.TextBox
+    Public WithEvents Text_ShifrRadX As System.Windows.Forms.TextBox
+    Public WithEvents Text_NomerListaRadX As System.Windows.Forms.TextBox
+    Public WithEvents Check_Shifr As System.Windows.Forms.CheckBox
+    Public WithEvents Check_NomerLista As System.Windows.Forms.CheckBox
+    Public WithEvents Check_VsegoListov As System.Windows.Forms.CheckBox
+    Public WithEvents Check_Naimenovanie As System.Windows.Forms.CheckBox
+    Public WithEvents Picture_Niz As System.Windows.Forms.PictureBox
+    Public WithEvents Check_Revizia As System.Windows.Forms.CheckBox
+
+    Public WithEvents Text_ShifrRadY As System.Windows.Forms.TextBox
 End Class

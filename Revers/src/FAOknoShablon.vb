@@ -71,10 +71,7 @@ Public Class FAOknoShablon
         On Error Resume Next
         FailININeZapisan = Nothing
         SubSohranitOknoAShablon()
-        If FailININeZapisan IsNot Nothing Then
-            MsgBox(FailININeZapisan, MsgBoxStyle.Critical, Me.Text)
-            Exit Sub
-        End If
+        If FailININeZapisan IsNot Nothing Then FOknoMSG.MessageSetingsSave(Me.Text) : Exit Sub
         'ТАБЛИЦА ПЕЧАТИ ПЕРЕСТРАИВАЕТСЯ ПО СОХРАНЁННОМУ ШАБЛОНУ
         Dim BiloIzmenitShablon As Boolean = IzmenitShablon
         IzmenitShablon = False

@@ -78,10 +78,6 @@ Public Class FOknoNastrAutoFolderPrint
         On Error Resume Next ' ошибка
         FailININeZapisan = Nothing
         FOknoNastrModulINI.SubSohranitNastroikiOknoNastrAutoFolderPrint()
-        If FailININeZapisan IsNot Nothing Then
-            MsgBox(FailININeZapisan, MsgBoxStyle.Critical, MyBase.Text)
-            Exit Sub
-        End If
         FOknoMSG.MessageSetingsSave(MyBase.Text)
     End Sub
 

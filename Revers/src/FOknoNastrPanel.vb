@@ -24,10 +24,6 @@ Public Class FOknoNastrPanel
         On Error Resume Next
         FailININeZapisan = Nothing
         SubSohranit()
-        If FailININeZapisan IsNot Nothing Then
-            MsgBox(FailININeZapisan, MsgBoxStyle.Critical, Me.Text)
-            Exit Sub
-        End If
         FOknoMSG.MessageSetingsSave(Me.Text)
     End Sub
 End Class

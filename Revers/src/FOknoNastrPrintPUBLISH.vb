@@ -157,10 +157,6 @@ Public Class FOknoNastrPrintPUBLISH
 
 		FailININeZapisan = Nothing
 		Call FOknoNastrModulINI.SubSohranitNastroikiOknoNastrPrintPUBLISH()
-		If FailININeZapisan IsNot Nothing Then
-			MsgBox(FailININeZapisan, MsgBoxStyle.Critical, Me.Text)
-			Exit Sub
-		End If
 		Call FOknoMSG.MessageSetingsSave(Me.Text)
 	End Sub
 End Class

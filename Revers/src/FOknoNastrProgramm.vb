@@ -50,10 +50,6 @@ Public Class FOknoNastrProgramm
         '====== Сохраняет настройки
         FailININeZapisan = Nothing
         FOknoNastrModulINI.SubSohranitNastroikiOknoNastrProgramm()
-        If FailININeZapisan IsNot Nothing Then
-            MsgBox(FailININeZapisan, MsgBoxStyle.Critical, Text)
-            Exit Sub
-        End If
         FOknoMSG.MessageSetingsSave(Text)
     End Sub
 

@@ -9,10 +9,6 @@ Public Class FOknoNastrREVERSFORMAT
         On Error Resume Next
         FailININeZapisan = Nothing
         FOknoNastrModulINI.SubSohranitNastroikiOknoNastrREVERSStringFormat()
-        If FailININeZapisan IsNot Nothing Then
-            MsgBox(FailININeZapisan, MsgBoxStyle.Critical, Me.Text)
-            Exit Sub
-        End If
         FOknoMSG.MessageSetingsSave(Me.Text)
     End Sub
 

@@ -117,10 +117,6 @@ Public Class FOknoNastrShtamp
 
         FailININeZapisan = Nothing
         Call FOknoNastrModulINI.SubSohranitNastroikiOknoNastrShtamp()
-        If FailININeZapisan IsNot Nothing Then
-            MsgBox(FailININeZapisan, MsgBoxStyle.Critical, Me.Text)
-            Exit Sub
-        End If
 
 
         FOknoMSG.MessageSetingsSave(Me.Text)

@@ -122,10 +122,6 @@ Partial Public Class FOknoNastrShtampF3
         SubProverkaPustihDannih()
         FailININeZapisan = Nothing
         SubSohranitNastroikiOknoNastrShtampF3()
-        If FailININeZapisan IsNot Nothing Then
-            MsgBox(FailININeZapisan, MsgBoxStyle.Critical, Me.Text)
-            Exit Sub
-        End If
         My.Forms.FOknoMSG.MessageSetingsSave(Me.Text)
     End Sub
 

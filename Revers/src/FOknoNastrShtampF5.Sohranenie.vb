@@ -166,10 +166,6 @@ Partial Public Class FOknoNastrShtampF5
       SubProverkaPustihDannih()
       FailININeZapisan = Nothing
       FOknoNastrModulINI.SubSohranitNastroikiOknoNastrShtampF5()
-      If FailININeZapisan IsNot Nothing Then
-         MsgBox(FailININeZapisan, MsgBoxStyle.Critical, Me.Text)
-         Exit Sub
-      End If
       FOknoMSG.MessageSetingsSave(Me.Text)
    End Sub
 

@@ -57,10 +57,6 @@ Partial Public Class FOknoNastrShtampF6
         SubShtampPoUmolchaniu(Me, True)
         FailININeZapisan = Nothing
         FOknoNastrModulINI.SubSohranitNastroikiOknoNastrShtampF6()
-        If FailININeZapisan IsNot Nothing Then
-            MsgBox(FailININeZapisan, MsgBoxStyle.Critical, Me.Text)
-            Exit Sub
-        End If
         FOknoMSG.MessageSetingsSave(Me.Text)
     End Sub
 

@@ -117,10 +117,6 @@ Partial Public Class FOknoNastrShtampFTitul
 
         FailININeZapisan = Nothing
         FOknoNastrModulINI.SubSohranitNastroikiOknoNastrShtampTitul()
-        If FailININeZapisan IsNot Nothing Then
-            MsgBox(FailININeZapisan, MsgBoxStyle.Critical, Me.Text)
-            Exit Sub
-        End If
 
         FOknoMSG.MessageSetingsSave(Me.Text)
 

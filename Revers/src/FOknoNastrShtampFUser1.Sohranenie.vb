@@ -184,10 +184,6 @@ Partial Public Class FOknoNastrShtampFUser1
         SubProverkaPustihDannih()
         FailININeZapisan = Nothing
         FOknoNastrModulINI.SubSohranitNastroikiOknoNastrShtampUser1()
-        If FailININeZapisan IsNot Nothing Then
-            MsgBox(FailININeZapisan, MsgBoxStyle.Critical, Me.Text)
-            Exit Sub
-        End If
         'Отсылаю значение на FormMSG, где его обрабатываю по Субтитлу формы
         FOknoMSG.MessageSetingsSave(Me.Text)
     End Sub

@@ -18,10 +18,6 @@ Partial Public Class FOknoNastrShtampFUser2
         SubShtampPoUmolchaniu(Me, True)
         FailININeZapisan = Nothing
         FOknoNastrModulINI.SubSohranitNastroikiOknoNastrShtampUser2()
-        If FailININeZapisan IsNot Nothing Then
-            MsgBox(FailININeZapisan, MsgBoxStyle.Critical, Me.Text)
-            Exit Sub
-        End If
         FOknoMSG.MessageSetingsSave(Me.Text)
     End Sub
 End Class

@@ -135,10 +135,6 @@ Partial Public Class FOknoNastrShtampTablica
 
         FailININeZapisan = Nothing
         FOknoNastrModulINI.SubSohranitNastroikiOknoNastrShtampTablica()
-        If FailININeZapisan IsNot Nothing Then
-            MsgBox(FailININeZapisan, MsgBoxStyle.Critical, Me.Text)
-            Exit Sub
-        End If
 
         'СОХРАНЕНИЕ НАСТРОЕК
         FOknoMSG.MessageSetingsSave(Me.Text)

@@ -244,10 +244,6 @@ Partial Public Class FOknoNumeration
 
         FailININeZapisan = Nothing
         SubSohranitNastroikiOknoNumeration()
-        If FailININeZapisan IsNot Nothing Then
-            MsgBox(FailININeZapisan, MsgBoxStyle.Critical, Me.Text)
-            Exit Sub
-        End If
         FOknoMSG.MessageSetingsSave(Me.Text)
 
     End Sub

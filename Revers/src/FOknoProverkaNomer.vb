@@ -88,10 +88,6 @@ Public Class FOknoProverkaNomer
 		On Error Resume Next
 		FailININeZapisan = Nothing
 		SubSohranitNastroikiOknoProverkaNomer()
-		If FailININeZapisan IsNot Nothing Then
-			MsgBox(FailININeZapisan, MsgBoxStyle.Critical, Me.Text)
-			Exit Sub
-		End If
 		FOknoMSG.MessageSetingsSave(Me.Text)
 	End Sub
 End Class

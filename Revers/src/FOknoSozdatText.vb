@@ -23,10 +23,6 @@ Public Class FOknoSozdatText
         On Error Resume Next
         FailININeZapisan = Nothing
         SubSohranitNastroikiOknoSozdatText()
-        If FailININeZapisan IsNot Nothing Then
-            MsgBox(FailININeZapisan, MsgBoxStyle.Critical, Me.Text)
-            Exit Sub
-        End If
         FOknoMSG.MessageSetingsSave(Me.Text)
     End Sub
 

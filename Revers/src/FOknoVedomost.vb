@@ -55,10 +55,6 @@ Partial Public Class FOknoVedomost
         On Error Resume Next
         FailININeZapisan = Nothing
         SubSohranitNastroikiVedomost()
-        If FailININeZapisan IsNot Nothing Then
-            MsgBox(FailININeZapisan, MsgBoxStyle.Critical, Me.Text)
-            Exit Sub
-        End If
         FOknoMSG.MessageSetingsSave(Me.Text)
     End Sub
 

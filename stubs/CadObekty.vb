@@ -497,6 +497,13 @@ Public Class CadBlockReference
         End Get
     End Property
 
+    ' Blocks of this stand-in are not dynamic: a reference has no dynamic properties.
+    Public ReadOnly Property DynamicBlockReferenceProperties As Object
+        Get
+            Return New CadSpisok
+        End Get
+    End Property
+
     Friend Function Opredelenie() As CadBlock
         Return CType(Dok.Bloki.Naiti(Name), CadBlock)
     End Function

@@ -183,13 +183,21 @@ Public Class PoiskTests
             End Sub)
     End Sub
 
-    'Правка таблицы: сортировка по номеру листа после правки номера, перенос строки вверх, удаление строки
+    'Правка таблицы: сортировка по номеру листа после правки номера, перенос строки вверх, удаление строки;
+    'файл, брошенный из проводника на строку после щелчка по другой строке, строк таблицы не трогает
     <Fact>
     Public Sub StrokiTablici()
         VPotoke(
             Sub()
                 Dim Okno = NaitiRamki("ramkiL.dxf")
                 Dim T = Okno.Print1Tablica
+                Dim Yacheika = Function(Stroka As Integer) T.GetCellDisplayRectangle(StolbecFormatLista, Stroka, False).Location + New Drawing.Size(3, 3)
+                Dim Sobitie = Function(Imia As String) GetType(Control).GetMethod(Imia, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                Sobitie("OnMouseDown").Invoke(T, {New MouseEventArgs(MouseButtons.Left, 1, Yacheika(0).X, Yacheika(0).Y, 0)})
+                Dim Kuda = T.PointToScreen(Yacheika(1))
+                Sobitie("OnDragDrop").Invoke(T, {New DragEventArgs(New DataObject(DataFormats.FileDrop, {Dannie("ramki2.dxf")}), 0, Kuda.X, Kuda.Y, DragDropEffects.All, DragDropEffects.Move)})
+                Assert.Equal({"A3", "A4"}, Stolbec(Okno, StolbecFormatLista))
+                Revers.My.MyProject.Forms.FOknoAutoPrint = Nothing 'брошенный файл ушёл в таблицу автопечати
                 T.Item(StolbecNomerLista, 0).Value = "5"
                 Okno.Option_SortirovkaList.PerformClick()
                 Assert.Equal({"A4", "A3"}, Stolbec(Okno, StolbecFormatLista))
@@ -222,6 +230,10 @@ Public Class PoiskTests
                 Assert.Equal({"РВ-001", "РВ-001"}, Stolbec(Okno, StolbecShifr))
                 Okno.Menu_ZRazdelit.PerformClick()
                 Assert.Equal({"РВ-001" & Revers.StringHolder.GetString(821, 1879067448, "") & "1", "РВ-001" & Revers.StringHolder.GetString(821, 1879067448, "") & "2"}, Stolbec(Okno, StolbecShifr))
+                'копировать пустую ячейку: буфер обмена не меняется
+                T.ClearSelection()
+                T.Item(StolbecRevizia, 0).Selected = True
+                Okno.Menu_CopyPasteCopy.PerformClick()
             End Sub)
     End Sub
 
@@ -262,6 +274,50 @@ Public Class PoiskTests
                 Next
                 Assert.Equal("25", Okno.Text_PrintCopy.Text)
                 Assert.Matches("^2[.,]5$", Okno.Text_ActivMashtab.Text)
+            End Sub)
+    End Sub
+
+    'Имя блока выбором на экране: выбранная вставка рамки даёт своё имя в поле имён блоков
+    <Fact>
+    Public Sub ViborImeniBloka()
+        VPotoke(
+            Sub()
+                OtkritChertezh("bloki3.dxf")
+                Dim Okno = Zapustit()
+                OtvetiCAD("6A")
+                Okno.Button_ViborNameBlock.PerformClick()
+                Assert.Equal("РАМКА_А4", Okno.Text_NameBlock.Text)
+            End Sub)
+    End Sub
+
+    'Тексты штампа: ревизия по координатам Формы 5 (там, где шифр); номер листа из атрибута отдельного
+    'блока штампа (рамка на листе - полилиния поверх вставки блока с атрибутом ЛИСТ)
+    <Fact>
+    Public Sub ReviziaIShtampOtdelnimBlokom()
+        VPotoke(
+            Sub()
+                OtkritChertezh("ramkiL.dxf")
+                Dim Okno = Zapustit()
+                NastroitShtamp()
+                With Revers.My.MyProject.Forms.FOknoNastrShtampF5
+                    .Check_Revizia.Checked = True : .Text_ReviziaX.Text = "120" : .Text_ReviziaY.Text = "40" : .Text_ReviziaRadX.Text = "5" : .Text_ReviziaRadY.Text = "3"
+                End With
+                Okno.Button_NaitiFormati.PerformClick()
+                Assert.Equal({"РВ-001", "РВ-002"}, Stolbec(Okno, StolbecRevizia))
+                Zakrit()
+
+                OtkritChertezh("bloki3.dxf")
+                Okno = Zapustit()
+                Dim Dok As Object = CreateObject("AutoCAD.Application").ActiveDocument
+                Dok.PaperSpace.AddLightWeightPolyline(New Double() {0, 0, 210, 0, 210, 297, 0, 297}).Closed = True
+                Dok.PaperSpace.InsertBlock(New Double() {0, 0, 0}, "РАМКА_А4", 1, 1, 1, 0).GetAttributes()(0).TextString = "7"
+                NastroitShtamp()
+                With Revers.My.MyProject.Forms.FOknoNastrShtampBlock
+                    .Check_ShtampOtdelnimBlokom.Checked = True
+                    .Check_NomerLista.Checked = True : .Text_NomerListaAtribut4.Text = "ЛИСТ"
+                End With
+                Okno.Button_NaitiFormati.PerformClick()
+                Assert.Equal({"7"}, Stolbec(Okno, StolbecNomerLista))
             End Sub)
     End Sub
 

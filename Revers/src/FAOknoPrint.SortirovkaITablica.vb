@@ -626,7 +626,7 @@ Partial Public Class FAOknoPrint
         ' If the drag operation was a move then remove and insert the row
         If dragIndex > -1 Then
 
-            If e.Effect = DragDropEffects.Move Then
+            If e.Effect = DragDropEffects.Move And e.Data.GetDataPresent(GetType(DataGridViewRow)) Then
 
                 Dim rowToMove As DataGridViewRow = DirectCast(e.Data.GetData(GetType(DataGridViewRow)), DataGridViewRow)
                 Print1Tablica.Rows.RemoveAt(fromIndex)
@@ -745,6 +745,8 @@ Partial Public Class FAOknoPrint
 
     Private Sub Menu_CopyPasteCopy_Click(sender As System.Object, e As System.EventArgs) _
             Handles Menu_CopyPasteCopy.Click, Menu_ZCopy.Click
+
+        On Error Resume Next
 
         Dim Stolec As Integer = Print1Tablica.SelectedCells(0).ColumnIndex
         Dim Stroka As Integer = Print1Tablica.SelectedCells(0).RowIndex

@@ -254,7 +254,7 @@ Module FAOknoPrintModul
         Dim PickedPointsCad(0) As Short
         Dim Datum(0) As Object
         PickedPointsCad(0) = CShort(0)
-        Datum(0) = "BlockName"
+        Datum(0) = "INSERT"
         '
         Dim Starter = StartCAD(aCADEntities)
         If Starter = False Then Exit Sub

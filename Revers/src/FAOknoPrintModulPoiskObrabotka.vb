@@ -817,6 +817,7 @@ mNextLWPOLYLINE:
                     'копии лишние удаляю-schetchik
                     n1 = n1 - 1
                     VsegoSchetchikBlok = VsegoSchetchikBlok + 1
+                    GoTo NextN1
 
                 End If
                 ''''''''''''''''''''''''''''

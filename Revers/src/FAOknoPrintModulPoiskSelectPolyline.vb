@@ -35,7 +35,7 @@ Module FAOknoPrintModulPoiskSelectPolyline
         On Error Resume Next
         'проверяем количество вершин в полифигуры
         Dim List As Object = pl.Coordinates
-        Dim Number As Integer = pl.Coordinates.NumberOfVertices - 1
+        Dim Number As Integer = UBound(List)
 
         Dim Rentarex As Integer = 0
         Dim List3d()

@@ -1975,11 +1975,9 @@ Module FAOknoPrintModulPoiskShtampParam
                 ParamPoiskText.NomerStranici.CoordXTabl = TablTextNomerStraniciXTitul
                 ParamPoiskText.NomerStranici.CoordYTabl = TablTextNomerStraniciYTitul
 
-                ParamPoiskText.Revizia.TablCheck = CheckReviziaTitul
-                ParamPoiskText.Revizia.CoordX = TextReviziaXTitul
-                ParamPoiskText.Revizia.CoordY = TextReviziaYTitul
-                ParamPoiskText.Revizia.CoordRadX = TextReviziaRadXTitul
-                ParamPoiskText.Revizia.CoordRadY = TextReviziaRadYTitul
+                ParamPoiskText.Revizia.TablCheck = TablCheckReviziaTitul
+                ParamPoiskText.Revizia.CoordXTabl = TablTextReviziaXTitul
+                ParamPoiskText.Revizia.CoordYTabl = TablTextReviziaYTitul
 
             End If
 
@@ -2007,11 +2005,9 @@ Module FAOknoPrintModulPoiskShtampParam
                 ParamPoiskText.NomerStranici.CoordYTabl = TablTextNomerStraniciYForm3
 
 
-                ParamPoiskText.Revizia.TablCheck = CheckReviziaForm3
-                ParamPoiskText.Revizia.CoordX = TextReviziaXForm3
-                ParamPoiskText.Revizia.CoordY = TextReviziaYForm3
-                ParamPoiskText.Revizia.CoordRadX = TextReviziaRadXForm3
-                ParamPoiskText.Revizia.CoordRadY = TextReviziaRadYForm3
+                ParamPoiskText.Revizia.TablCheck = TablCheckReviziaForm3
+                ParamPoiskText.Revizia.CoordXTabl = TablTextReviziaXForm3
+                ParamPoiskText.Revizia.CoordYTabl = TablTextReviziaYForm3
 
             End If
 
@@ -2040,11 +2036,9 @@ Module FAOknoPrintModulPoiskShtampParam
                 ParamPoiskText.NomerStranici.CoordYTabl = TablTextNomerStraniciYForm5
 
 
-                ParamPoiskText.Revizia.TablCheck = CheckReviziaForm5
-                ParamPoiskText.Revizia.CoordX = TextReviziaXForm5
-                ParamPoiskText.Revizia.CoordY = TextReviziaYForm5
-                ParamPoiskText.Revizia.CoordRadX = TextReviziaRadXForm5
-                ParamPoiskText.Revizia.CoordRadY = TextReviziaRadYForm5
+                ParamPoiskText.Revizia.TablCheck = TablCheckReviziaForm5
+                ParamPoiskText.Revizia.CoordXTabl = TablTextReviziaXForm5
+                ParamPoiskText.Revizia.CoordYTabl = TablTextReviziaYForm5
 
             End If
 
@@ -2072,11 +2066,9 @@ Module FAOknoPrintModulPoiskShtampParam
                 ParamPoiskText.NomerStranici.CoordXTabl = TablTextNomerStraniciXForm6
                 ParamPoiskText.NomerStranici.CoordYTabl = TablTextNomerStraniciYForm6
 
-                ParamPoiskText.Revizia.TablCheck = CheckReviziaForm6
-                ParamPoiskText.Revizia.CoordX = TextReviziaXForm6
-                ParamPoiskText.Revizia.CoordY = TextReviziaYForm6
-                ParamPoiskText.Revizia.CoordRadX = TextReviziaRadXForm6
-                ParamPoiskText.Revizia.CoordRadY = TextReviziaRadYForm6
+                ParamPoiskText.Revizia.TablCheck = TablCheckReviziaForm6
+                ParamPoiskText.Revizia.CoordXTabl = TablTextReviziaXForm6
+                ParamPoiskText.Revizia.CoordYTabl = TablTextReviziaYForm6
 
             End If
 
@@ -2105,11 +2097,9 @@ Module FAOknoPrintModulPoiskShtampParam
                 ParamPoiskText.NomerStranici.CoordYTabl = TablTextNomerStraniciYUser1
 
 
-                ParamPoiskText.Revizia.TablCheck = CheckReviziaUser1
-                ParamPoiskText.Revizia.CoordX = TextReviziaXUser1
-                ParamPoiskText.Revizia.CoordY = TextReviziaYUser1
-                ParamPoiskText.Revizia.CoordRadX = TextReviziaRadXUser1
-                ParamPoiskText.Revizia.CoordRadY = TextReviziaRadYUser1
+                ParamPoiskText.Revizia.TablCheck = TablCheckReviziaUser1
+                ParamPoiskText.Revizia.CoordXTabl = TablTextReviziaXUser1
+                ParamPoiskText.Revizia.CoordYTabl = TablTextReviziaYUser1
 
             End If
 
@@ -2138,11 +2128,9 @@ Module FAOknoPrintModulPoiskShtampParam
                 ParamPoiskText.NomerStranici.CoordYTabl = TablTextNomerStraniciYUser2
 
 
-                ParamPoiskText.Revizia.TablCheck = CheckReviziaUser2
-                ParamPoiskText.Revizia.CoordX = TextReviziaXUser2
-                ParamPoiskText.Revizia.CoordY = TextReviziaYUser2
-                ParamPoiskText.Revizia.CoordRadX = TextReviziaRadXUser2
-                ParamPoiskText.Revizia.CoordRadY = TextReviziaRadYUser2
+                ParamPoiskText.Revizia.TablCheck = TablCheckReviziaUser2
+                ParamPoiskText.Revizia.CoordXTabl = TablTextReviziaXUser2
+                ParamPoiskText.Revizia.CoordYTabl = TablTextReviziaYUser2
 
             End If
 #End Region

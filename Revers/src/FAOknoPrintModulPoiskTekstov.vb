@@ -90,7 +90,7 @@ Module FAOknoPrintModulPoiskTekstov
 		PointMax(1) = y + RadY
 		PointMax(2) = 0
 		FiterType(0) = 0
-		FiterDate(0) = "TEXT,MTEXT"
+		FiterDate(0) = "INSERT"
 		FiterType(1) = 66
 		FiterDate(1) = 1
 		SelectSet.Select(Mode, PointMin, PointMax, FiterType, FiterDate)

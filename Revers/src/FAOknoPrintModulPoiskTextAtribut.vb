@@ -20,7 +20,7 @@ Module FAOknoPrintModulPoiskTextAtribut
                 ParamAllAttribut(i).Visible = reftt(i).GetVisibility
                 ParamAllAttribut(i).TagString = reftt(i).TagString
                 ParamAllAttribut(i).TextString = reftt(i).TextString
-                NomerL1 = i
+                NomerL1 = i + 1
             Next
         End If
         Dim real As Object = ObiektBlock.DynamicBlockReferenceProperties
@@ -162,7 +162,7 @@ Module FAOknoPrintModulPoiskTextAtribut
                             End If
                         End If
                     End If
-                    If PoiskParam = "НомерЛиста" Then
+                    If PoiskParam = "Номер листа" Then
                         If ParamAtribut.NomerLista(0).CheckVibor Then
                             If kk1 = ParamAtribut.NomerLista(ji).AtrName Then
                                 StringText = UnformatMtext(ppl4)
@@ -173,7 +173,7 @@ Module FAOknoPrintModulPoiskTextAtribut
                             End If
                         End If
                     End If
-                    If PoiskParam = "ВсегоЛистов" Then
+                    If PoiskParam = "Всего листов" Then
                         If ParamAtribut.VsegoListov(0).CheckVibor Then
                             If kk1 = ParamAtribut.VsegoListov(ji).AtrName Then
                                 StringText = UnformatMtext(ppl4)
@@ -195,7 +195,7 @@ Module FAOknoPrintModulPoiskTextAtribut
                             End If
                         End If
                     End If
-                    If PoiskParam = "НомерСтраници" Then
+                    If PoiskParam = "Номер страницы" Then
                         If ParamAtribut.NomerStranici(0).CheckVibor Then
                             If kk1 = ParamAtribut.NomerStranici(ji).AtrName Then
                                 StringText = UnformatMtext(ppl4)
@@ -206,7 +206,7 @@ Module FAOknoPrintModulPoiskTextAtribut
                             End If
                         End If
                     End If
-                    If PoiskParam = "РедакцияЧертежа" Then
+                    If PoiskParam = "Ревизия" Then
                         If ParamAtribut.Revizia(0).CheckVibor Then
                             If kk1 = ParamAtribut.Revizia(ji).AtrName Then
                                 StringText = UnformatMtext(ppl4)

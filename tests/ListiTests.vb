@@ -77,6 +77,27 @@ Public Class ListiTests
             End Sub)
     End Sub
 
+    'Два листа меняются именами, и по таблице, и переименованием всех листов
+    <Fact>
+    Public Sub PereimenovatMestami()
+        VPotoke(
+            Sub()
+                For Each Vse In {False, True}
+                    NaitiRamki("ramki4.dxf").Button_RenameTab.PerformClick()
+                    With Revers.My.MyProject.Forms.FOknoPereimenovatLeyout
+                        .Option_PereimenovatVse.Checked = Vse
+                        .Button_Obnovit.PerformClick()
+                        .Tablica.Item(Revers.PereimLeyoutColumnNovoeName, 0).Value = "Лист2"
+                        .Tablica.Item(Revers.PereimLeyoutColumnNovoeName, 1).Value = "Лист1"
+                        .Tablica.Item(Revers.PereimLeyoutColumnNovoeName, 2).Value = "Лист3"
+                        .Button_Pereimenovat.PerformClick()
+                    End With
+                    Assert.Equal({"Model", "Лист2", "Лист1", "Лист3"}, Znacheniya(Sohranit(), "100/AcDbLayout", "1"))
+                    Zakrit()
+                Next
+            End Sub)
+    End Sub
+
     'На каждую рамку модели ramki3.dxf - новый лист с видовым экраном на эту рамку
     <Fact>
     Public Sub SozdatListiPoRamkam()
@@ -152,6 +173,14 @@ Public Class ListiTests
                 Assert.Equal({"ramki2", "ramki3"}, Znacheniya(Chertezh, "100/AcDbBlockReference", "2"))
                 Assert.Equal({"0", "797"}, Znacheniya(Chertezh, "100/AcDbBlockReference", "10"))
                 Assert.Equal({"0", "797", "797", "0", "797", "1507", "1507", "797"}, Znacheniya(Chertezh, "0/VERTEX", "10"))
+                'выбор точки вставки окно помнит после закрытия
+                Revers.My.MyProject.Forms.FOknoImportFile.Check_TochkaVstavki.Checked = True
+                Revers.My.MyProject.Forms.FOknoImportFile.Close()
+                Revers.My.MyProject.Forms.FOknoImportFile = Nothing
+                Revers.My.MyProject.Forms.FOknoImportFile.Show()
+                Assert.True(Revers.My.MyProject.Forms.FOknoImportFile.Check_TochkaVstavki.Checked)
+                Revers.My.MyProject.Forms.FOknoImportFile.Check_TochkaVstavki.Checked = False
+                Revers.My.MyProject.Forms.FOknoImportFile.Close()
             End Sub)
     End Sub
 

@@ -159,6 +159,10 @@ Public Class NastroikiTests
                 F3.Button_Default.PerformClick()
                 Assert.Equal("120", F3.Text_ShifrX.Text)
                 Assert.False(F3.Check_User1.Checked)
+                'флажки полей пользователя Формы 5 стоят в строках своих полей
+                Dim F5 As Revers.FOknoNastrShtampF5 = Razdel(Okno, 10)
+                Assert.Equal(F5.TableLayoutPanel1.GetRow(F5.TXT_User1), F5.TableLayoutPanel1.GetRow(F5.Check_User1))
+                Assert.Equal(F5.TableLayoutPanel1.GetRow(F5.TXT_User4), F5.TableLayoutPanel1.GetRow(F5.Check_User4))
                 Dim F6 As Revers.FOknoNastrShtampF6 = Razdel(Okno, 11)
                 F6.Text_NomerListaX.Text = "1"
                 F6.Check_User10.Checked = True

@@ -59,7 +59,7 @@ Module FOknoImportFileModulINI
             .Option_Gorizontalno.Checked = UniGetINI(Faila, secKey, S1H5KMQTAH25IN05HMLS0FAUVMQS0V5OA5A, .Option_Gorizontalno.Checked)
             .Option_Verticalno.Checked = UniGetINI(Faila, secKey, S0MZSC5HMLS0PFQFLQY5OA5A, .Option_Verticalno.Checked)
             .Option_PoKoordinatam.Checked = UniGetINI(Faila, secKey, S1ARX1A5K5HF5UBSNQV1XDSB1OAA5A, .Option_PoKoordinatam.Checked)
-            .Check_AddGranici.Checked = UniGetINI(Faila, secKey, S0C8CW1YQOAXJA5A, .Check_AddGranici.Checked)
+            .Check_TochkaVstavki.Checked = UniGetINI(Faila, secKey, SXHSB505EII5BB5TVTSBTSH4B5AJMHAPQH5ZXZC5BP3A, .Check_TochkaVstavki.Checked)
 
             .Option_TipFileDWG.Checked = UniGetINI(Faila, secKey, S05S2R2CR5YZOMC305HCHIZKVKGCBKS5AA5A, .Option_TipFileDWG.Checked)
             .Option_TipFileRaster.Checked = UniGetINI(Faila, secKey, S1GV5L05DQP45VL05HCMLT5IBBXVUS5AA5A, .Option_TipFileRaster.Checked)
@@ -70,7 +70,7 @@ Module FOknoImportFileModulINI
             .Option_Gorizontalno.Checked = UniGetINI(Faila, secKey, S1H5KMQTAH25IN05HMLS0FAUVMQS0V5OA5A, .Option_Gorizontalno.Checked)
             .Option_Verticalno.Checked = UniGetINI(Faila, secKey, S0MZSC5HMLS0PFQFLQY5OA5A, .Option_Verticalno.Checked)
             .Option_PoKoordinatam.Checked = UniGetINI(Faila, secKey, S1ARX1A5K5HF5UBSNQV1XDSB1OAA5A, .Option_PoKoordinatam.Checked)
-            .Check_AddGranici.Checked = UniGetINI(Faila, secKey, S0C8CW1YQOAXJA5A, .Check_AddGranici.Checked)
+            .Check_TochkaVstavki.Checked = UniGetINI(Faila, secKey, SXHSB505EII5BB5TVTSBTSH4B5AJMHAPQH5ZXZC5BP3A, .Check_TochkaVstavki.Checked)
 
         End With
 

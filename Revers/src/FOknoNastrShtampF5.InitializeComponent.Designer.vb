@@ -307,8 +307,8 @@ Partial Class FOknoNastrShtampF5
         Me.TableLayoutPanel1.Controls.Add(Me.Check_User5, 0, 11)
         Me.TableLayoutPanel1.Controls.Add(Me.Check_User3, 0, 9)
         Me.TableLayoutPanel1.Controls.Add(Me.Check_User2, 0, 8)
-        Me.TableLayoutPanel1.Controls.Add(Me.Check_User1, 0, 10)
-        Me.TableLayoutPanel1.Controls.Add(Me.Check_User4, 0, 7)
+        Me.TableLayoutPanel1.Controls.Add(Me.Check_User1, 0, 7)
+        Me.TableLayoutPanel1.Controls.Add(Me.Check_User4, 0, 10)
         Me.TableLayoutPanel1.Controls.Add(Me.Text_User9X, 2, 15)
         Me.TableLayoutPanel1.Name = Global.Revers.My.Resources.StringHolder.GetString(7806, 1879061533, "")
         '

@@ -138,6 +138,15 @@ Module FOknoPereimenovatLeyoutModulAll
             Application.DoEvents()
             Application.DoEvents()
 
+            For Each Listi In ThisDrawing.Layouts
+
+                NazvanieLayoutsaCAD = CType(Listi.Name, String)
+
+                If (NazvanieLayoutsaCAD <> CSModelTXT) Then
+                    Listi.Name = CSPrefiksLayoutVremenno & Listi.Name
+                End If
+            Next
+
             For NomerStroki = 0 To KoncValue
 
                 'proverka na otmenu operacii
@@ -152,15 +161,6 @@ Module FOknoPereimenovatLeyoutModulAll
                 End If
 
                 SubVidelitStroku(.Tablica, NomerStroki)
-
-                For Each Listi In ThisDrawing.Layouts
-
-                    NazvanieLayoutsaCAD = CType(Listi.Name, String)
-
-                    If (NazvanieLayoutsaCAD <> CSModelTXT) Then
-                        Listi.Name = CSPrefiksLayoutVremenno & Listi.Name
-                    End If
-                Next
 
                 For NumberStolb = 0 To FOknoPereimenovatLeyout.Tablica.Rows.Count - 1
 
@@ -179,24 +179,24 @@ Module FOknoPereimenovatLeyoutModulAll
                     End If
                 Next
 
-                For Each Listi In ThisDrawing.Layouts
-
-                    NazvanieLayoutsaCAD = CStr(Listi.Name)
-
-                    If (NazvanieLayoutsaCAD <> CSModelTXT) Then
-                        If NazvanieLayoutsaCAD.Contains(CSPrefiksLayoutVremenno) Then
-                            NazvanieLayoutsaCAD = NazvanieLayoutsaCAD.Replace(CSPrefiksLayoutVremenno, CSPustoTXT)
-
-                            Listi.Name = NazvanieLayoutsaCAD
-                        End If
-                    End If
-
-                Next
-
                 System.Windows.Forms.Application.DoEvents()
                 System.Windows.Forms.Application.DoEvents()
 
                 ii += 1
+            Next
+
+            For Each Listi In ThisDrawing.Layouts
+
+                NazvanieLayoutsaCAD = CStr(Listi.Name)
+
+                If (NazvanieLayoutsaCAD <> CSModelTXT) Then
+                    If NazvanieLayoutsaCAD.Contains(CSPrefiksLayoutVremenno) Then
+                        NazvanieLayoutsaCAD = NazvanieLayoutsaCAD.Replace(CSPrefiksLayoutVremenno, CSPustoTXT)
+
+                        Listi.Name = NazvanieLayoutsaCAD
+                    End If
+                End If
+
             Next
 
             'Progress Bar-Stolbez

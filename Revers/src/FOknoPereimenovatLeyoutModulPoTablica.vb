@@ -102,18 +102,18 @@ Module FOknoPereimenovatLeyoutModulPoTablica
             SubActivationProgram(FOknoPereimenovatLeyout)
             Application.DoEvents()
             Application.DoEvents()
+            '----------------------------------- Активируем все лейауты -------------------------------------------------------
+            For Each Layout As Object In ThisDrawing.Layouts
+                Dim NameLeyoutAlul As String = Layout.Name
+                If NameLeyoutAlul <> "" Then Layout.Name = "@" & Layout.Name
+            Next
+
             For i As Integer = 0 To AolDataGridViewCount
                 If ModulAPI.PrervatPereimenovatLeyoutProverka = True Then Exit For
 
                 .UserNewProgressBar.Value = i
                 If .Tablica.Item(PereimLeyoutColumnStaroeName, i).Value = "" Then Continue For
                 SubVidelitStroku(.Tablica, i)
-
-                '----------------------------------- Активируем все лейауты -------------------------------------------------------
-                For Each Layout As Object In ThisDrawing.Layouts
-                    Dim NameLeyoutAlul As String = Layout.Name
-                    If NameLeyoutAlul <> "" Then Layout.Name = "@" & Layout.Name
-                Next
 
                 For k As Integer = 0 To Revers.FOknoPereimenovatLeyout.Tablica.Rows.Count - 1 'Цикл по количеству строк
                     Dim StaroeOboznachenie As String = .Tablica.Item(PereimLeyoutColumnStaroeName, i).Value
@@ -129,21 +129,21 @@ Module FOknoPereimenovatLeyoutModulPoTablica
                     End If
                 Next
 
-                ' Возвращаем деактивированные лейауты
-                For Each Layout As Object In ThisDrawing.Layouts
-                    Dim NameLeyoutAlul As String = Layout.Name
-                    If NameLeyoutAlul <> "" Then
-                        If NameLeyoutAlul.Contains("@") = True Then
-                            NameLeyoutAlul = NameLeyoutAlul.Replace("@", "") 'Деактивируем лейаут для переименования
-                            Layout.Name = NameLeyoutAlul
-                        End If
-                    End If
-                Next
-
                 Application.DoEvents()
                 Application.DoEvents()
 
                 Schetchik1 = Schetchik1 + 1
+            Next
+
+            ' Возвращаем деактивированные лейауты
+            For Each Layout As Object In ThisDrawing.Layouts
+                Dim NameLeyoutAlul As String = Layout.Name
+                If NameLeyoutAlul <> "" Then
+                    If NameLeyoutAlul.Contains("@") = True Then
+                        NameLeyoutAlul = NameLeyoutAlul.Replace("@", "") 'Деактивируем лейаут для переименования
+                        Layout.Name = NameLeyoutAlul
+                    End If
+                End If
             Next
 
             .UserNewProgressBar.Value = 0 'Очищаем progress

@@ -87,6 +87,18 @@ Public Class PechatTests
                 Shablon.Tablica.Item(ShabColumnPrinter, 1).Value = "Office Printer"
                 Shablon.Tablica.Item(ShabColumnList, 1).Value = "ISO A3 (297.00 x 420.00 MM)"
                 Shablon.Button_Save.PerformClick()
+                'проверка шаблона: каждый лист шаблона есть в списке листов своего принтера; лист, которого у
+                'принтера нет, проверка называет
+                Soobsheniya.Clear()
+                Shablon.Button_Proverka.PerformClick()
+                Assert.Empty(Soobsheniya)
+                Shablon.Tablica.Item(ShabColumnList, 1).Value = "ISO A9"
+                Shablon.Button_Save.PerformClick()
+                Soobsheniya.Clear()
+                Shablon.Button_Proverka.PerformClick()
+                Assert.Contains("ISO A9", Soobsheniya.Single())
+                Shablon.Tablica.Item(ShabColumnList, 1).Value = "ISO A3 (297.00 x 420.00 MM)"
+                Shablon.Button_Save.PerformClick()
                 Shablon.Close()
                 Okno.Button_Print.PerformClick()
                 Assert.Contains("device=Office Printer", ZapisiPechati()(0))

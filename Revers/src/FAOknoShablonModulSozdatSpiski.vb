@@ -225,7 +225,7 @@ Module FAOknoShablonModulSozdatSpiski
                         For h As Integer = 0 To 200
                             ZnachenieSplitStr = ZnachenieSplitStr & "摧摧摥" & UniGetINI(PutPapkaSaveOpenINI & "進逼逘逐逐速逛逛逺逞逋逍逼途逎逐速逋邮部郬郪", PrinterNameStr, h, "䊖")
                         Next
-                        If ZnachenieSplitStr.trimend("摧摧摥" & PrinterVivodFormatNameStr & "摧摧摥") = False And PrinterVivodFormatNameStr <> "鴷鴕鴕鴙" Then
+                        If ZnachenieSplitStr.Contains("摧摧摥" & PrinterVivodFormatNameStr & "摧摧摥") = False And PrinterVivodFormatNameStr <> "鴷鴕鴕鴙" Then
                             TopMostMessageBox.Show(FAOknoShablon.TXT_TemplateError.Text & PrinterNameListStr & "蓳" & System.Environment.NewLine & System.Environment.NewLine & FAOknoShablon.TXT_TemplateNameFormat.Text & FormatNameStr & "蓳" & System.Environment.NewLine & System.Environment.NewLine & FAOknoShablon.TXT_TemplateNamePrinter.Text & PrinterNameStr & "蓳" & System.Environment.NewLine & System.Environment.NewLine & FAOknoShablon.TXT_TemplateNameVivodFormat.Text & PrinterVivodFormatNameStr & "蓳" & System.Environment.NewLine & System.Environment.NewLine & FAOknoShablon.TXT_TemplatePrinterNotFormat.Text, NamePrograma, MessageBoxButtons.OK, MessageBoxIcon.Error)
                         End If
                         ZnachenieSplitStr = ""

@@ -73,6 +73,24 @@ Public Class NumeraciaTests
             End Sub)
     End Sub
 
+    'Титульный лист пропускается: таблица номеров - строки остальных листов по порядку, с номерами с 1
+    <Fact>
+    Public Sub NumeraciaBezTitula()
+        VPotoke(
+            Sub()
+                Dim Okno = NaitiListi()
+                Okno.Print1Tablica.Item(Revers.FAOknoPrintModul.StolbecShtampForma, 0).Value = Revers.ShtampFormaTitul
+                Okno.Button_Numeration.PerformClick()
+                Dim N = Revers.My.MyProject.Forms.FOknoNumeration
+                N.Check_PropuskTitul.Checked = True
+                N.Text_NomerNachalo.Text = "1"
+                N.Button_Update.PerformClick()
+                Dim Kolonka = Function(Nomer As Integer) N.Tablica.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(Nomer).Value)).ToArray()
+                Assert.Equal({"1", "2"}, Kolonka(Revers.NumerColumnPoPoriadku))
+                Assert.Equal({"1", "2"}, Kolonka(Revers.NumerColumnNomerListaPoPoriadku))
+            End Sub)
+    End Sub
+
     'Нумерация без найденных рамок: таблица номеров пуста, в чертеже ничего не меняется, ответ — "нумерация выполнена"
     <Fact>
     Public Sub NumeraciaBezRamok()

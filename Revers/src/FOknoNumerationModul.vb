@@ -1334,17 +1334,17 @@ Module FOknoNumerationModul
                 End If
                 If FOknoNumeration.Check_PropuskTitul.Checked = True And PervyiList = 0 Then
                 Else
-                    .Tablica.Rows.Add("")
+                    Dim Stroka As Integer = .Tablica.Rows.Add("")
                     If PervyiList = 1 Then
                         'Тут сбрасывается нумератор
                         NomerBolshogoShtampa = CStr(Numerovocnii)
                         SchetchikMalenkogoShtampa = 1
                     End If
-                    .Tablica.Item(NumerColumnPoPoriadku, i).Value = CStr(i)
-                    .Tablica.Item(NumerColumnPerviiList, i).Value = CStr(PervyiList)
-                    .Tablica.Item(NumerColumnNomerListaPoPoriadku, i).Value = CStr(InputNumero)
-                    .Tablica.Item(NumerColumnNomerBolshoiShtamp, i).Value = NomerBolshogoShtampa
-                    .Tablica.Item(NumerColumnNomerListaMalenkiiShtamp, i).Value = CStr(SchetchikMalenkogoShtampa)
+                    .Tablica.Item(NumerColumnPoPoriadku, Stroka).Value = CStr(i)
+                    .Tablica.Item(NumerColumnPerviiList, Stroka).Value = CStr(PervyiList)
+                    .Tablica.Item(NumerColumnNomerListaPoPoriadku, Stroka).Value = CStr(InputNumero)
+                    .Tablica.Item(NumerColumnNomerBolshoiShtamp, Stroka).Value = NomerBolshogoShtampa
+                    .Tablica.Item(NumerColumnNomerListaMalenkiiShtamp, Stroka).Value = CStr(SchetchikMalenkogoShtampa)
                     '
                     InputNumero = InputNumero + 1
                     If PervyiList = 1 Then

@@ -44,6 +44,12 @@ Public Class StartTests
                 Soobsheniya.Clear()
                 Assert.False(Revers.ModulStart.StartCAD())
                 Assert.Equal("TXT_NotOpenDrawing", Soobsheniya.Single())
+                'запрос точки без чертежа кончается отменой, а не повторяется без конца
+                Revers.ModulStart.ThisDrawing = Nothing
+                Dim Otmena As Boolean
+                Dim Zapros = Task.Run(Sub() Revers.ModulAPICAD.GetPoint(0, 0, Otmena))
+                Assert.True(Zapros.Wait(10000))
+                Assert.True(Otmena)
             End Sub)
     End Sub
 

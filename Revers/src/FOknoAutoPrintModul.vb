@@ -330,10 +330,10 @@ Timer21:
             If FOknoNastrObshii.Radio_TablDragDropOpenFindPublish.Checked = True Then
                 SubStartAutoPrint(3)
             End If
-        End If
 
-        'УДАЛЯЕМ ТАБЛИЦУ
-        FOknoAutoPrint.Tablica.Rows.Clear()
+            'УДАЛЯЕМ ТАБЛИЦУ
+            FOknoAutoPrint.Tablica.Rows.Clear()
+        End If
 
     End Sub
 

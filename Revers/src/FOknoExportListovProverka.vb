@@ -33,7 +33,7 @@ Public Class FOknoExportListovProverka
     Public Sub SubExportListovProverkaDostupnostiCAD()
         ' On Error Resume Next
         TXT_NomerExportNomer = 0
-        MODEMACRO = CType("", String)
+        MODEMACRO = ThisDrawing.GetVariable(CType("USERS3", String))
         UserNewProgressBar.Enabled = True
         TimerProverka.Enabled = True
 

@@ -149,7 +149,7 @@ Pov:
         Dim doubles As Object = ThisDrawing.Utility.GetPoint(, PPrompt)
         System.Windows.Forms.Application.DoEvents()
         System.Windows.Forms.Application.DoEvents()
-        If Err.Number = -2147352567 Then
+        If Err.Number <> 0 And Err.Number <> -2145320928 Then 'отмена или сбой CAD; ввод без точки (-2145320928) запрашивается снова
             Err.Clear()
             Otmena = True
             Return Nothing
@@ -170,7 +170,7 @@ Povtorenie:
         VibranieObiekti.SelectOnScreen(FilterType, FilterData)
         System.Windows.Forms.Application.DoEvents()
         System.Windows.Forms.Application.DoEvents()
-        If Err.Number = -2147352567 Then
+        If Err.Number <> 0 And Err.Number <> -2145320928 Then 'отмена или сбой CAD; ввод без выбора (-2145320928) запрашивается снова
             Err.Clear()
             Return Nothing
         ElseIf Err.Number Then

@@ -25,7 +25,7 @@ Partial Module ModulAPICAD
         End If
         SelSetObj.Select(versX, , , FilterType, FilterData)
         If (SelSetObj.Count - 1) = -1 Then Exit Sub
-        SelSetObj.Delete()
+        SelSetObj.Erase()
     End Sub
 
     Function LayerGetLock(ByVal NameLayer As String) As Boolean

@@ -85,7 +85,7 @@ Partial Module ModulAPICAD
         Tochka(2) = 0
         Property1 = 1
         Ugol = 0
-        If ThisDrawing.ActiveSpace = 1 Then
+        If ThisDrawing.ActiveSpace = 0 Then
             Return ThisDrawing.PaperSpace.InsertBlock(Tochka, imageName, Property1, Property1, Property1, Ugol)
         Else
             Return ThisDrawing.ModelSpace.InsertBlock(Tochka, imageName, Property1, Property1, Property1, Ugol)

@@ -121,6 +121,6 @@ Partial Module ModulAPICAD
         If AppCADMarka = "AutoCAD" Or AppCADMarka = "ZWCAD" Then val = 11
         КолОбьектов.Select(val, , , gpType, gpData)
         If КолОбьектов.Count - 1 = -1 Then Exit Sub
-        КолОбьектов.Delete()
+        КолОбьектов.Erase()
     End Sub
 End Module

@@ -230,7 +230,7 @@ Public Class PoiskTests
                 Assert.Equal({"РВ-001", "РВ-001"}, Stolbec(Okno, StolbecShifr))
                 Okno.Menu_ZRazdelit.PerformClick()
                 Assert.Equal({"РВ-001" & Revers.StringHolder.GetString(821, 1879067448, "") & "1", "РВ-001" & Revers.StringHolder.GetString(821, 1879067448, "") & "2"}, Stolbec(Okno, StolbecShifr))
-                'копировать пустую ячейку: буфер обмена не меняется
+                'копировать пустую ячейку: обработчик не падает
                 T.ClearSelection()
                 T.Item(StolbecRevizia, 0).Selected = True
                 Okno.Menu_CopyPasteCopy.PerformClick()

@@ -67,6 +67,9 @@ Friend Module Programma
                 Taimer.Stop()
                 Dim Dialog = Okno.GetType().GetField("owner", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Okno)
                 Dim Pole = Function(Imia As String) GetType(FileDialog).GetField(Imia, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Dialog)
+                'Сначала перейти в папку файла: Mono помнит папку прошлого окна и, если её уже нет, не принимает ответ
+                Dim Papki = Pole("mwfFileView")
+                Papki.GetType().GetMethod("ChangeDirectory", {GetType(Object), GetType(String)}).Invoke(Papki, {Nothing, Path.GetDirectoryName(Faili(0))})
                 CType(Pole("fileNameComboBox"), ComboBox).Text = If(Faili.Length = 1, Faili(0), String.Join(" ", Faili.Select(Function(f) """" & f & """")))
                 CType(Pole("openSaveButton"), Button).PerformClick()
             End Sub

@@ -67,13 +67,32 @@ Public Class ListiTests
             End Sub)
     End Sub
 
-    'Имя, которое уже носит другой лист таблицы, получает номер копии
+    'Своё прежнее имя лист сохраняет (по таблице имя вкладки без шифра); имя, которое носит другой лист таблицы
+    'или уже получила строка выше, получает следующий номер копии; по таблице и переименованием всех листов
     <Fact>
     Public Sub PereimenovatVZaniatoeImia()
         VPotoke(
             Sub()
-                NaitiRamki("ramki4.dxf").Mnu_RenameTab.PerformClick()
-                Assert.Equal({"Model", "Лист1_1_copy", "Лист2_1_copy", "Лист3_1_copy"}, Pereimenovat(" "))
+                For Each Vse In {False, True}
+                    Dim Okno = NaitiRamki("ramki4.dxf")
+                    Okno.Print1Tablica.Item(Revers.FAOknoPrintModul.StolbecShifr, 0).Value = "Ш1"
+                    Okno.Mnu_RenameTab.PerformClick()
+                    With Revers.My.MyProject.Forms.FOknoPereimenovatLeyout
+                        Dim Novie = Function() .Tablica.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(Revers.PereimLeyoutColumnNovoeName).Value)).ToArray()
+                        .Option_PereimenovatVse.Checked = Vse
+                        .Text_StrokaNameFile.Text = If(Vse, "CSFileNameDlinnoe", "cСимвол_Квадрат4")
+                        .Button_Obnovit.PerformClick()
+                        Assert.Equal({"Лист1", "Лист2", "Лист3"}, Novie())
+                        .Text_Polzovatel0.Text = "Лист2"
+                        .Text_StrokaNameFile.Text = If(Vse, "CSPolzovatel0", "cСимвол_Калька")
+                        .Button_Obnovit.PerformClick()
+                        Dim Imena = If(Vse, {"Лист2 (1)", "Лист2", "Лист2 (2)"}, {"Лист2_1_copy", "Лист2", "Лист2_2_copy"})
+                        Assert.Equal(Imena, Novie())
+                        .Button_Pereimenovat.PerformClick()
+                        Assert.Equal({"Model"}.Concat(Imena), Znacheniya(Sohranit(), "100/AcDbLayout", "1"))
+                    End With
+                    Zakrit()
+                Next
             End Sub)
     End Sub
 

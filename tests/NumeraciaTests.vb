@@ -91,6 +91,22 @@ Public Class NumeraciaTests
             End Sub)
     End Sub
 
+    'Номер первого листа не меняется ("на первом листе" снято), хотя "всего листов" на нём пишется: прежний номер остаётся
+    <Fact>
+    Public Sub NumeraciaBezNomeraNaPervom()
+        VPotoke(
+            Sub()
+                Dim Okno = NaitiListi()
+                Okno.Button_Numeration.PerformClick()
+                Dim N = Revers.My.MyProject.Forms.FOknoNumeration
+                N.Check_NaPervomNomeraListov.Checked = False
+                N.Text_NomerNachalo.Text = "1"
+                N.Button_Update.PerformClick()
+                N.Button_Start.PerformClick()
+                Assert.Equal("1", Tekst(ObektiDXF(), "53"))
+            End Sub)
+    End Sub
+
     'Нумерация без найденных рамок: таблица номеров пуста, в чертеже ничего не меняется, ответ — "нумерация выполнена"
     <Fact>
     Public Sub NumeraciaBezRamok()
@@ -225,7 +241,7 @@ Public Class NumeraciaTests
             End Sub)
     End Sub
 
-    '5. Вставка текста: текст из строк пользователя и номера листа в каждой рамке, на листе чертежа
+    '5. Вставка текста: текст из строк пользователя и номера листа в каждой рамке, на листе чертежа; стиль со шрифтом TrueType
     <Fact>
     Public Sub VstavitText()
         VPotoke(
@@ -236,9 +252,13 @@ Public Class NumeraciaTests
                 T.Text_StrokaNomerov.Text = "l" & Environment.NewLine & "s"
                 T.Text_Polzovatel0.Text = "ИЗМ"
                 T.Text_TextVisota.Text = "5" : T.Text_CoordX.Text = "100" : T.Text_CoordY.Text = "60"
+                T.Text_StilImia.Text = "ТекстИзм" : T.Text_StilSrift.Text = "arial.ttf"
                 T.Button_Start.PerformClick()
                 Dim Teksti = ObektiDXF().Where(Function(o) o("0") = "MTEXT").Select(Function(o) o("1") & "@" & o("10") & "," & o("20") & "," & o("67")).ToArray()
                 Assert.Equal({"ИЗМ1@110,60,1", "ИЗМ1@360,60,1", "ИЗМЛист3@610,60,1"}, Teksti)
+                Dim Stroki = File.ReadAllLines(CStr(CreateObject("AutoCAD.Application").ActiveDocument.FullName)).Select(Function(s) s.Trim()).ToList()
+                Dim Stil = Enumerable.Range(1, Stroki.Count - 1).First(Function(i) Stroki(i - 1) = "2" And Stroki(i) = "ТекстИзм")
+                Assert.Equal("arial.ttf", Stroki(Stroki.IndexOf("3", Stil) + 1))
                 Assert.Equal({"TXT_SozdatTextComlete"}, Soobsheniya)
             End Sub)
     End Sub

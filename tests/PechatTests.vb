@@ -125,12 +125,16 @@ Public Class PechatTests
                 Directory.CreateDirectory(Papka)
                 File.Copy(Dannie("ramki2.dxf"), Path.Combine(Papka, "a.dxf"), True)
                 File.Copy(Dannie("ramki3.dxf"), Path.Combine(Papka, "b.dxf"), True)
+                File.Copy(Dannie("ramki3.dxf"), Path.Combine(Papka, "c.dxf"), True)
                 Okno.Option_PoiskVPapke.PerformClick()
                 Dim Avto = Revers.My.MyProject.Forms.FOknoAutoPrint
                 'папку перетаскивают в таблицу окна
                 Dim Perenos As New DataObject(DataFormats.FileDrop, New String() {Papka})
                 GetType(Control).GetMethod("OnDragDrop", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Avto.Tablica, {New DragEventArgs(Perenos, 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy)})
-                Assert.Equal(2, Avto.Tablica.RowCount)
+                Assert.Equal(3, Avto.Tablica.RowCount)
+                Assert.DoesNotContain(Soobsheniya, Function(s) s.StartsWith("TXT_IsklucheniDublicati"))
+                'файл, который уже не открыть, пропускается: прежний чертёж второй раз не печатается
+                File.Delete(Path.Combine(Papka, "c.dxf"))
                 Avto.Button_Print.PerformClick()
                 Dim Zapisi = ZapisiPechati()
                 Assert.Equal(2, Zapisi.Count(Function(z) z.Contains("a.dxf")))

@@ -27,7 +27,9 @@ Module FAOknoPrintModulAutoFolderPrint
             StartAutoPrint = True
 
             For Each PutFile As String In Faili
+                Err.Clear()
                 AppCAD.Documents.Open(PutFile)
+                If Err.Number <> 0 Then Continue For 'НЕ ОТКРЫЛСЯ: НЕ ПЕЧАТАТЬ И НЕ ЗАКРЫВАТЬ ПРЕЖНИЙ ЧЕРТЁЖ, ФАЙЛ ОСТАЁТСЯ В ПАПКЕ
                 Dim Doc As Object = AppCAD.ActiveDocument
                 ThisDrawing = Doc
                 FAOknoPrintModulPoisk.SubSelectAll()

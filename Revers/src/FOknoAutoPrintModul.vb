@@ -58,7 +58,9 @@ Module FOknoAutoPrintModul
             Dim PutFile As String = FOknoAutoPrint.Tablica.Item(AutoPrintColumnPutFile, Stroka).Value
 
             'ОТКРЫВАЕМ НАШ ДОКУМЕНТ И ДЕЛАЕМ ЕГО АКТИВНЫМ, А ТАКЖЕ ПЕРЕМЕННОЙ ThisDrawing ПРИСВАИВАЕМ ЭТОТ ДОКУМЕНТ
+            Err.Clear()
             AppCAD.Application.Documents.Open(PutFile)
+            If Err.Number <> 0 Then Continue For 'ФАЙЛ НЕ ОТКРЫЛСЯ - НЕ ПЕЧАТАЕМ ПРЕЖНИЙ ЧЕРТЁЖ
             ModulStart.ThisDrawing = AppCAD.ActiveDocument
 
 
@@ -224,9 +226,9 @@ Timer21:
         Dim VlozeniiPapki As Boolean = FOknoAutoPrint.Check_VlozeniiPapki.Checked
 
         If FOknoAutoPrint.Check_GetDXFfile.Checked = True Then
-            SubVpisatVseFailiVPapke(FOknoAutoPrint.Tablica, "*.dxf|*.*", VlozeniiPapki) 'ВСЕ ФАЙЛЫ DXF
+            SubVpisatVseFailiVPapke(FOknoAutoPrint.Tablica, "*.dxf", VlozeniiPapki) 'ВСЕ ФАЙЛЫ DXF
         Else
-            SubVpisatVseFailiVPapke(FOknoAutoPrint.Tablica, "*.dwg|*.*", VlozeniiPapki) 'ВСЕ ФАЙЛЫ LT И DWG
+            SubVpisatVseFailiVPapke(FOknoAutoPrint.Tablica, "*.dwg", VlozeniiPapki) 'ВСЕ ФАЙЛЫ LT И DWG
         End If
         SubPereNumerovatStolbec(FOknoAutoPrint.Tablica, AutoPrintColumnNomer)
     End Sub
@@ -286,7 +288,7 @@ Timer21:
                 If System.IO.Directory.Exists(File_names_element) Then
 
                     Dim VlozeniiPapki As Boolean = FOknoAutoPrint.Check_VlozeniiPapki.Checked
-                    Dim Filter As String = "*.dxf|*.*"
+                    Dim Filter As String = "*.dwg|*.dxf"
                     Dim Papka As String = File_names_element
 
                     Dim AllFormats() As String = Filter.Split(New Char() {"|"c})

@@ -96,13 +96,13 @@ Module FOknoNastrShtampSPDSModul
             ReDim Preserve FilterDataSPDS(UBound(FilterDataSPDS) + 1)
 
             FilterTypeSPDS(UBound(FilterTypeSPDS)) = -4
-            FilterDataSPDS(UBound(FilterDataSPDS)) = "<AND"
+            FilterDataSPDS(UBound(FilterDataSPDS)) = "AND>"
 
             ReDim Preserve FilterTypeSPDS(UBound(FilterTypeSPDS) + 1)
             ReDim Preserve FilterDataSPDS(UBound(FilterDataSPDS) + 1)
 
             FilterTypeSPDS(UBound(FilterTypeSPDS)) = -4
-            FilterDataSPDS(UBound(FilterDataSPDS)) = "<OR"
+            FilterDataSPDS(UBound(FilterDataSPDS)) = "OR>"
 
             SSpdsCollection.Select(5, , , FilterTypeSPDS, FilterDataSPDS)
 

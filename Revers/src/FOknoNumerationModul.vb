@@ -265,7 +265,7 @@ Module FOknoNumerationModul
                     StariiNomerVsegoListovSozdanSpomoshiu = ZnacZnachStariiNomerSozdanSpomoshiu
                     NomerStariiVsegoListovSushestvuet = True
                 End If
-                If IDblokaVsegoListov <> "" And IDtextaVsegoListov <> "" Then
+                If IDblokaVsegoListov = "" And IDtextaVsegoListov = "" Then
                     NomerStariiVsegoListovSushestvuet = False
                 End If
                 If IDblokaNomerStranici <> "" Then
@@ -275,7 +275,7 @@ Module FOknoNumerationModul
                     StariiNomerStraniciSozdanSpomoshiu = ZnacZnachStariiNomerSozdanSpomoshiu
                     NomerStariiStraniciSushestvuet = True
                 End If
-                If IDblokaNomerStranici <> "" And IDtextaNomerStranici <> "" Then
+                If IDblokaNomerStranici = "" And IDtextaNomerStranici = "" Then
                     NomerStariiStraniciSushestvuet = False
                 End If
             End If
@@ -675,7 +675,7 @@ Module FOknoNumerationModul
 
             'Новый Номер
             Dim NewNomerListIliVsego As String = ""
-            If CBool(StartNomerLista) Or NewVsegoListov <> Nothing Then
+            If CBool(StartNomerLista) Or NewNomerLista <> Nothing Then
                 'Заменяем СТАРЫЕ на НОВЫЕ
                 Call SubIzmenitNomerLista(CBool(NomerStariiListaSushestvuet), _
                 StariiNomerSozdanSpomoshiu, _
@@ -696,7 +696,7 @@ Module FOknoNumerationModul
                 NameShtampForma, RamkaSloi, MashtabActivRamki, _
                 NewVsegoListov, StilVsegoListov, VisotaVsegoListov, NewNomerListIliVsego, KolvoListovVRamke)
             End If
-            If CBool(StartNomerStranici) Or NewVsegoListov <> Nothing Then
+            If CBool(StartNomerStranici) Or NewNomerStranica <> Nothing Then
                 'Заменяем СТАРЫЕ на НОВЫЕ
                 Call SubIzmenitNomerStranici(CBool(NomerStariiNomerStraniciSushestvuet), _
                 StariiNomerNomerStraniciSozdanSpomoshiu, _
@@ -954,7 +954,7 @@ Module FOknoNumerationModul
                     StariiNomerVsegoListovSozdanSpomoshiu = ZnacZnachStariiNomerSozdanSpomoshiu
                     NomerStariiVsegoListovSushestvuet = True
                 End If
-                If IDblokaVsegoListov <> "" And IDtextaVsegoListov <> "" Then
+                If IDblokaVsegoListov = "" And IDtextaVsegoListov = "" Then
                     NomerStariiVsegoListovSushestvuet = False
                 End If
                 If IDblokaNomerStranici <> "" Then
@@ -964,7 +964,7 @@ Module FOknoNumerationModul
                     StariiNomerStraniciSozdanSpomoshiu = ZnacZnachStariiNomerSozdanSpomoshiu
                     NomerStariiStraniciSushestvuet = True
                 End If
-                If IDblokaNomerStranici <> "" And IDtextaNomerStranici <> "" Then
+                If IDblokaNomerStranici = "" And IDtextaNomerStranici = "" Then
                     NomerStariiStraniciSushestvuet = False
                 End If
             End If

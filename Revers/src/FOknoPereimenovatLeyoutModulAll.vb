@@ -95,7 +95,7 @@ Module FOknoPereimenovatLeyoutModulAll
 
                 NomerKopiiNameLeyout = Nothing
 
-                NameFileZapisat = ProverkaSushestvovaniaImeni(NameFileZapisat, NameFileZapisat)
+                If NameFileZapisat <> .Tablica(PereimLeyoutColumnStaroeName, NomerStroki).Value Then NameFileZapisat = ProverkaSushestvovaniaImeni(NameFileZapisat, NameFileZapisat)
 
                 .Tablica(PereimLeyoutColumnNovoeName, NomerStroki).Value = NameFileZapisat
 
@@ -232,7 +232,7 @@ Module FOknoPereimenovatLeyoutModulAll
         With FOknoPereimenovatLeyout
 
             For Listi = 0 To .Tablica.Rows.Count - 1
-                If (.Tablica(PereimLeyoutColumnStaroeName, Listi).Value = KopiaNameLeyout) Then
+                If (.Tablica(PereimLeyoutColumnStaroeName, Listi).Value = KopiaNameLeyout) Or (.Tablica(PereimLeyoutColumnNovoeName, Listi).Value = KopiaNameLeyout) Then
                     NomerKopiiNameLeyout += 1
 
                     KopiaNameLeyout = NameVkladki & " (" &

@@ -16,6 +16,7 @@ Module FOknoPereimenovatLeyoutModulPoTablica
     Private Const cСимвол_Хитрая6 As String = "cСимвол_Хитрая6"
     Private Const cСимвол_Квадрат1 As String = "cСимвол_Квадрат1"
     Private Const cСимвол_Квадрат4 As String = "cСимвол_Квадрат4"
+    Private Const cСимвол_Квадрат5 As String = "cСимвол_Квадрат5"
     Private Const cСимвол_Квадрат8 As String = "cСимвол_Квадрат8"
     Private Const cСимвол_Курсив1 As String = "cСимвол_Курсив1"
     Private Const cСимвол_Курсив2 As String = "cСимвол_Курсив2"
@@ -74,8 +75,8 @@ Module FOknoPereimenovatLeyoutModulPoTablica
                 'Сбрасываем значение
                 NomerKopiiNameLeyout = 0
 
-                'Проверяем на наличие такого лейаута
-                NameFile = ProverkaSushestvovaniaImeni(NameFile, NameFile)
+                'Проверяем на наличие такого лейаута (своё прежнее имя лист сохраняет)
+                If NameFile <> .Tablica.Item(PereimLeyoutColumnStaroeName, i).Value Then NameFile = ProverkaSushestvovaniaImeni(NameFile, NameFile)
                 .Tablica.Item(PereimLeyoutColumnNovoeName, i).Value = NameFile
 
                 NomerPoPoradku = NomerPoPoradku + 1
@@ -166,7 +167,7 @@ Module FOknoPereimenovatLeyoutModulPoTablica
         '--------------------------------- Проверка на наличие листа 
         With FOknoPereimenovatLeyout
             For iSprav As Integer = 0 To .Tablica.Rows.Count - 1
-                If .Tablica.Item(PereimLeyoutColumnStaroeName, iSprav).Value = KopiaNameLeyout Then
+                If .Tablica.Item(PereimLeyoutColumnStaroeName, iSprav).Value = KopiaNameLeyout Or .Tablica.Item(PereimLeyoutColumnNovoeName, iSprav).Value = KopiaNameLeyout Then
                     NomerKopiiNameLeyout = NomerKopiiNameLeyout + 1
                     KopiaNameLeyout = NameVkladki + "_" + CStr(NomerKopiiNameLeyout) + "_copy"
                     ProverkaSushestvovaniaImeni(NameVkladki, KopiaNameLeyout)
@@ -275,7 +276,7 @@ Module FOknoPereimenovatLeyoutModulPoTablica
                 If word = cСимвол_Квадрат1 Then
                     RezultatName = RezultatName + Razdelitel & TablicaConst.Item(FAOknoPrintModul.StolbecNaimenovanie, StrokaTablica).Value
                 End If
-                If word = cСимвол_Квадрат4 Then
+                If word = cСимвол_Квадрат5 Then
                     RezultatName = RezultatName + Razdelitel & TablicaConst.Item(FAOknoPrintModul.StolbecShifr, StrokaTablica).Value
                 End If
                 If word = cСимвол_Курсив5 Then

@@ -131,7 +131,7 @@ Module FOknoSozdatTextModul
 
         Dim CountTablica As Integer = (FAOknoPrint.Print1Tablica.RowCount - 1)
 
-        FOknoSozdatText.UserNewProgressBar.Maximum = CountTablica - 1
+        FOknoSozdatText.UserNewProgressBar.Maximum = CountTablica
 
         Dim CountNomerPoPoradky As Integer = 1
         For i = 0 To FAOknoPrint.Print1Tablica.RowCount - 1

@@ -24,8 +24,8 @@ Partial Module ModulAPICAD
             Case Else
                 TextStyles = ThisDrawing.TextStyles.Add(NameTextStyles)
         End Select
-        If NameTextFont.Contains(".tff") Then
-            TextStyles.Fontiles = NameTextFont
+        If NameTextFont.Contains(".ttf") Then
+            TextStyles.FontFile = NameTextFont
             Err.Clear()
         End If
         If Not NameTextFont = "" Then
@@ -56,8 +56,8 @@ Partial Module ModulAPICAD
                 adSt = CStr(Treking) : reSt = adSt.Replace(",", ".")
                 TextStroka = "{\T" & reSt & "," & TextStroka & "}"
             End If
-            TempSpace = ThisDrawing.Blocks(NameVkladka).AddText
-            If TempSpace Is Nothing Then TempSpace = ThisDrawing.Blocks("" & NameVkladka & "").AddText
+            TempSpace = ThisDrawing.Blocks(NameVkladka)
+            If TempSpace Is Nothing Then TempSpace = ThisDrawing.Blocks("" & NameVkladka & "")
             If TempSpace Is Nothing Then Return Nothing
 
             TempText = TempSpace.AddMText(TextBaseA1, DlinaX, TextStroka)

@@ -17,7 +17,7 @@ Partial Module ModulAPICAD
             If Treking <> 1 Then
                 Dim Treck = CStr(Treking)
                 Dim Razdelitel = Treck.Replace(",", ".")
-                TextStroka = "\W" & CStr(Treking) & ";" & TextStroka & "\W1,0000;"
+                TextStroka = "\W" & Razdelitel & ";" & TextStroka & "\W1.0000;"
             End If
 
             If ThisDrawing.ActiveSpace = 0 Then

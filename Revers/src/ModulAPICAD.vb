@@ -93,6 +93,7 @@ Partial Module ModulAPICAD
                         If DocwWay.Contains(".m3d") Or DocwWay.Contains(".m2d") Then
                             DocwWay = System.IO.Path.GetDirectoryName(DocwWay)
                         End If
+                        DocFullPut = DocwWay & "\" & DocwName
                     Else
                         DocFullPut = DocwWay & "\" & DocwName
                     End If
@@ -166,6 +167,7 @@ Partial Module ModulAPICAD
                         If DocwWay.Contains(".m3d") Or DocwWay.Contains(".m2d") Then
                             DocwWay = System.IO.Path.GetDirectoryName(DocwWay)
                         End If
+                        DocFullPut = DocwWay & "\" & DocwName
                     Else
                         DocFullPut = DocwWay & "\" & DocwName
                     End If

@@ -41,12 +41,12 @@ Module ModulViewportOffOn
         ReDim Preserve FilterType(FilterType.Length - 1 + 1)
         ReDim Preserve FilterData(FilterData.Length - 1 + 1)
         FilterType(FilterType.Length - 1) = -4
-        FilterData(FilterData.Length - 1) = "&"
+        FilterData(FilterData.Length - 1) = "and>"
 
         ReDim Preserve FilterType(FilterType.Length - 1 + 1)
         ReDim Preserve FilterData(FilterData.Length - 1 + 1)
         FilterType(FilterType.Length - 1) = -4
-        FilterData(FilterData.Length - 1) = "/="
+        FilterData(FilterData.Length - 1) = "or>"
 
         Dim SelectMode As Integer = 5
         If AppCADMarka = "nanoCAD" Or AppCADMarka = "CrossCAD" Then

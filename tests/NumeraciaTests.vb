@@ -175,7 +175,7 @@ Public Class NumeraciaTests
             End Sub)
     End Sub
 
-    '3. Ведомость: все листы в списке, вставка текстами в лист чертежа в указанную точку, выгрузка в Excel
+    '3. Ведомость: все листы в списке, вставка текстами в лист чертежа в указанную точку, стиль текста с наклоном, выгрузка в Excel
     <Fact>
     Public Sub Vedomost()
         VPotoke(
@@ -191,10 +191,15 @@ Public Class NumeraciaTests
                 V.Text_ShirinaStolbecList.Text = "15" : V.Text_ShirinaStolbecName.Text = "140" : V.Text_ShirinaStolbecPrim.Text = "30"
                 V.Text_VisotaStrokZagolovok.Text = "15" : V.Text_VisotaStrokStroki.Text = "8"
                 V.Text_VisotaTextZagolovok.Text = "3.5" : V.Text_VisotaTextStroki.Text = "3.5"
+                V.Check_TextStyle.Checked = True : V.Text_TextStyle.Text = "Ved"
+                V.Check_UgolNaklon.Checked = True : V.Text_UgolNaklon.Text = "15"
                 OtvetiCAD("20,400")
                 V.Button_Vstavit.PerformClick()
                 Dim Imia = ObektiDXF().First(Function(o) o("0") = "MTEXT" AndAlso o("1") = "План этажа")
                 Assert.Equal({"35", "381", "1"}, {Imia("10"), Imia("20"), Imia("67")})
+                Dim Stroki = File.ReadAllLines(CStr(CreateObject("AutoCAD.Application").ActiveDocument.FullName)).Select(Function(s) s.Trim()).ToList()
+                Dim Stil = Enumerable.Range(1, Stroki.Count - 1).First(Function(i) Stroki(i - 1) = "2" And Stroki(i) = "Ved")
+                Assert.Equal(15.0, Math.Round(Val(Stroki(Stroki.IndexOf("50", Stil) + 1)), 6))
 
                 Dim Papka = Path.Combine(Dom, "vedomost")
                 Environment.SetEnvironmentVariable("REVERS_EXCEL_DIR", Papka)

@@ -37,7 +37,7 @@ Partial Module ModulAPICAD
         Err.Clear()
         TextStyles.Height = TextStilVisota
         TextStyles.Width = Sjatie
-        TextStyles.ApSu = Naklon
+        TextStyles.ObliqueAngle = Naklon
         Application.DoEvents()
     End Sub
 
@@ -54,7 +54,7 @@ Partial Module ModulAPICAD
                 Dim adSt As String
                 Dim reSt As String
                 adSt = CStr(Treking) : reSt = adSt.Replace(",", ".")
-                TextStroka = "{\T" & reSt & "," & TextStroka & "}"
+                TextStroka = "{\T" & reSt & ";" & TextStroka & "}"
             End If
             TempSpace = ThisDrawing.Blocks(NameVkladka)
             If TempSpace Is Nothing Then TempSpace = ThisDrawing.Blocks("" & NameVkladka & "")
@@ -78,7 +78,7 @@ Partial Module ModulAPICAD
             End Select
             TempText.StyleName = TextStilName
             TempText.Height = VisotaTeksta
-            TempText.Alignment = Viravnivanie
+            TempText.AttachmentPoint = Viravnivanie
             TempText.InsertionPoint = TextBaseA1
             If Not NameColor = "" Then TempText.Color = NameColor
             If Not Layer = "" Then TempText.Layer = Layer

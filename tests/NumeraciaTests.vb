@@ -44,6 +44,13 @@ Public Class NumeraciaTests
         Return Obekti
     End Function
 
+    'Значение кода DXF в записи стиля текста чертежа, сохранённого ObektiDXF
+    Private Shared Function KodStilia(ByVal Imia As String, ByVal Kod As String) As String
+        Dim Stroki = File.ReadAllLines(CStr(CreateObject("AutoCAD.Application").ActiveDocument.FullName)).Select(Function(s) s.Trim()).ToList()
+        Dim Stil = Enumerable.Range(1, Stroki.Count - 1).First(Function(i) Stroki(i - 1) = "2" And Stroki(i) = Imia)
+        Return Stroki(Stroki.IndexOf(Kod, Stil) + 1)
+    End Function
+
     Private Shared Function Tekst(ByVal Obekti As List(Of Dictionary(Of String, String)), ByVal Handle As String) As String
         Return Obekti.First(Function(o) o("5") = Handle)("1")
     End Function
@@ -197,9 +204,7 @@ Public Class NumeraciaTests
                 V.Button_Vstavit.PerformClick()
                 Dim Imia = ObektiDXF().First(Function(o) o("0") = "MTEXT" AndAlso o("1") = "План этажа")
                 Assert.Equal({"35", "381", "1"}, {Imia("10"), Imia("20"), Imia("67")})
-                Dim Stroki = File.ReadAllLines(CStr(CreateObject("AutoCAD.Application").ActiveDocument.FullName)).Select(Function(s) s.Trim()).ToList()
-                Dim Stil = Enumerable.Range(1, Stroki.Count - 1).First(Function(i) Stroki(i - 1) = "2" And Stroki(i) = "Ved")
-                Assert.Equal(15.0, Math.Round(Val(Stroki(Stroki.IndexOf("50", Stil) + 1)), 6))
+                Assert.Equal(15.0, Math.Round(Val(KodStilia("Ved", "50")), 6))
 
                 Dim Papka = Path.Combine(Dom, "vedomost")
                 Environment.SetEnvironmentVariable("REVERS_EXCEL_DIR", Papka)
@@ -261,9 +266,7 @@ Public Class NumeraciaTests
                 T.Button_Start.PerformClick()
                 Dim Teksti = ObektiDXF().Where(Function(o) o("0") = "MTEXT").Select(Function(o) o("1") & "@" & o("10") & "," & o("20") & "," & o("67")).ToArray()
                 Assert.Equal({"ИЗМ1@110,60,1", "ИЗМ1@360,60,1", "ИЗМЛист3@610,60,1"}, Teksti)
-                Dim Stroki = File.ReadAllLines(CStr(CreateObject("AutoCAD.Application").ActiveDocument.FullName)).Select(Function(s) s.Trim()).ToList()
-                Dim Stil = Enumerable.Range(1, Stroki.Count - 1).First(Function(i) Stroki(i - 1) = "2" And Stroki(i) = "ТекстИзм")
-                Assert.Equal("arial.ttf", Stroki(Stroki.IndexOf("3", Stil) + 1))
+                Assert.Equal("arial.ttf", KodStilia("ТекстИзм", "3"))
                 Assert.Equal({"TXT_SozdatTextComlete"}, Soobsheniya)
             End Sub)
     End Sub
